@@ -1,0 +1,2 @@
+Module AppInitializer
+End Module

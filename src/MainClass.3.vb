@@ -1,0 +1,558 @@
+Partial Public Class MainClass
+    Inherits System.Windows.Forms.Form
+
+
+#Region "Functions"
+    ' coloring
+    Private Sub ResetRowColors(ByVal grid As DataGridView)
+        ' Every row goes back to white before the highlight, so only the current leading run stays
+        ' green.
+        Try
+            For i As Integer = 0 To grid.Rows.Count - 1
+                grid.Rows(i).DefaultCellStyle.BackColor = Color.White
+            Next
+            'highlight the first row - latest record
+            If grid Is AmFxDataGridView Then HighlightFirstRow(grid)
+        Catch ex As Exception
+            MsgBox("Error in highlighting data grid view: " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Counts and highlights the run of leading rows whose column 2 timestamp equals row 0's,
+    ''' stopping at the first different value. Timestamps are compared as strings. For example,
+    ''' 08:30, 08:30, 10:00 makes rows 0 and 1 green and leaves _alarmMinutes at 2.
+    ''' </summary>
+    Private Sub HighlightFirstRow(ByVal grid As DataGridView)
+        ' Reset first so an empty grid leaves the count at 0 rather than the previous grid's
+        ' value.
+        _alarmMinutes = 0
+        Dim rowPairCount As Integer
+        If AmFxDataGridView.RowCount > 0 Then
+            grid.ClearSelection()
+            Dim matchTimeStamp As String = grid.Item(2, 0).Value
+            Dim rowPairTimeStamp As String
+            rowPairCount = grid.RowCount - 1
+            For i As Integer = 0 To rowPairCount
+                'get pair timestamp
+                rowPairTimeStamp = grid.Item(2, i).Value
+                If rowPairTimeStamp = matchTimeStamp Then
+                    grid.Rows(i).DefaultCellStyle.BackColor = Color.LawnGreen
+                    grid.Rows(i).DefaultCellStyle.ForeColor = Color.Black
+                    _alarmMinutes += 1
+                Else
+                    Return
+                End If
+            Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The impact column differs per grid: column 4 in FxStreetDataGridView and column 3 in
+    ''' AmFxDataGridView. For any other grid, value stays empty and no row is coloured. Rows whose
+    ''' value is not exactly High, Medium or Low keep their current colour.
+    ''' </summary>
+    Private Sub ColorRowsByStatus(ByVal grid As DataGridView)
+        Dim value As String = String.Empty
+        Dim rowCount As Integer = grid.Rows.Count
+
+        grid.ClearSelection()
+        For i As Integer = 0 To rowCount - 1
+            If grid Is FxStreetDataGridView Then
+                value = grid.Item(4, i).Value
+            End If
+            If grid Is AmFxDataGridView Then
+                value = grid.Item(3, i).Value
+            End If
+            Select Case value
+                Case "High"
+                    grid.Rows(i).DefaultCellStyle.BackColor = Color.Red
+                Case "Medium"
+                    grid.Rows(i).DefaultCellStyle.BackColor = Color.Orange
+                Case "Low"
+                    grid.Rows(i).DefaultCellStyle.BackColor = Color.Yellow
+            End Select
+        Next
+    End Sub
+
+#End Region
+#Region "Events"
+    ' Main Form Buttons
+    Private Sub OnPrimaryFeedClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            ' The grid is cleared before loading, so an empty result or an exception leaves it
+            ' blank rather than showing the previous feed.
+            FxStreetDataGridView.DataSource = Nothing
+            If _eventFeed.LoadFxStreetNewsFeedDataToGrid.Rows.Count > 0 Then
+                FxStreetDataGridView.DataSource = _eventFeed.LoadFxStreetNewsFeedDataToGrid
+                StyleMainGrid()
+            End If
+        Catch ex As Exception
+            MsgBox("Error loading data from Forex Factory to grid view: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub OnSecondaryFeedClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            FxStreetDataGridView.DataSource = Nothing
+            If _eventFeed.LoadAmFxNewsFeedDataToGrid.Rows.Count > 0 Then
+                FxStreetDataGridView.DataSource = _eventFeed.LoadAmFxNewsFeedDataToGrid
+                StyleMainGrid()
+            End If
+        Catch ex As Exception
+            MsgBox("Error loading data from AmeriTrade to grid view: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub OnTertiaryFeedClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            FxStreetDataGridView.DataSource = Nothing
+            If _eventFeed.LoadMyCalDataToGrid.Rows.Count > 0 Then
+                FxStreetDataGridView.DataSource = _eventFeed.LoadMyCalDataToGrid
+                StyleMainGrid()
+            End If
+        Catch ex As Exception
+            MsgBox("Error loading data from MyCal to grid view: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub OnHelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim h As New DefaultBrowserLauncher
+        h.Open("http://www.forexfactory.com/calendar.php?view=trading")
+        h = Nothing
+    End Sub
+
+    Private Sub OnFormMouseDown(ByVal sender As System.Object, _
+                                    ByVal e As System.Windows.Forms.MouseEventArgs)
+        Try
+            If e.Button = MouseButtons.Left Then
+                _isDragging = True
+                _dragOffset = e.Location
+            End If
+        Catch ex As Exception
+            MsgBox("Error allowing form mouse down: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub OnFormMouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If e.Button = MouseButtons.Left Then _isDragging = False
+    End Sub
+    Private Sub OnFormMouseMove(ByVal sender As System.Object, _
+                                    ByVal e As System.Windows.Forms.MouseEventArgs)
+        Try
+            If _isDragging Then
+                ' e.Location is relative to the form, so the difference from the press point is
+                ' how far the form moves. A press at (10,10) followed by the mouse at (15,12)
+                ' moves the form 5 right and 2 down.
+                Location = New Point(Location + (e.Location - _dragOffset))
+                ' The location is stored on every move, so the next settings save keeps the last
+                ' position.
+                AppSettingsProvider.GetSettings().FormLocationSetting = Location
+            End If
+        Catch ex As Exception
+            MsgBox("Error allowing form mouse move: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub OnSidePanelToggleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If TradingEconNews.Visible = False Then
+            TradingEconNews.Visible = True
+            ' The positions and height must change together. The form grows from 436 to 668
+            ' pixels, the splitter and border label move 232, and the grip and candle button move
+            ' 234.
+            ResizeGripPictureBox.Location = New Point(12, 590)
+            CandleBtnPictBox.Location = New Point(806, 597)
+            SplitterPictureBox.Location = New Point(0, 667)
+            EntireBorderLabel.Location = New Point(612, 648)
+            Size = New System.Drawing.Size(864, 668)
+            PinImageActionBtn.Image = ImageResources.GetBitmap04()
+        Else
+            HideSidePanel()
+        End If
+    End Sub
+    Private Sub HideSidePanel()
+        TradingEconNews.Visible = False
+        ' These must stay the exact reverse of the values set when the panel is shown.
+        ResizeGripPictureBox.Location = New Point(12, 356)
+        CandleBtnPictBox.Location = New Point(806, 363)
+        SplitterPictureBox.Location = New Point(0, 435)
+        EntireBorderLabel.Location = New Point(612, 416)
+        Size = New System.Drawing.Size(864, 436)
+        PinImageActionBtn.Image = ImageResources.GetBitmap11()
+    End Sub
+
+    Private Sub CheckForUpdates()
+        Dim _updates As New StartupValidator
+        ' The update form is shown only when IsLicensed returns False.
+        Dim updateAvailable As Boolean = _updates.IsLicensed()
+        If updateAvailable = False Then
+            Dim MyForm As New UpdateForm
+            MyForm.Show()
+        End If
+    End Sub
+    'images 
+    Private Sub ShowSlideshowImage()
+        Dim sTempImage() As Drawing.Image
+        sTempImage = _dragState.ImagesFromArray
+        'Ensure we found any images
+        If sTempImage IsNot Nothing Then
+            PinImagePictureBox.Image = _dragState.ImagesFromArray(0)
+            If _dragState.CountProperty > 0 Then
+                NextImageBtn.Enabled = True
+            End If
+            PinImagePictureBox.Visible = True
+        End If
+    End Sub
+
+    Private Sub OnSlideshowTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' The index runs from 0 through CountProperty inclusive. On the tick after that it is
+        ' reset without changing the image, so wrapping takes one extra tick. With CountProperty 2
+        ' the ticks show 0, 1, 2, then pause, then 0.
+        If _dragState.IndexProperty > _dragState.CountProperty Then
+            _dragState.IndexProperty = 0
+        Else
+            PinImagePictureBox.Image = _dragState.ImagesFromArray(_dragState.IndexProperty)
+            _dragState.IndexProperty += 1
+        End If
+    End Sub
+
+    Private Sub OnPreviousArticleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim myHyperLink As New DefaultBrowserLauncher
+        ' Each tick advances the index after showing an image, so index - 1 is the article on
+        ' screen when there are several images.
+        If _dragState.CountProperty > 0 Then
+            myHyperLink.Open(_dragState.FilesToArray(_dragState.IndexProperty - 1))
+        Else
+            myHyperLink.Open(_dragState.FilesToArray(_dragState.IndexProperty))
+        End If
+    End Sub
+
+    'Form Exit and Settings
+    Private Sub OnSaveButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SaveSettingsAndClose()
+    End Sub
+
+    Private Sub OnPlayHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+        ExitFXNewsBtn.Image = ImageResources.GetBitmap16()
+    End Sub
+
+    Private Sub OnPlayHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+        ExitFXNewsBtn.Image = ImageResources.GetBitmap15()
+    End Sub
+
+    Private Sub OnMinimizeClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        WindowState = FormWindowState.Minimized
+    End Sub
+
+    Private Sub OnAlarmHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+        SettingBtn.Image = ImageResources.GetBitmap18()
+    End Sub
+
+    Private Sub OnAlarmHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+        SettingBtn.Image = ImageResources.GetBitmap17()
+    End Sub
+
+    Private Sub OnSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim frmSettings As New SettingsForm
+        frmSettings.Show()
+    End Sub
+
+#Region "Wave and Alarm button events"
+    Private Sub OnSoundHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+        CurrencyHelpPicture.Image = ImageResources.GetBitmap31()
+    End Sub
+
+    Private Sub OnSoundHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+        CurrencyHelpPicture.Image = ImageResources.GetBitmap30()
+    End Sub
+
+    Private Sub OnSoundClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Any sound still playing is stopped before the sound form opens.
+        If _soundSettings.MediaPlayer.playState = WMPLib.WMPPlayState.wmppsPlaying Then _
+            _soundSettings.StopUserSound()
+        Dim MySound As New SoundSettings
+        MySound.Show()
+    End Sub
+
+    Private Sub OnMuteHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+        ClosePicture.Image = ImageResources.GetBitmap33()
+    End Sub
+
+    Private Sub OnMuteHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+        ClosePicture.Image = ImageResources.GetBitmap32()
+    End Sub
+
+    Private Sub OnAlarmPanelOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        AlarmPanel.Visible = True
+        _alarmController.SaveState()
+    End Sub
+
+    Private Sub OnRefreshHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+        AlarmBtn.Image = ImageResources.GetBitmap29()
+    End Sub
+
+    Private Sub OnRefreshHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+        AlarmBtn.Image = ImageResources.GetBitmap28()
+    End Sub
+
+    Private Sub OnAlarmPanelCloseClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        AlarmPanel.Visible = False
+        ' Closing restores the state saved when the panel opened. The reload button hides the
+        ' panel without this step.
+        _alarmController.LoadSavedState()
+    End Sub
+#End Region
+    Private Sub OnHomeClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ReturnToHomeWindow()
+    End Sub
+    Private Sub ReturnToHomeWindow()
+        HideSidePanel()
+        Hide()
+        ' Hidden rather than closed, so this instance and its grids are kept for when it is shown
+        ' again.
+        MyObjectProvider.GetInstance.TradingEconNewsForm.Show()
+    End Sub
+    Private Sub OnNextHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+        SettingsPicture.Image = ImageResources.GetBitmap35()
+    End Sub
+    Private Sub OnNextHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+        SettingsPicture.Image = ImageResources.GetBitmap34()
+    End Sub
+    Private Sub OnAboutClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        MyObjectProvider.GetInstance.VideoForm.Show()
+    End Sub
+
+    Private Sub OnHelpHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+        RefreshPictureBox.Image = ImageResources.GetBitmap27()
+    End Sub
+
+    Private Sub OnHelpHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+        RefreshPictureBox.Image = ImageResources.GetBitmap26()
+    End Sub
+
+#Region "Menu Item Events"
+    ' candle
+    Private Sub SubmitFeedback()
+        Try
+            ' Sends row 0 of AmFxDataGridView as column 2 and column 1 on separate lines, and
+            ' fails into the catch when the grid is empty.
+            Dim candleInfo As String = AmFxDataGridView.Item(2, 0).Value + ControlChars.NewLine + _
+                                       AmFxDataGridView.Item(1, 0).Value
+            _sessionTimer.SendAlert(candleInfo)
+        Catch ex As Exception
+            MsgBox("Error sending email with candle info: " & ex.Message)
+        End Try
+    End Sub
+
+    Public Sub SetUserEmail(ByVal userEmail As String)
+        _sessionTimer.SetRecipients(userEmail)
+    End Sub
+
+#End Region
+#Region "menu item events"
+    Private Sub OnAlarmCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If SummaryCheck.Checked Then
+            _alarmController.CheckAllCurrencies()
+        Else
+            _alarmController.UncheckAllCurrencies()
+        End If
+    End Sub
+    Private Sub OnTopicCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim myMenuItem As CheckBox = CType(sender, CheckBox)
+        ' The control name minus its first six characters is the key passed on. A name of exactly
+        ' six characters gives an empty key, and a shorter one throws.
+        Dim menuItemName As String = myMenuItem.Name.Substring(6)
+        _alarmController.SetCurrencyChecked(menuItemName, myMenuItem.Checked)
+    End Sub
+
+    Private Sub OnNotificationCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If ImpactAllCheck.Checked Then
+            _alarmController.CheckAllImpacts()
+        Else
+            _alarmController.UncheckAllImpacts()
+        End If
+    End Sub
+    Private Sub OnSourceCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim myMenuItem As CheckBox = CType(sender, CheckBox)
+        Dim menuItemName As String = myMenuItem.Name.Substring(6)
+        _alarmController.SetImpactChecked(menuItemName, myMenuItem.Checked)
+    End Sub
+    Private Sub OnReloadClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        LoadAndDisplayData()
+        _alarmController.RestoreSettings()
+        AlarmPanel.Visible = False
+    End Sub
+    Private Sub OnViewReportClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            MyObjectProvider.GetInstance.CustomAlarmForm.Show()
+        Catch ex As Exception
+            MsgBox("Error dislaying alarm setting form: " & ex.Message)
+        End Try
+    End Sub
+#End Region
+
+    Private Sub OnPrevImageHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+        ResizeGripPictureBox.Image = ImageResources.GetBitmap13()
+    End Sub
+
+    Private Sub OnPrevImageHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+        ResizeGripPictureBox.Image = ImageResources.GetBitmap14()
+    End Sub
+    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        SaveSettingsAndClose()
+    End Sub
+    Private Sub SaveSettingsAndClose()
+        Try
+            ' Settings are saved before closing. If the save throws, the form stays open.
+            AppSettingsProvider.GetSettings().Save()
+            Close()
+        Catch ex As Exception
+            MsgBox("Error saving settings: " & ex.Message)
+        End Try
+    End Sub
+    Private Sub ApplyAlarmSettingsToControls()
+        Try
+            ' Enabled first, so only a stored value of 0 turns the candle alarm off. Any value
+            ' other than 0, 15, 30 or 60 leaves it on with no item checked.
+            CandleAlarmEnable.Checked = True
+            Select Case AppSettingsProvider.GetSettings().CandleAlarmSetting
+                Case 0
+                    CandleAlarmRadioMenuItem15.Enabled = False
+                    CandleAlarmRadioMenuItem30.Enabled = False
+                    CandleAlarmRadioMenuItem60.Enabled = False
+                    CandleAlarmEnable.Checked = False
+                Case 15
+                    CandleAlarmRadioMenuItem15.Checked = True
+                Case 30
+                    CandleAlarmRadioMenuItem30.Checked = True
+                Case 60
+                    CandleAlarmRadioMenuItem60.Checked = True
+            End Select
+            Select Case AppSettingsProvider.GetSettings().UserAlarmTimeSetting
+                Case 1
+                    AlarmTimeTextBox.Text = "A Minute"
+                    CandleAlarmRadioBtnA1Min.Checked = True
+                Case 2
+                    AlarmTimeTextBox.Text = "2 Minutes"
+                    FifthOptionRadio.Checked = True
+                Case 5
+                    AlarmTimeTextBox.Text = "5 Minutes"
+                    CandleAlarmRadioBtnA4Min.Checked = True
+                Case 15
+                    AlarmTimeTextBox.Text = "15 Minutes"
+                    ThirdOptionRadio.Checked = True
+                Case 30
+                    AlarmTimeTextBox.Text = "30 Minutes"
+                    SecondOptionRadio.Checked = True
+                ' Values without a preset radio are shown as the raw number, with the text box
+                ' left editable.
+                Case Else
+                    AlarmTimeTextBox.Text = AppSettingsProvider.GetSettings().UserAlarmTimeSetting.ToString
+                    SoundOptionRadio.Checked = True
+                    AlarmTimeTextBox.Enabled = True
+            End Select
+            _alarmThresholdMinutes = AppSettingsProvider.GetSettings().UserAlarmTimeSetting
+            ' AlarmRepeatSetting is in seconds and Interval is in milliseconds, so 30 gives 30000.
+            ' An Interval below 1 throws and ends in the message below.
+            AlarmRepeatTimer.Interval = AppSettingsProvider.GetSettings().AlarmRepeatSetting * 1000
+        Catch ex As Exception
+            MsgBox("Error setting default alarm settings: " & ex.Message)
+        End Try
+    End Sub
+    Private Sub OnCandleAlarm15Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If _formReady Then AppSettingsProvider.GetSettings().CandleAlarmSetting = 15
+    End Sub
+
+    Private Sub OnCandleAlarm30Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        AppSettingsProvider.GetSettings().CandleAlarmSetting = 30
+    End Sub
+
+    Private Sub OnCandleAlarm60Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        AppSettingsProvider.GetSettings().CandleAlarmSetting = 60
+    End Sub
+
+    Private Sub OnAlarmRadioClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim lastChars, alarmTimeInt As Integer
+
+        Dim setting As RadioButton = CType(sender, RadioButton)
+
+        ' The two characters starting five from the end of the control name are read as minutes,
+        ' so a name ending in 30Min gives 30. They must be digits, because the string-to-Integer
+        ' conversion throws otherwise. An empty name keeps the default of 1 minute.
+        lastChars = Len(setting.Name)
+        alarmTimeInt = 1
+        If setting.Name <> String.Empty Then
+            alarmTimeInt = setting.Name.Substring(lastChars - 5, 2)
+        End If
+        AlarmTimeTextBox.Enabled = False
+        SetUserAlarm(alarmTimeInt)
+    End Sub
+
+    Public Sub SetUserAlarm(ByVal userMinutes As Integer)
+        Try
+            _alarmThresholdMinutes = userMinutes
+            AlarmTimeTextBox.Text = userMinutes.ToString
+            AppSettingsProvider.GetSettings().UserAlarmTimeSetting = userMinutes
+            ' Runs straight away so the new lead time takes effect without waiting for a reload.
+            TriggerAlarm()
+        Catch ex As Exception
+            MsgBox("Error setting user alarm times: " & ex.Message)
+        End Try
+    End Sub
+    Private Sub OnCustomAlarmEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        AlarmTimeTextBox.Enabled = True
+    End Sub
+
+    Private Sub OnCustomAlarmLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Try
+            If _formReady Then
+                ' The parse only checks that the text is an integer and its result is discarded. A
+                ' failure lands in the catch below before SetUserAlarm runs.
+                Integer.Parse(AlarmTimeTextBox.Text)
+                SetUserAlarm(AlarmTimeTextBox.Text)
+            End If
+        Catch ex As Exception
+            ' An empty box is put back to the one-minute label instead of showing the message.
+            If AlarmTimeTextBox.Text = String.Empty Then
+                AlarmTimeTextBox.Text = "A Minute"
+            Else
+                MessageBox.Show("Please only enter positive numbers or use the selection of pre-set alarm radio buttons")
+            End If
+        End Try
+    End Sub
+
+    ' remove row item in data grid view
+    Private Sub OnRemoveEventClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        RemoveEvent()
+    End Sub
+    Private Sub OnDeleteHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+        ImpactHelpPicture.Image = ImageResources.GetBitmap08()
+    End Sub
+    Private Sub OnDeleteHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+        ImpactHelpPicture.Image = ImageResources.GetBitmap07()
+    End Sub
+    Private Sub OnRefreshDataClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        LoadAndDisplayData()
+    End Sub
+#End Region
+#Region "Mouse Click Action"
+    Private Sub OnGridMouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+        If e.Button = Windows.Forms.MouseButtons.Right Then
+            ' The hit test uses AmFxDataGridView's coordinates, so this handler expects mouse
+            ' events from that grid.
+            Dim hti As DataGridView.HitTestInfo = AmFxDataGridView.HitTest(e.X, e.Y)
+            If hti.Type = DataGridViewHitTestType.Cell Then
+                ' get the row the user clicked on
+                Dim cellIndex As Integer = hti.RowIndex
+                'remove the row from the data grid view - doesn't update the database
+                AmFxDataGridView.Rows.RemoveAt(AmFxDataGridView.Rows.Item(cellIndex).Index)
+                ' Runs after the removal so the state reflects the remaining rows.
+                ShowActiveState()
+            End If
+        End If
+    End Sub
+#End Region
+    Private Sub OnRowsRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        _dataRefresher.UpdateMarker()
+    End Sub
+End Class
