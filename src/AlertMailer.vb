@@ -52,18 +52,18 @@ Public NotInheritable Class AlertMailer
                 If alertString <> Me._LastAlertSent Then
                     'create subject
                     Dim subjectString = _
-                        fxrates.rowEventData(0, 0).Value + My.Resources.subject_separator + _
-                        fxrates.rowEventData(3, 0).Value + My.Resources.subject_separator2 + _
-                        fxrates.rowEventData(2, 0).Value + My.Resources.subject_separator3 + _
-                        fxrates.rowEventData(1, 0).Value
+                        My.Forms.MainClass.NewsGrid(0, 0).Value + My.Resources.subject_separator + _
+                        My.Forms.MainClass.NewsGrid(3, 0).Value + My.Resources.subject_separator2 + _
+                        My.Forms.MainClass.NewsGrid(2, 0).Value + My.Resources.subject_separator3 + _
+                        My.Forms.MainClass.NewsGrid(1, 0).Value
 
 
                     'create body
                     Dim bodystring = _
-                        My.Resources.body_header + fxrates.rowEventData(4, 0).Value + My.Resources.newLine + _
-                        fxrates.rowEventData(5, 0).Value & System.Environment.NewLine & _
-                        My.Resources.same_time_events + fxrates.GetNumberOfEventsAtSameTime.ToString() + My.Resources.same_time_events2 & _
-                        fxrates.rowEventData(2, 0).Value + My.Resources.scheduled_notes & System.Environment.NewLine & System.Environment.NewLine & _
+                        My.Resources.body_header + My.Forms.MainClass.NewsGrid(4, 0).Value + My.Resources.newLine + _
+                        My.Forms.MainClass.NewsGrid(5, 0).Value & System.Environment.NewLine & _
+                        My.Resources.same_time_events + My.Forms.MainClass.GetNumberOfEventsAtSameTime.ToString() + My.Resources.same_time_events2 & _
+                        My.Forms.MainClass.NewsGrid(2, 0).Value + My.Resources.scheduled_notes & System.Environment.NewLine & System.Environment.NewLine & _
                         My.Resources.mail_signature & System.Environment.NewLine & _
                         My.Resources.not_investment_advice
 

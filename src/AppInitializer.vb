@@ -1,2 +1,3 @@
 Module AppInitializer
+    Public Const gstrPRODUCTNAME As String = "FX News alert"
 End Module

@@ -10,3 +10,4 @@ Imports System.Runtime.InteropServices
 <Assembly: ComVisible(False)>
 
 <Assembly: AssemblyVersion("1.0.0.0")>
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("FXNewsAlert.Tests")>

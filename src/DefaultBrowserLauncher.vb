@@ -68,7 +68,7 @@ Public NotInheritable Class DefaultBrowserLauncher
         Try
             ' If the key is missing, theBrowserRegKey stays Nothing and the next line throws.
             ' OpenUrlShellExecute catches that and sets _errorThrown.
-            theBrowserRegKey = My.Computer.Registry.ClassesRoot.OpenSubKey("\http\shell\open\command", False)
+            theBrowserRegKey = My.Computer.Registry.ClassesRoot.OpenSubKey("http\shell\open\command", False)
 
             '' Retrieve the user default browser from the windows registry
             strDefaultBrowserPath = theBrowserRegKey.GetValue(Nothing).ToString.ToLower.Replace(string_to_replace, String.Empty)

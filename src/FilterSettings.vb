@@ -109,7 +109,7 @@ Public NotInheritable Class FilterSettings
             ' the sorted key order, not the order in the setting.
             For index = 0 To currencyList.Count - 1
                 currencyList.SetByIndex(index, True)
-                My.Forms.MainWindow.m_currencyCheckBoxArray(index).Checked = True
+                My.Forms.MainClass.m_currencyCheckBoxArray(index).Checked = True
             Next
             BuildCurrencySetting()
         Catch ex As Exception
@@ -122,7 +122,7 @@ Public NotInheritable Class FilterSettings
         Try
             For index = 0 To currencyList.Count - 1
                 currencyList.SetByIndex(index, False)
-                My.Forms.MainWindow.m_currencyCheckBoxArray(index).Checked = False
+                My.Forms.MainClass.m_currencyCheckBoxArray(index).Checked = False
             Next
             BuildCurrencySetting()
         Catch ex As Exception
@@ -167,9 +167,9 @@ Public NotInheritable Class FilterSettings
             Next
             ' An empty list has no unchecked entry, so its summary box ends up checked.
             If hasUnchecked Then
-                My.Forms.MainWindow.SummaryCheck.Checked = False
+                My.Forms.MainClass.SummaryCheck.Checked = False
             Else
-                My.Forms.MainWindow.SummaryCheck.Checked = True
+                My.Forms.MainClass.SummaryCheck.Checked = True
             End If
         Catch ex As Exception
             MsgBox(StringTable.GetString(1812498349) & ex.Message)
@@ -219,9 +219,9 @@ Public NotInheritable Class FilterSettings
             For index = 0 To currencyList.Count - 1
                 isChecked = CBool(currencyList.GetByIndex(index))
                 If isChecked Then
-                    My.Forms.MainWindow.m_currencyCheckBoxArray(index).Checked = True
+                    My.Forms.MainClass.m_currencyCheckBoxArray(index).Checked = True
                 Else
-                    My.Forms.MainWindow.m_currencyCheckBoxArray(index).Checked = False
+                    My.Forms.MainClass.m_currencyCheckBoxArray(index).Checked = False
                 End If
             Next
             UpdateCurrencySummaryCheck()
@@ -238,7 +238,7 @@ Public NotInheritable Class FilterSettings
             ' As with currencies, the check box array must match the sorted key order.
             For index = 0 To impactList.Count - 1
                 impactList.SetByIndex(index, True)
-                My.Forms.MainWindow.m_impactCheckBoxArray(index).Checked = True
+                My.Forms.MainClass.m_impactCheckBoxArray(index).Checked = True
             Next
             BuildImpactSetting()
         Catch ex As Exception
@@ -251,7 +251,7 @@ Public NotInheritable Class FilterSettings
         Try
             For index = 0 To impactList.Count - 1
                 impactList.SetByIndex(index, False)
-                My.Forms.MainWindow.m_impactCheckBoxArray(index).Checked = False
+                My.Forms.MainClass.m_impactCheckBoxArray(index).Checked = False
             Next
             BuildImpactSetting()
         Catch ex As Exception
@@ -292,9 +292,9 @@ Public NotInheritable Class FilterSettings
                 End If
             Next
             If hasUnchecked Then
-                My.Forms.MainWindow.ImpactSummaryCheck.Checked = False
+                My.Forms.MainClass.AutoRefreshCheck.Checked = False
             Else
-                My.Forms.MainWindow.ImpactSummaryCheck.Checked = True
+                My.Forms.MainClass.AutoRefreshCheck.Checked = True
             End If
         Catch ex As Exception
             MsgBox(StringTable.GetString(1812497422) & ex.Message)
@@ -341,9 +341,9 @@ Public NotInheritable Class FilterSettings
             For index = 0 To impactList.Count - 1
                 isChecked = CBool(impactList.GetByIndex(index))
                 If isChecked Then
-                    My.Forms.MainWindow.m_impactCheckBoxArray(index).Checked = True
+                    My.Forms.MainClass.m_impactCheckBoxArray(index).Checked = True
                 Else
-                    My.Forms.MainWindow.m_impactCheckBoxArray(index).Checked = False
+                    My.Forms.MainClass.m_impactCheckBoxArray(index).Checked = False
                 End If
             Next
             UpdateImpactSummaryCheck()

@@ -53,6 +53,64 @@ Partial Public Class MainClass
     Friend WithEvents AlertPicture As PictureBox
     Friend WithEvents AboutPicture As PictureBox
     Friend WithEvents RefreshTimer As System.Windows.Forms.Timer
+    Friend WithEvents AlarmBackPicture As PictureBox
+    Friend WithEvents AlarmDigitLabel As Label
+    Friend WithEvents AlarmDotPicture As PictureBox
+    Friend WithEvents AlarmGroupBox As GroupBox
+    Friend WithEvents AlarmTextLabel As Label
+    Friend WithEvents BannerPicture As PictureBox
+    Friend WithEvents BlinkTimer As System.Windows.Forms.Timer
+    Friend WithEvents BottomBorderPicture As PictureBox
+    Friend WithEvents CalendarPicture As PictureBox
+    Friend WithEvents ClearButton As Button
+    Friend WithEvents ClockBackPicture As PictureBox
+    Friend WithEvents ClockLabel As Label
+    Friend WithEvents DelayTimer As System.Windows.Forms.Timer
+    Friend WithEvents FirstCaptionLabel As Label
+    Friend WithEvents FirstValueLabel As Label
+    Friend WithEvents FooterPicture As PictureBox
+    Friend WithEvents GoldLinePicture As PictureBox
+    Friend WithEvents InfoPicture As PictureBox
+    Friend WithEvents LeftBorderPicture As PictureBox
+    Friend WithEvents LegendFirstBox As PictureBox
+    Friend WithEvents LegendFirstLabel As Label
+    Friend WithEvents LegendGroupBox As GroupBox
+    Friend WithEvents LegendSecondBox As PictureBox
+    Friend WithEvents LegendSecondLabel As Label
+    Friend WithEvents LegendThirdBox As PictureBox
+    Friend WithEvents LegendThirdLabel As Label
+    Friend WithEvents LevelsFirstRadio As RadioButton
+    Friend WithEvents LevelsGrid As DataGridView
+    Friend WithEvents LevelsGroupBox As GroupBox
+    Friend WithEvents LevelsSecondRadio As RadioButton
+    Friend WithEvents LevelsThirdRadio As RadioButton
+    Friend WithEvents LimeLinePicture As PictureBox
+    Friend WithEvents MainGroupBox As GroupBox
+    Friend WithEvents MainToolTip As ToolTip
+    Friend WithEvents MinimizePicture As PictureBox
+    Friend WithEvents ModeCheck As CheckBox
+    Friend WithEvents ModeFirstRadio As RadioButton
+    Friend WithEvents ModeGroupBox As GroupBox
+    Friend WithEvents ModeSecondRadio As RadioButton
+    Friend WithEvents ModeThirdRadio As RadioButton
+    Friend WithEvents NewsGrid As DataGridView
+    Friend WithEvents NewsPicture As PictureBox
+    Friend WithEvents RightBorderPicture As PictureBox
+    Friend WithEvents SecondCaptionLabel As Label
+    Friend WithEvents SecondValueLabel As Label
+    Friend WithEvents SeparatorPicture As PictureBox
+    Friend WithEvents SettingsCheck As CheckBox
+    Friend WithEvents SettingsGroupBox As GroupBox
+    Friend WithEvents SliderValueLabel As Label
+    Friend WithEvents SubtitleLabel As Label
+    Friend WithEvents TitleLabel As Label
+    Friend WithEvents TitlePicture As PictureBox
+    Friend WithEvents ToolButton As Button
+    Friend WithEvents TopBarPicture As PictureBox
+    Friend WithEvents TopBorderPicture As PictureBox
+    Friend WithEvents UpdatePicture As PictureBox
+    Friend WithEvents UpdateTimer As System.Windows.Forms.Timer
+    Friend WithEvents VersionLabel As Label
 
 #End Region
 
@@ -110,6 +168,84 @@ Partial Public Class MainClass
         m_impactCheckBoxArray(3) = ImpactHolidayCheck
     End Sub
 
+    ''' <summary>
+    ''' Makes what the fields and handlers need, shows the data and starts the timers. The window goes
+    ''' back where it was dragged to last.
+    ''' </summary>
+    Private Sub MainClass_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        If Not AppSettingsProvider.GetSettings().FormLocationSetting.IsEmpty Then
+            StartPosition = FormStartPosition.Manual
+            Location = AppSettingsProvider.GetSettings().FormLocationSetting
+        End If
+        m_currencyCheckBoxArray = New CheckBox(8) {}
+        m_impactCheckBoxArray = New CheckBox(3) {}
+        InitializeCheckBoxArrays()
+        _alarmController = New FilterSettings()
+        _eventFeed = New DataStore(_alarmController)
+        _soundSettings = New SoundSettings()
+        _sessionTimer = New AlertMailer()
+        _dataRefresher = New SoundAlertScheduler()
+        _dragState = New NewsLoader()
+        ApplyAlarmSettingsToControls()
+        LoadAndDisplayData()
+        ShowSlideshowImage()
+        CheckForUpdates()
+        UpdateTimer.Start()
+        RefreshTimer.Start()
+        _formReady = True
+    End Sub
+
+    ''' <summary>
+    ''' Fills the week grid as the checked week radio asks and today's grid with the events still to
+    ''' come, and shows the week's count.
+    ''' </summary>
+    Private Sub InitializeView()
+        If LevelsSecondRadio.Checked Then
+            OnSecondaryFeedClick(LevelsSecondRadio, EventArgs.Empty)
+        ElseIf LevelsThirdRadio.Checked Then
+            OnTertiaryFeedClick(LevelsThirdRadio, EventArgs.Empty)
+        Else
+            OnPrimaryFeedClick(LevelsFirstRadio, EventArgs.Empty)
+        End If
+        NewsGrid.DataSource = _eventFeed.LoadTodaysComingEvents()
+        NewsGrid.Columns(6).Visible = False
+        FirstValueLabel.Text = _eventFeed.LoadFxStreetNewsFeedDataToGrid.Rows.Count.ToString
+        ShowActiveState()
+    End Sub
+
+    Private Sub StyleMainGrid()
+        LevelsGrid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+        LevelsGrid.Columns(3).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+        ColorRowsByStatus(LevelsGrid)
+    End Sub
+
+    ''' <summary>
+    ''' Highlights today's leading same-time events, colours the rows by impact and shows today's
+    ''' count.
+    ''' </summary>
+    Private Sub ShowActiveState()
+        ResetRowColors(NewsGrid)
+        ColorRowsByStatus(NewsGrid)
+        SecondValueLabel.Text = NewsGrid.RowCount.ToString
+    End Sub
+
+    Private Sub RemoveEvent()
+        If NewsGrid.SelectedRows.Count > 0 Then
+            NewsGrid.Rows.Remove(NewsGrid.SelectedRows(0))
+            ShowActiveState()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Plays the chosen alarm sound at the chosen volume, unless the alarm is muted.
+    ''' </summary>
+    Private Sub PlayAlarmSound()
+        If SettingsCheck.Checked Then Return
+        Dim soundFile As String = AppSettingsProvider.GetSettings().UserSoundFileLocationSetting
+        If soundFile = "N/A" Then soundFile = _soundSettings.GetDefaultSoundLocRadioBtn(AppSettingsProvider.GetSettings().ChosenDefaultSoundRdBtnSetting)
+        _soundSettings.PlaySoundWithMediaPlayer(soundFile, AppSettingsProvider.GetSettings().VolumeSetting)
+    End Sub
+
 #End Region
 
 #Region " Public Methods "
@@ -121,6 +257,29 @@ Partial Public Class MainClass
     Public Sub LoadAndDisplayData()
         _eventFeed.LoadData()
         InitializeView()
+    End Sub
+
+    ''' <summary>
+    ''' Sounds once at the close of each candle of CandleAlarmSetting minutes while the candle alarm
+    ''' is on, shows the minutes left to the next event, and within the lead time sounds the alarm and
+    ''' mails the event.
+    ''' </summary>
+    Public Sub TriggerAlarm() Handles UpdateTimer.Tick
+        Dim userNow As Date = DataStore.UserTime(Date.UtcNow)
+        Dim thisMinute As Date = userNow.Date.AddMinutes(Math.Floor(userNow.TimeOfDay.TotalMinutes))
+        Dim candleMinutes As Integer = AppSettingsProvider.GetSettings().CandleAlarmSetting
+        If ModeCheck.Checked AndAlso candleMinutes > 0 AndAlso thisMinute <> _lastCandleClose AndAlso _
+           CInt(thisMinute.TimeOfDay.TotalMinutes) Mod candleMinutes = 0 Then
+            _lastCandleClose = thisMinute
+            PlayAlarmSound()
+        End If
+        If NewsGrid.RowCount = 0 Then Return
+        Dim minutesLeft As Integer = CInt(Math.Ceiling((CDate(NewsGrid(6, 0).Value) - userNow).TotalMinutes))
+        AlarmDigitLabel.Text = minutesLeft.ToString
+        If minutesLeft >= 0 AndAlso minutesLeft <= _alarmThresholdMinutes Then
+            PlayAlarmSound()
+            SubmitFeedback()
+        End If
     End Sub
 
 #End Region

@@ -12,7 +12,7 @@ Partial Public Class MainClass
                 grid.Rows(i).DefaultCellStyle.BackColor = Color.White
             Next
             'highlight the first row - latest record
-            If grid Is AmFxDataGridView Then HighlightFirstRow(grid)
+            If grid Is NewsGrid Then HighlightFirstRow(grid)
         Catch ex As Exception
             MsgBox("Error in highlighting data grid view: " & ex.Message)
         End Try
@@ -28,7 +28,7 @@ Partial Public Class MainClass
         ' value.
         _alarmMinutes = 0
         Dim rowPairCount As Integer
-        If AmFxDataGridView.RowCount > 0 Then
+        If NewsGrid.RowCount > 0 Then
             grid.ClearSelection()
             Dim matchTimeStamp As String = grid.Item(2, 0).Value
             Dim rowPairTimeStamp As String
@@ -48,8 +48,8 @@ Partial Public Class MainClass
     End Sub
 
     ''' <summary>
-    ''' The impact column differs per grid: column 4 in FxStreetDataGridView and column 3 in
-    ''' AmFxDataGridView. For any other grid, value stays empty and no row is coloured. Rows whose
+    ''' The impact column differs per grid: column 4 in LevelsGrid and column 3 in
+    ''' NewsGrid. For any other grid, value stays empty and no row is coloured. Rows whose
     ''' value is not exactly High, Medium or Low keep their current colour.
     ''' </summary>
     Private Sub ColorRowsByStatus(ByVal grid As DataGridView)
@@ -58,10 +58,10 @@ Partial Public Class MainClass
 
         grid.ClearSelection()
         For i As Integer = 0 To rowCount - 1
-            If grid Is FxStreetDataGridView Then
+            If grid Is LevelsGrid Then
                 value = grid.Item(4, i).Value
             End If
-            If grid Is AmFxDataGridView Then
+            If grid Is NewsGrid Then
                 value = grid.Item(3, i).Value
             End If
             Select Case value
@@ -78,13 +78,13 @@ Partial Public Class MainClass
 #End Region
 #Region "Events"
     ' Main Form Buttons
-    Private Sub OnPrimaryFeedClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnPrimaryFeedClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LevelsFirstRadio.Click
         Try
             ' The grid is cleared before loading, so an empty result or an exception leaves it
             ' blank rather than showing the previous feed.
-            FxStreetDataGridView.DataSource = Nothing
+            LevelsGrid.DataSource = Nothing
             If _eventFeed.LoadFxStreetNewsFeedDataToGrid.Rows.Count > 0 Then
-                FxStreetDataGridView.DataSource = _eventFeed.LoadFxStreetNewsFeedDataToGrid
+                LevelsGrid.DataSource = _eventFeed.LoadFxStreetNewsFeedDataToGrid
                 StyleMainGrid()
             End If
         Catch ex As Exception
@@ -92,11 +92,11 @@ Partial Public Class MainClass
         End Try
     End Sub
 
-    Private Sub OnSecondaryFeedClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSecondaryFeedClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LevelsSecondRadio.Click
         Try
-            FxStreetDataGridView.DataSource = Nothing
+            LevelsGrid.DataSource = Nothing
             If _eventFeed.LoadAmFxNewsFeedDataToGrid.Rows.Count > 0 Then
-                FxStreetDataGridView.DataSource = _eventFeed.LoadAmFxNewsFeedDataToGrid
+                LevelsGrid.DataSource = _eventFeed.LoadAmFxNewsFeedDataToGrid
                 StyleMainGrid()
             End If
         Catch ex As Exception
@@ -104,11 +104,11 @@ Partial Public Class MainClass
         End Try
     End Sub
 
-    Private Sub OnTertiaryFeedClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnTertiaryFeedClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LevelsThirdRadio.Click
         Try
-            FxStreetDataGridView.DataSource = Nothing
+            LevelsGrid.DataSource = Nothing
             If _eventFeed.LoadMyCalDataToGrid.Rows.Count > 0 Then
-                FxStreetDataGridView.DataSource = _eventFeed.LoadMyCalDataToGrid
+                LevelsGrid.DataSource = _eventFeed.LoadMyCalDataToGrid
                 StyleMainGrid()
             End If
         Catch ex As Exception
@@ -116,14 +116,14 @@ Partial Public Class MainClass
         End Try
     End Sub
 
-    Private Sub OnHelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnHelpClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoPicture.Click
         Dim h As New DefaultBrowserLauncher
         h.Open("http://www.forexfactory.com/calendar.php?view=trading")
         h = Nothing
     End Sub
 
     Private Sub OnFormMouseDown(ByVal sender As System.Object, _
-                                    ByVal e As System.Windows.Forms.MouseEventArgs)
+                                    ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, TopBarPicture.MouseDown
         Try
             If e.Button = MouseButtons.Left Then
                 _isDragging = True
@@ -134,11 +134,11 @@ Partial Public Class MainClass
         End Try
     End Sub
 
-    Private Sub OnFormMouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub OnFormMouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp, TopBarPicture.MouseUp
         If e.Button = MouseButtons.Left Then _isDragging = False
     End Sub
     Private Sub OnFormMouseMove(ByVal sender As System.Object, _
-                                    ByVal e As System.Windows.Forms.MouseEventArgs)
+                                    ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove, TopBarPicture.MouseMove
         Try
             If _isDragging Then
                 ' e.Location is relative to the form, so the difference from the press point is
@@ -154,31 +154,31 @@ Partial Public Class MainClass
         End Try
     End Sub
 
-    Private Sub OnSidePanelToggleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If TradingEconNews.Visible = False Then
-            TradingEconNews.Visible = True
+    Private Sub OnSidePanelToggleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeparatorPicture.Click
+        If LevelsGroupBox.Visible = False Then
+            LevelsGroupBox.Visible = True
             ' The positions and height must change together. The form grows from 436 to 668
             ' pixels, the splitter and border label move 232, and the grip and candle button move
             ' 234.
-            ResizeGripPictureBox.Location = New Point(12, 590)
-            CandleBtnPictBox.Location = New Point(806, 597)
-            SplitterPictureBox.Location = New Point(0, 667)
-            EntireBorderLabel.Location = New Point(612, 648)
+            FooterPicture.Location = New Point(12, 590)
+            UpdatePicture.Location = New Point(806, 597)
+            BottomBorderPicture.Location = New Point(0, 667)
+            VersionLabel.Location = New Point(612, 648)
             Size = New System.Drawing.Size(864, 668)
-            PinImageActionBtn.Image = ImageResources.GetBitmap04()
+            SeparatorPicture.Image = ImageResources.GetBitmap04()
         Else
             HideSidePanel()
         End If
     End Sub
     Private Sub HideSidePanel()
-        TradingEconNews.Visible = False
+        LevelsGroupBox.Visible = False
         ' These must stay the exact reverse of the values set when the panel is shown.
-        ResizeGripPictureBox.Location = New Point(12, 356)
-        CandleBtnPictBox.Location = New Point(806, 363)
-        SplitterPictureBox.Location = New Point(0, 435)
-        EntireBorderLabel.Location = New Point(612, 416)
+        FooterPicture.Location = New Point(12, 356)
+        UpdatePicture.Location = New Point(806, 363)
+        BottomBorderPicture.Location = New Point(0, 435)
+        VersionLabel.Location = New Point(612, 416)
         Size = New System.Drawing.Size(864, 436)
-        PinImageActionBtn.Image = ImageResources.GetBitmap11()
+        SeparatorPicture.Image = ImageResources.GetBitmap11()
     End Sub
 
     Private Sub CheckForUpdates()
@@ -196,77 +196,77 @@ Partial Public Class MainClass
         sTempImage = _dragState.ImagesFromArray
         'Ensure we found any images
         If sTempImage IsNot Nothing Then
-            PinImagePictureBox.Image = _dragState.ImagesFromArray(0)
+            BannerPicture.Image = _dragState.ImagesFromArray(0)
             If _dragState.CountProperty > 0 Then
-                NextImageBtn.Enabled = True
+                DelayTimer.Enabled = True
             End If
-            PinImagePictureBox.Visible = True
+            BannerPicture.Visible = True
         End If
     End Sub
 
-    Private Sub OnSlideshowTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSlideshowTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DelayTimer.Tick
         ' The index runs from 0 through CountProperty inclusive. On the tick after that it is
         ' reset without changing the image, so wrapping takes one extra tick. With CountProperty 2
         ' the ticks show 0, 1, 2, then pause, then 0.
         If _dragState.IndexProperty > _dragState.CountProperty Then
             _dragState.IndexProperty = 0
         Else
-            PinImagePictureBox.Image = _dragState.ImagesFromArray(_dragState.IndexProperty)
+            BannerPicture.Image = _dragState.ImagesFromArray(_dragState.IndexProperty)
             _dragState.IndexProperty += 1
         End If
     End Sub
 
-    Private Sub OnPreviousArticleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnPreviousArticleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BannerPicture.Click
         Dim myHyperLink As New DefaultBrowserLauncher
-        ' Each tick advances the index after showing an image, so index - 1 is the article on
-        ' screen when there are several images.
+        ' With several images the article on screen is the one whose image the banner shows: the
+        ' index is 0 both before the first tick and on the pause after the last image.
         If _dragState.CountProperty > 0 Then
-            myHyperLink.Open(_dragState.FilesToArray(_dragState.IndexProperty - 1))
+            myHyperLink.Open(_dragState.FilesToArray(Array.IndexOf(_dragState.ImagesFromArray, BannerPicture.Image)))
         Else
             myHyperLink.Open(_dragState.FilesToArray(_dragState.IndexProperty))
         End If
     End Sub
 
     'Form Exit and Settings
-    Private Sub OnSaveButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSaveButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdatePicture.Click
         SaveSettingsAndClose()
     End Sub
 
-    Private Sub OnPlayHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
-        ExitFXNewsBtn.Image = ImageResources.GetBitmap16()
+    Private Sub OnPlayHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalendarPicture.MouseEnter
+        CalendarPicture.Image = ImageResources.GetBitmap16()
     End Sub
 
-    Private Sub OnPlayHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
-        ExitFXNewsBtn.Image = ImageResources.GetBitmap15()
+    Private Sub OnPlayHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalendarPicture.MouseLeave
+        CalendarPicture.Image = ImageResources.GetBitmap15()
     End Sub
 
-    Private Sub OnMinimizeClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnMinimizeClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewsPicture.Click
         WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub OnAlarmHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
-        SettingBtn.Image = ImageResources.GetBitmap18()
+    Private Sub OnAlarmHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewsPicture.MouseEnter
+        NewsPicture.Image = ImageResources.GetBitmap18()
     End Sub
 
-    Private Sub OnAlarmHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
-        SettingBtn.Image = ImageResources.GetBitmap17()
+    Private Sub OnAlarmHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewsPicture.MouseLeave
+        NewsPicture.Image = ImageResources.GetBitmap17()
     End Sub
 
-    Private Sub OnSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsPicture.Click
         Dim frmSettings As New SettingsForm
         frmSettings.Show()
     End Sub
 
 #Region "Wave and Alarm button events"
-    Private Sub OnSoundHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSoundHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles CurrencyHelpPicture.MouseEnter
         CurrencyHelpPicture.Image = ImageResources.GetBitmap31()
     End Sub
 
-    Private Sub OnSoundHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSoundHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CurrencyHelpPicture.MouseLeave
         CurrencyHelpPicture.Image = ImageResources.GetBitmap30()
     End Sub
 
-    Private Sub OnSoundClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSoundClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrencyHelpPicture.Click
         ' Any sound still playing is stopped before the sound form opens.
         If _soundSettings.MediaPlayer.playState = WMPLib.WMPPlayState.wmppsPlaying Then _
             _soundSettings.StopUserSound()
@@ -274,35 +274,35 @@ Partial Public Class MainClass
         MySound.Show()
     End Sub
 
-    Private Sub OnMuteHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnMuteHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClosePicture.MouseEnter
         ClosePicture.Image = ImageResources.GetBitmap33()
     End Sub
 
-    Private Sub OnMuteHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnMuteHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClosePicture.MouseLeave
         ClosePicture.Image = ImageResources.GetBitmap32()
     End Sub
 
-    Private Sub OnAlarmPanelOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        AlarmPanel.Visible = True
+    Private Sub OnAlarmPanelOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinimizePicture.Click
+        ChartPanel.Visible = True
         _alarmController.SaveState()
     End Sub
 
-    Private Sub OnRefreshHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
-        AlarmBtn.Image = ImageResources.GetBitmap29()
+    Private Sub OnRefreshHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePicture.MouseEnter
+        MinimizePicture.Image = ImageResources.GetBitmap29()
     End Sub
 
-    Private Sub OnRefreshHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
-        AlarmBtn.Image = ImageResources.GetBitmap28()
+    Private Sub OnRefreshHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePicture.MouseLeave
+        MinimizePicture.Image = ImageResources.GetBitmap28()
     End Sub
 
-    Private Sub OnAlarmPanelCloseClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        AlarmPanel.Visible = False
+    Private Sub OnAlarmPanelCloseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusLabel.Click
+        ChartPanel.Visible = False
         ' Closing restores the state saved when the panel opened. The reload button hides the
         ' panel without this step.
         _alarmController.LoadSavedState()
     End Sub
 #End Region
-    Private Sub OnHomeClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnHomeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FooterPicture.Click
         ReturnToHomeWindow()
     End Sub
     Private Sub ReturnToHomeWindow()
@@ -310,34 +310,34 @@ Partial Public Class MainClass
         Hide()
         ' Hidden rather than closed, so this instance and its grids are kept for when it is shown
         ' again.
-        MyObjectProvider.GetInstance.TradingEconNewsForm.Show()
+        My.Forms.FXNewsSites.Show()
     End Sub
-    Private Sub OnNextHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnNextHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsPicture.MouseEnter
         SettingsPicture.Image = ImageResources.GetBitmap35()
     End Sub
-    Private Sub OnNextHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnNextHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsPicture.MouseLeave
         SettingsPicture.Image = ImageResources.GetBitmap34()
     End Sub
-    Private Sub OnAboutClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        MyObjectProvider.GetInstance.VideoForm.Show()
+    Private Sub OnAboutClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitlePicture.Click
+        My.Forms.UpdateForm.Show()
     End Sub
 
-    Private Sub OnHelpHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
-        RefreshPictureBox.Image = ImageResources.GetBitmap27()
+    Private Sub OnHelpHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles InfoPicture.MouseEnter
+        InfoPicture.Image = ImageResources.GetBitmap27()
     End Sub
 
-    Private Sub OnHelpHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
-        RefreshPictureBox.Image = ImageResources.GetBitmap26()
+    Private Sub OnHelpHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles InfoPicture.MouseLeave
+        InfoPicture.Image = ImageResources.GetBitmap26()
     End Sub
 
 #Region "Menu Item Events"
     ' candle
     Private Sub SubmitFeedback()
         Try
-            ' Sends row 0 of AmFxDataGridView as column 2 and column 1 on separate lines, and
+            ' Sends row 0 of NewsGrid as column 2 and column 1 on separate lines, and
             ' fails into the catch when the grid is empty.
-            Dim candleInfo As String = AmFxDataGridView.Item(2, 0).Value + ControlChars.NewLine + _
-                                       AmFxDataGridView.Item(1, 0).Value
+            Dim candleInfo As String = NewsGrid.Item(2, 0).Value + ControlChars.NewLine + _
+                                       NewsGrid.Item(1, 0).Value
             _sessionTimer.SendAlert(candleInfo)
         Catch ex As Exception
             MsgBox("Error sending email with candle info: " & ex.Message)
@@ -350,14 +350,14 @@ Partial Public Class MainClass
 
 #End Region
 #Region "menu item events"
-    Private Sub OnAlarmCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnAlarmCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SummaryCheck.Click
         If SummaryCheck.Checked Then
             _alarmController.CheckAllCurrencies()
         Else
             _alarmController.UncheckAllCurrencies()
         End If
     End Sub
-    Private Sub OnTopicCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnTopicCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrencyUsdCheck.Click, CurrencyEurCheck.Click, CurrencyGbpCheck.Click, CurrencyJpyCheck.Click, CurrencyChfCheck.Click, CurrencyAudCheck.Click, CurrencyCadCheck.Click, CurrencyNzdCheck.Click, CurrencySekCheck.Click
         Dim myMenuItem As CheckBox = CType(sender, CheckBox)
         ' The control name minus its first six characters is the key passed on. A name of exactly
         ' six characters gives an empty key, and a shorter one throws.
@@ -365,40 +365,40 @@ Partial Public Class MainClass
         _alarmController.SetCurrencyChecked(menuItemName, myMenuItem.Checked)
     End Sub
 
-    Private Sub OnNotificationCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If ImpactAllCheck.Checked Then
+    Private Sub OnNotificationCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoRefreshCheck.Click
+        If AutoRefreshCheck.Checked Then
             _alarmController.CheckAllImpacts()
         Else
             _alarmController.UncheckAllImpacts()
         End If
     End Sub
-    Private Sub OnSourceCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSourceCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImpactHighCheck.Click, ImpactMediumCheck.Click, ImpactLowCheck.Click, ImpactHolidayCheck.Click
         Dim myMenuItem As CheckBox = CType(sender, CheckBox)
         Dim menuItemName As String = myMenuItem.Name.Substring(6)
         _alarmController.SetImpactChecked(menuItemName, myMenuItem.Checked)
     End Sub
-    Private Sub OnReloadClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnReloadClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitButton.Click
         LoadAndDisplayData()
         _alarmController.RestoreSettings()
-        AlarmPanel.Visible = False
+        ChartPanel.Visible = False
     End Sub
-    Private Sub OnViewReportClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnViewReportClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosePicture.Click
         Try
-            MyObjectProvider.GetInstance.CustomAlarmForm.Show()
+            My.Forms.SoundSettings.Show()
         Catch ex As Exception
             MsgBox("Error dislaying alarm setting form: " & ex.Message)
         End Try
     End Sub
 #End Region
 
-    Private Sub OnPrevImageHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
-        ResizeGripPictureBox.Image = ImageResources.GetBitmap13()
+    Private Sub OnPrevImageHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles FooterPicture.MouseEnter
+        FooterPicture.Image = ImageResources.GetBitmap13()
     End Sub
 
-    Private Sub OnPrevImageHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
-        ResizeGripPictureBox.Image = ImageResources.GetBitmap14()
+    Private Sub OnPrevImageHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FooterPicture.MouseLeave
+        FooterPicture.Image = ImageResources.GetBitmap14()
     End Sub
-    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalendarPicture.Click
         SaveSettingsAndClose()
     End Sub
     Private Sub SaveSettingsAndClose()
@@ -414,30 +414,30 @@ Partial Public Class MainClass
         Try
             ' Enabled first, so only a stored value of 0 turns the candle alarm off. Any value
             ' other than 0, 15, 30 or 60 leaves it on with no item checked.
-            CandleAlarmEnable.Checked = True
+            ModeCheck.Checked = True
             Select Case AppSettingsProvider.GetSettings().CandleAlarmSetting
                 Case 0
-                    CandleAlarmRadioMenuItem15.Enabled = False
-                    CandleAlarmRadioMenuItem30.Enabled = False
-                    CandleAlarmRadioMenuItem60.Enabled = False
-                    CandleAlarmEnable.Checked = False
+                    ModeFirstRadio.Enabled = False
+                    ModeSecondRadio.Enabled = False
+                    ModeThirdRadio.Enabled = False
+                    ModeCheck.Checked = False
                 Case 15
-                    CandleAlarmRadioMenuItem15.Checked = True
+                    ModeFirstRadio.Checked = True
                 Case 30
-                    CandleAlarmRadioMenuItem30.Checked = True
+                    ModeSecondRadio.Checked = True
                 Case 60
-                    CandleAlarmRadioMenuItem60.Checked = True
+                    ModeThirdRadio.Checked = True
             End Select
             Select Case AppSettingsProvider.GetSettings().UserAlarmTimeSetting
                 Case 1
                     AlarmTimeTextBox.Text = "A Minute"
-                    CandleAlarmRadioBtnA1Min.Checked = True
+                    FirstOptionRadio.Checked = True
                 Case 2
                     AlarmTimeTextBox.Text = "2 Minutes"
                     FifthOptionRadio.Checked = True
                 Case 5
                     AlarmTimeTextBox.Text = "5 Minutes"
-                    CandleAlarmRadioBtnA4Min.Checked = True
+                    FourthOptionRadio.Checked = True
                 Case 15
                     AlarmTimeTextBox.Text = "15 Minutes"
                     ThirdOptionRadio.Checked = True
@@ -454,24 +454,24 @@ Partial Public Class MainClass
             _alarmThresholdMinutes = AppSettingsProvider.GetSettings().UserAlarmTimeSetting
             ' AlarmRepeatSetting is in seconds and Interval is in milliseconds, so 30 gives 30000.
             ' An Interval below 1 throws and ends in the message below.
-            AlarmRepeatTimer.Interval = AppSettingsProvider.GetSettings().AlarmRepeatSetting * 1000
+            UpdateTimer.Interval = AppSettingsProvider.GetSettings().AlarmRepeatSetting * 1000
         Catch ex As Exception
             MsgBox("Error setting default alarm settings: " & ex.Message)
         End Try
     End Sub
-    Private Sub OnCandleAlarm15Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCandleAlarm15Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModeFirstRadio.Click
         If _formReady Then AppSettingsProvider.GetSettings().CandleAlarmSetting = 15
     End Sub
 
-    Private Sub OnCandleAlarm30Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCandleAlarm30Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModeSecondRadio.Click
         AppSettingsProvider.GetSettings().CandleAlarmSetting = 30
     End Sub
 
-    Private Sub OnCandleAlarm60Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCandleAlarm60Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModeThirdRadio.Click
         AppSettingsProvider.GetSettings().CandleAlarmSetting = 60
     End Sub
 
-    Private Sub OnAlarmRadioClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnAlarmRadioClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstOptionRadio.Click, FifthOptionRadio.Click, FourthOptionRadio.Click, ThirdOptionRadio.Click, SecondOptionRadio.Click
         Dim lastChars, alarmTimeInt As Integer
 
         Dim setting As RadioButton = CType(sender, RadioButton)
@@ -499,11 +499,11 @@ Partial Public Class MainClass
             MsgBox("Error setting user alarm times: " & ex.Message)
         End Try
     End Sub
-    Private Sub OnCustomAlarmEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCustomAlarmEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SoundOptionRadio.Click
         AlarmTimeTextBox.Enabled = True
     End Sub
 
-    Private Sub OnCustomAlarmLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCustomAlarmLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlarmTimeTextBox.Leave
         Try
             If _formReady Then
                 ' The parse only checks that the text is an integer and its result is discarded. A
@@ -522,37 +522,37 @@ Partial Public Class MainClass
     End Sub
 
     ' remove row item in data grid view
-    Private Sub OnRemoveEventClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRemoveEventClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImpactHelpPicture.Click
         RemoveEvent()
     End Sub
-    Private Sub OnDeleteHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDeleteHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImpactHelpPicture.MouseEnter
         ImpactHelpPicture.Image = ImageResources.GetBitmap08()
     End Sub
-    Private Sub OnDeleteHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDeleteHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImpactHelpPicture.MouseLeave
         ImpactHelpPicture.Image = ImageResources.GetBitmap07()
     End Sub
-    Private Sub OnRefreshDataClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRefreshDataClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyPicture.Click
         LoadAndDisplayData()
     End Sub
 #End Region
 #Region "Mouse Click Action"
-    Private Sub OnGridMouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub OnGridMouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NewsGrid.MouseDown
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            ' The hit test uses AmFxDataGridView's coordinates, so this handler expects mouse
+            ' The hit test uses NewsGrid's coordinates, so this handler expects mouse
             ' events from that grid.
-            Dim hti As DataGridView.HitTestInfo = AmFxDataGridView.HitTest(e.X, e.Y)
+            Dim hti As DataGridView.HitTestInfo = NewsGrid.HitTest(e.X, e.Y)
             If hti.Type = DataGridViewHitTestType.Cell Then
                 ' get the row the user clicked on
                 Dim cellIndex As Integer = hti.RowIndex
                 'remove the row from the data grid view - doesn't update the database
-                AmFxDataGridView.Rows.RemoveAt(AmFxDataGridView.Rows.Item(cellIndex).Index)
+                NewsGrid.Rows.RemoveAt(NewsGrid.Rows.Item(cellIndex).Index)
                 ' Runs after the removal so the state reflects the remaining rows.
                 ShowActiveState()
             End If
         End If
     End Sub
 #End Region
-    Private Sub OnRowsRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRowsRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
         _dataRefresher.UpdateMarker()
     End Sub
 End Class

@@ -129,11 +129,11 @@ Partial Public Class MainClass
     ''' <summary>
     ''' These objects start as Nothing and must be assigned before any handler uses them.
     ''' </summary>
-    Private _eventFeed As EventCalendar
+    Private _eventFeed As DataStore
     Private _soundSettings As SoundSettings
-    Private _alarmController As AlarmSettings
-    Private _sessionTimer As SessionTimer
-    Private _dataRefresher As SessionData
+    Private _alarmController As FilterSettings
+    Private _sessionTimer As AlertMailer
+    Private _dataRefresher As SoundAlertScheduler
     ''' <summary>
     ''' Integer fields start at 0 until code sets them.
     ''' </summary>
@@ -145,6 +145,7 @@ Partial Public Class MainClass
     Private _formReady As Boolean
     Private _isCountdownRunning As Boolean
     Private _alarmMinutes As Integer
+    Private _lastCandleClose As Date
 
     ''' <summary>
     ''' These arrays are Nothing until code creates them, so any loop over them must run only after
@@ -155,7 +156,7 @@ Partial Public Class MainClass
 
     Private _isDragging As Boolean
     Private _dragOffset As Point
-    Private _dragState As DragState
+    Private _dragState As NewsLoader
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

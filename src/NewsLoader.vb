@@ -9,8 +9,9 @@ Partial Public NotInheritable Class NewsLoader
     Private m_logoIndexInt As Integer = 0
     Private m_logoLengthInt As Integer = 0
 
-    ' Description:	<p>Constructor, plays the welcome sound when sound alerts are enabled.</p>
+    ' Description:	<p>Constructor, reads the banners and plays the welcome sound when sound alerts are enabled.</p>
     Public Sub New()
+        LoadBanners()
         ' Failures are shown in a message box and not rethrown, so construction always completes.
         Try
             Dim enableSoundAlerts As String
@@ -28,5 +29,54 @@ Partial Public NotInheritable Class NewsLoader
             ' Display error message
             MsgBox("SoundAlertClass.New - Sound alerts constructor failed. " & ex.Message)
         End Try
+    End Sub
+
+    Public ReadOnly Property ImagesFromArray() As Image()
+        Get
+            Return m_logoImagesArray
+        End Get
+    End Property
+
+    Public ReadOnly Property FilesToArray() As String()
+        Get
+            Return m_logoAudioString
+        End Get
+    End Property
+
+    Public Property IndexProperty() As Integer
+        Get
+            Return m_logoIndexInt
+        End Get
+        Set(ByVal value As Integer)
+            m_logoIndexInt = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' The index of the last banner.
+    ''' </summary>
+    Public ReadOnly Property CountProperty() As Integer
+        Get
+            Return m_logoLengthInt
+        End Get
+    End Property
+
+    ' Description:	<p>Reads the banners beside the program: the images in assets/banners in name order,
+    '               and the address each opens, on the same line of links.txt there.</p>
+    Private Sub LoadBanners()
+        Dim bannerFolder As String = IO.Path.Combine(Application.StartupPath, "assets", "banners")
+        If Not IO.Directory.Exists(bannerFolder) Then Return
+        Dim imageFiles() As String = IO.Directory.GetFiles(bannerFolder, "*.png")
+        If imageFiles.Length = 0 Then Return
+        Array.Sort(imageFiles)
+        m_logoImagesArray = Array.ConvertAll(imageFiles, Function(imageFile) Image.FromFile(imageFile))
+        m_logoAudioString = IO.File.ReadAllLines(IO.Path.Combine(bannerFolder, "links.txt"))
+        m_logoLengthInt = imageFiles.Length - 1
+    End Sub
+
+    ' Description:	<p>Plays the welcome sound beside the program.</p>
+    Private Sub PlaySoundMusicSongs()
+        Dim welcomeSound As New SoundPlayer(IO.Path.Combine(Application.StartupPath, "assets", "sounds", "welcome.wav"))
+        welcomeSound.Play()
     End Sub
 End Class

@@ -44,7 +44,7 @@ Public Class SettingsForm
         AppSettingsProvider.GetSettings().TZListSetting = SettingTimeZoneListIndex
         AppSettingsProvider.GetSettings().UserTimeZoneSetting = SettingUserTimeZone
         AppSettingsProvider.GetSettings().Save()
-        My.Forms.StartForm.LoadAndDisplayData() 'refresh to load new TZ settings
+        My.Forms.MainClass.LoadAndDisplayData() 'refresh to load new TZ settings
         Me.Close()
     End Sub
 End Class

@@ -75,7 +75,7 @@ Public NotInheritable Class SoundAlertScheduler
         Dim newSoundPlayedPoint = Me._defaultLeftchartboery + offset + minutes
 
         'set play bar location
-        fxrates.pbTimeBar.Location = New System.Drawing.Point(newSoundPlayedPoint, 4)
+        My.Forms.MainClass.AlertPicture.Location = New System.Drawing.Point(newSoundPlayedPoint, 4)
 
         'test if recently played or not
         If Me._soundPlayedPoint <> newSoundPlayedPoint Then
@@ -101,9 +101,9 @@ Public NotInheritable Class SoundAlertScheduler
             Me._soundSettings.PlaySoundWithMediaPlayer(fullSoundPath, 100)
 
         Catch ex As Exception
-            ' A playback failure turns off fxrates.calendarRefreshCounter before showing the
+            ' A playback failure turns off My.Forms.MainClass.UpdateTimer before showing the
             ' message.
-            fxrates.calendarRefreshCounter.Enabled = False
+            My.Forms.MainClass.UpdateTimer.Enabled = False
             MsgBox(My.Resources.check_upcomingnews + ex.Message)
         End Try
     End Sub

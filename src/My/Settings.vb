@@ -45,6 +45,208 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        ''' <summary>
+        ''' Mono saves a setting that still holds its default value as an empty value, which the next start
+        ''' reads as empty; giving each loaded value to itself first makes it save the value itself.
+        ''' </summary>
+        Private Sub SaveDefaultValues(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            For Each value As Global.System.Configuration.SettingsPropertyValue In PropertyValues
+                value.PropertyValue = value.PropertyValue
+            Next
+        End Sub
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property TZListSetting() As Integer
+            Get
+                Return CType(Me("TZListSetting"),Integer)
+            End Get
+            Set
+                Me("TZListSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property DSTSetting() As Integer
+            Get
+                Return CType(Me("DSTSetting"),Integer)
+            End Get
+            Set
+                Me("DSTSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property UserTimeZoneSetting() As Double
+            Get
+                Return CType(Me("UserTimeZoneSetting"),Double)
+            End Get
+            Set
+                Me("UserTimeZoneSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0, 0")>  _
+        Public Property FormLocationSetting() As Global.System.Drawing.Point
+            Get
+                Return CType(Me("FormLocationSetting"),Global.System.Drawing.Point)
+            End Get
+            Set
+                Me("FormLocationSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("15")>  _
+        Public Property CandleAlarmSetting() As Integer
+            Get
+                Return CType(Me("CandleAlarmSetting"),Integer)
+            End Get
+            Set
+                Me("CandleAlarmSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1")>  _
+        Public Property UserAlarmTimeSetting() As Integer
+            Get
+                Return CType(Me("UserAlarmTimeSetting"),Integer)
+            End Get
+            Set
+                Me("UserAlarmTimeSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("60")>  _
+        Public Property AlarmRepeatSetting() As Integer
+            Get
+                Return CType(Me("AlarmRepeatSetting"),Integer)
+            End Get
+            Set
+                Me("AlarmRepeatSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property CurrencySetting() As String
+            Get
+                Return CType(Me("CurrencySetting"),String)
+            End Get
+            Set
+                Me("CurrencySetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property ImpactSetting() As String
+            Get
+                Return CType(Me("ImpactSetting"),String)
+            End Get
+            Set
+                Me("ImpactSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("N/A")>  _
+        Public Property UserSoundFileLocationSetting() As String
+            Get
+                Return CType(Me("UserSoundFileLocationSetting"),String)
+            End Get
+            Set
+                Me("UserSoundFileLocationSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("50")>  _
+        Public Property VolumeSetting() As Integer
+            Get
+                Return CType(Me("VolumeSetting"),Integer)
+            End Get
+            Set
+                Me("VolumeSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property ChosenDefaultSoundRdBtnSetting() As Integer
+            Get
+                Return CType(Me("ChosenDefaultSoundRdBtnSetting"),Integer)
+            End Get
+            Set
+                Me("ChosenDefaultSoundRdBtnSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property WebsiteRdBtnSetting() As Integer
+            Get
+                Return CType(Me("WebsiteRdBtnSetting"),Integer)
+            End Get
+            Set
+                Me("WebsiteRdBtnSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property UserWebsiteSetting() As String
+            Get
+                Return CType(Me("UserWebsiteSetting"),String)
+            End Get
+            Set
+                Me("UserWebsiteSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://nfs.faireconomy.media/ff_calendar_thisweek.xml")>  _
+        Public Property NewsFeedLocationSetting() As String
+            Get
+                Return CType(Me("NewsFeedLocationSetting"),String)
+            End Get
+            Set
+                Me("NewsFeedLocationSetting") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://product-page.example/date/")>  _
+        Public Property InternetDateLocationSetting() As String
+            Get
+                Return CType(Me("InternetDateLocationSetting"),String)
+            End Get
+            Set
+                Me("InternetDateLocationSetting") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
