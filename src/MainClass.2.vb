@@ -207,8 +207,17 @@ Partial Public Class MainClass
         Else
             OnPrimaryFeedClick(LevelsFirstRadio, EventArgs.Empty)
         End If
-        NewsGrid.DataSource = _eventFeed.LoadTodaysComingEvents()
+        ' Today's events are copied in rather than bound, so that a removed row leaves the grid.
+        Dim comingEvents As DataTable = _eventFeed.LoadTodaysComingEvents()
+        NewsGrid.Rows.Clear()
+        NewsGrid.Columns.Clear()
+        For Each column As DataColumn In comingEvents.Columns
+            NewsGrid.Columns.Add(column.ColumnName, column.ColumnName)
+        Next
         NewsGrid.Columns(6).Visible = False
+        For Each comingEvent As DataRow In comingEvents.Rows
+            NewsGrid.Rows.Add(comingEvent.ItemArray)
+        Next
         FirstValueLabel.Text = _eventFeed.LoadFxStreetNewsFeedDataToGrid.Rows.Count.ToString
         ShowActiveState()
     End Sub
@@ -231,7 +240,7 @@ Partial Public Class MainClass
 
     Private Sub RemoveEvent()
         If NewsGrid.SelectedRows.Count > 0 Then
-            NewsGrid.Rows.Remove(NewsGrid.SelectedRows(0))
+            NewsGrid.Rows.RemoveAt(NewsGrid.SelectedRows(0).Index)
             ShowActiveState()
         End If
     End Sub
