@@ -8,6 +8,7 @@ Partial Public NotInheritable Class NewsLoader
     Private m_logoAudioString() As String
     Private m_logoIndexInt As Integer = 0
     Private m_logoLengthInt As Integer = 0
+    Private m_welcomeSound As SoundPlayer
 
     ' Description:	<p>Constructor, reads the banners and plays the welcome sound when sound alerts are enabled.</p>
     Public Sub New()
@@ -74,9 +75,9 @@ Partial Public NotInheritable Class NewsLoader
         m_logoLengthInt = imageFiles.Length - 1
     End Sub
 
-    ' Description:	<p>Plays the welcome sound beside the program.</p>
+    ' Description:	<p>Plays the welcome sound beside the program; the player is kept while it plays.</p>
     Private Sub PlaySoundMusicSongs()
-        Dim welcomeSound As New SoundPlayer(IO.Path.Combine(Application.StartupPath, "assets", "sounds", "welcome.wav"))
-        welcomeSound.Play()
+        m_welcomeSound = New SoundPlayer(IO.Path.Combine(Application.StartupPath, "assets", "sounds", "welcome.wav"))
+        m_welcomeSound.Play()
     End Sub
 End Class
