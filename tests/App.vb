@@ -67,6 +67,17 @@ Friend Module App
         Loop While Date.Now < until
     End Sub
 
+    ''' <summary>
+    ''' Lets the message loop run until the condition holds or some seconds have passed.
+    ''' </summary>
+    Public Function WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 5) As Boolean
+        Dim until As Date = Date.Now.AddSeconds(seconds)
+        Do Until condition() OrElse Date.Now > until
+            Pump(50)
+        Loop
+        Return condition()
+    End Function
+
     Private Sub CloseMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
         For Each box As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If box.GetType().Name = "MessageBoxForm" Then
@@ -98,9 +109,6 @@ Friend Module App
         Messages.Clear()
         Dim main As MainClass = Forms.MainClass
         main.Show()
-        Pump()
-        ' The designer starts the window minimized; the user brings it up.
-        main.WindowState = FormWindowState.Normal
         Pump()
         Return main
     End Function

@@ -47,12 +47,19 @@ Public Class StartTests
 
     <Fact>
     Public Sub MinimizePictureMinimizes()
-        OnUi(Sub()
-                 Dim main As MainClass = Start()
-                 Click(main.NewsPicture)
-                 Pump(500)
-                 Assert.Equal(FormWindowState.Minimized, main.WindowState)
-             End Sub)
+        ' Only a window manager minimizes a window; one manages the screen for this test alone.
+        Dim windowManager As Process = Nothing
+        Try
+            OnUi(Sub()
+                     Dim main As MainClass = Start()
+                     windowManager = Process.Start("openbox")
+                     Pump(1500)
+                     Click(main.NewsPicture)
+                     Assert.True(WaitFor(Function() main.WindowState = FormWindowState.Minimized))
+                 End Sub)
+        Finally
+            windowManager.Kill()
+        End Try
     End Sub
 
     <Fact>

@@ -1,0 +1,55 @@
+''' <summary>
+''' The mail alert, through the SMTP server that the test run starts on this machine (smtp_server.py),
+''' which writes each message it receives to the inbox folder.
+''' </summary>
+Public Class MailTests
+    Private ReadOnly inbox As String = Path.Combine(Folder, "inbox")
+    Private ReadOnly gmtNow As Date = Date.UtcNow.Date.AddMinutes(Math.Floor(Date.UtcNow.TimeOfDay.TotalMinutes))
+
+    Private Function StartBeforeTwoEvents() As MainClass
+        WriteFeed(FeedEvent("Retail Sales", "USD", gmtNow.AddMinutes(3), "High"), _
+                  FeedEvent("Core Retail Sales", "USD", gmtNow.AddMinutes(3), "High"), _
+                  FeedEvent("CPI", "GBP", gmtNow.AddMinutes(30), "Low"))
+        Return Start(Sub() Settings.UserTimeZoneSetting = 12 - gmtNow.Hour)
+    End Function
+
+    Private Function Received() As String()
+        Directory.CreateDirectory(inbox)
+        Return Directory.GetFiles(inbox, "*.txt").OrderBy(Function(name) name).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub AlarmMailsTheNextEventOnceToTheRecipients()
+        OnUi(Sub()
+                 Dim before As String() = Received()
+                 Dim main As MainClass = StartBeforeTwoEvents()
+                 main.SetUserEmail("trader@localhost,desk@localhost,risk@localhost")
+                 main.SetUserAlarm(5)
+                 Raise(main.UpdateTimer, "OnTick")
+                 Assert.Equal(New String() {}, Messages.Select(Function(m) m.Substring(0, Math.Min(m.Length, 300))))
+
+                 Dim mails As String() = Received().Except(before).ToArray()
+                 Assert.Single(mails)
+                 Dim mail As String = File.ReadAllText(mails(0))
+                 Dim eventTime As String = gmtNow.AddMinutes(3 + 60 * (12 - gmtNow.Hour)).ToString("h:mmtt", Globalization.CultureInfo.InvariantCulture).ToLowerInvariant()
+                 Assert.Contains("To: trader@localhost" & vbLf & "Cc: desk@localhost, risk@localhost" & vbLf, mail)
+                 Assert.Matches("Subject: USD - High impact at " & eventTime & ": (Core )?Retail Sales" & vbLf, mail)
+                 Assert.Contains("Recipients: trader@localhost, desk@localhost, risk@localhost", mail)
+                 Assert.Contains("Forecast: 1.5%" & vbCrLf & "Previous: 1.2%" & vbCrLf & "Events at this time: 2, scheduled at " & eventTime, mail.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf))
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RefusingServerGivesTheMessage()
+        OnUi(Sub()
+                 Dim before As String() = Received()
+                 Dim main As MainClass = StartBeforeTwoEvents()
+                 main.SetUserEmail("nobody@refused.invalid")
+                 main.SetUserAlarm(5)
+                 Pump()
+                 Assert.Single(Messages)
+                 Assert.StartsWith("Error sending the alert mail: ", Messages(0))
+                 Assert.Empty(Received().Except(before))
+             End Sub)
+    End Sub
+End Class
