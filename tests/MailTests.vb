@@ -26,7 +26,7 @@ Public Class MailTests
                  main.SetUserEmail("trader@localhost,desk@localhost,risk@localhost")
                  main.SetUserAlarm(5)
                  Raise(main.UpdateTimer, "OnTick")
-                 Assert.Equal(New String() {}, Messages.Select(Function(m) m.Substring(0, Math.Min(m.Length, 300))))
+                 Assert.Empty(Messages)
 
                  Dim mails As String() = Received().Except(before).ToArray()
                  Assert.Single(mails)
