@@ -229,12 +229,12 @@ Partial Public Class MainClass
     End Sub
 
     ''' <summary>
-    ''' Highlights today's leading same-time events, colours the rows by impact and shows today's
-    ''' count.
+    ''' Colours the rows by impact, then sets them back to white with today's leading same-time
+    ''' events highlighted, and shows today's count.
     ''' </summary>
     Private Sub ShowActiveState()
-        ResetRowColors(NewsGrid)
         ColorRowsByStatus(NewsGrid)
+        ResetRowColors(NewsGrid)
         SecondValueLabel.Text = NewsGrid.RowCount.ToString
     End Sub
 

@@ -71,8 +71,8 @@ Public Class CalendarTests
                  Assert.Equal(UserClock(gmtNow.AddMinutes(60)), main.NewsGrid(2, 0).Value)
                  Assert.Equal(2, main.GetNumberOfEventsAtSameTime)
                  Assert.Equal("3", main.SecondValueLabel.Text)
-                 Assert.Equal({Color.Black, Color.Black}, main.NewsGrid.Rows.Cast(Of DataGridViewRow)().Take(2).Select(Function(row) row.DefaultCellStyle.ForeColor))
-                 Assert.NotEqual(Color.Black, main.NewsGrid.Rows(2).DefaultCellStyle.ForeColor)
+                 Assert.Equal({Color.LawnGreen, Color.LawnGreen}, main.NewsGrid.Rows.Cast(Of DataGridViewRow)().Take(2).Select(Function(row) row.DefaultCellStyle.BackColor))
+                 Assert.NotEqual(Color.LawnGreen, main.NewsGrid.Rows(2).DefaultCellStyle.BackColor)
              End Sub)
     End Sub
 
@@ -98,7 +98,8 @@ Public Class CalendarTests
                  Click(main.ImpactHelpPicture)
                  Assert.Equal(2, main.NewsGrid.RowCount)
                  Assert.Equal(1, main.GetNumberOfEventsAtSameTime)
-                 Assert.Equal(Color.Black, main.NewsGrid.Rows(0).DefaultCellStyle.ForeColor)
+                 Assert.Equal(Color.LawnGreen, main.NewsGrid.Rows(0).DefaultCellStyle.BackColor)
+                 Assert.NotEqual(Color.LawnGreen, main.NewsGrid.Rows(1).DefaultCellStyle.BackColor)
 
                  Dim cell As Rectangle = main.NewsGrid.GetCellDisplayRectangle(1, 0, False)
                  Raise(main.NewsGrid, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, cell.X + 2, cell.Y + 2, 0))
