@@ -360,6 +360,13 @@ Public Class FXNewsSites
     Private Sub FXNewsSites_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
     End Sub
 
+    ''' <summary>
+    ''' The main window was hidden while this form was open, so closing it shows the main window again.
+    ''' </summary>
+    Private Sub FXNewsSites_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+        My.Forms.MainClass.Show()
+    End Sub
+
 #End Region
 
 

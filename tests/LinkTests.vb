@@ -89,17 +89,14 @@ Public Class LinkTests
     End Sub
 
     <Fact>
-    Public Sub NewsSitesNavigateSaveAndRestoreTheChoice()
+    Public Sub NewsSitesNavigateSaveAndRestoreTheChoiceAndReturnToTheMainWindow()
         WriteFeed()
         OnUi(Sub()
                  Dim main As MainClass = Start()
                  Click(main.FooterPicture)
+                 Assert.False(main.Visible)
                  Dim sites As FXNewsSites = Forms.FXNewsSites
                  Assert.Equal("http://www.forexfactory.com/news.php", Field(sites, "m_navigatedWebsite"))
-                 Click(sites.Link03Button)
-                 Assert.Equal("http://www.reuters.com/markets/currencies", Field(sites, "m_navigatedWebsite"))
-                 Assert.Equal(3, Settings.WebsiteRdBtnSetting)
-
                  sites.CustomUrlTextBox.Text = "http://desk.example/news"
                  Raise(sites.CustomUrlTextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                  Assert.Equal({"6", "http://desk.example/news"}, {Settings.WebsiteRdBtnSetting.ToString(), Settings.UserWebsiteSetting})
@@ -107,11 +104,23 @@ Public Class LinkTests
                  Assert.Equal("http://desk.example/news", Field(sites, "m_navigatedWebsite"))
 
                  sites.Close()
+                 Assert.True(main.Visible)
                  Click(main.FooterPicture)
                  sites = Forms.FXNewsSites
                  Assert.True(sites.Link06Button.Checked)
-                 Assert.Equal("http://desk.example/news", sites.CustomUrlTextBox.Text)
                  Assert.Equal("http://desk.example/news", Field(sites, "m_navigatedWebsite"))
+                 Click(sites.Link03Button)
+                 Assert.Equal("http://www.reuters.com/markets/currencies", Field(sites, "m_navigatedWebsite"))
+
+                 sites.Close()
+                 Assert.True(main.Visible)
+                 Click(main.CalendarPicture)
+                 Settings.Reload()
+                 Click(Launch().FooterPicture)
+                 sites = Forms.FXNewsSites
+                 Assert.True(sites.Link03Button.Checked)
+                 Assert.Equal("http://desk.example/news", sites.CustomUrlTextBox.Text)
+                 Assert.Equal("http://www.reuters.com/markets/currencies", Field(sites, "m_navigatedWebsite"))
                  Assert.Empty(Messages)
              End Sub)
     End Sub
