@@ -361,10 +361,12 @@ Public Class FXNewsSites
     End Sub
 
     ''' <summary>
-    ''' The main window was hidden while this form was open, so closing it shows the main window again.
+    ''' The main window was hidden while this form was open, so closing it shows the main window again
+    ''' and activates it, as a window manager would otherwise bring it back minimized.
     ''' </summary>
     Private Sub FXNewsSites_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         My.Forms.MainClass.Show()
+        My.Forms.MainClass.Activate()
     End Sub
 
 #End Region
