@@ -66,12 +66,14 @@ Public Class StartTests
     Public Sub ToggleBarHidesAndShowsTheLowerPanel()
         OnUi(Sub()
                  Dim main As MainClass = Start()
+                 Dim started As Size = main.Size
                  Click(main.SeparatorPicture)
                  Assert.False(main.LevelsGroupBox.Visible)
                  Assert.Equal(New Size(864, 436), main.Size)
                  Click(main.SeparatorPicture)
                  Assert.True(main.LevelsGroupBox.Visible)
                  Assert.Equal(New Size(864, 668), main.Size)
+                 Assert.Equal(started, main.Size)
              End Sub)
     End Sub
 
