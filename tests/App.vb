@@ -95,6 +95,8 @@ Friend Module App
         For Each open As Form In Application.OpenForms.Cast(Of Form)().ToList()
             open.Dispose()
         Next
+        ' Mono's Reset resets only the values already read, so one is read first to load them all.
+        Settings.VolumeSetting.ToString()
         Settings.Reset()
         Settings.NewsFeedLocationSetting = FeedFile
         Settings.InternetDateLocationSetting = "http://localhost:1/"
