@@ -57,6 +57,25 @@ Friend Module App
     End Sub
 
     ''' <summary>
+    ''' Starts the program on the forms' thread, then has openbox manage the screen as a desktop does,
+    ''' and runs the action on the main window: only a window manager minimizes a window, or
+    ''' iconifies one shown again without activating it.
+    ''' </summary>
+    Public Sub StartUnderWindowManager(ByVal action As Action(Of MainClass))
+        Dim windowManager As Process = Nothing
+        Try
+            OnUi(Sub()
+                     Dim main As MainClass = Start()
+                     windowManager = Process.Start("openbox")
+                     Pump(1500)
+                     action(main)
+                 End Sub)
+        Finally
+            windowManager.Kill()
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' Lets the message loop run for a while, so that message boxes are closed and timers tick.
     ''' </summary>
     Public Sub Pump(Optional ByVal milliseconds As Integer = 200)

@@ -92,46 +92,38 @@ Public Class LinkTests
     Public Sub NewsSitesNavigateSaveAndRestoreTheChoiceAndReturnToTheMainWindow()
         WriteFeed()
         ' A window manager iconifies a hidden window shown again unless it is activated.
-        Dim windowManager As Process = Nothing
-        Try
-            OnUi(Sub()
-                     Dim main As MainClass = Start()
-                     windowManager = Process.Start("openbox")
-                     Pump(1500)
-                     Click(main.FooterPicture)
-                     Assert.False(main.Visible)
-                     Dim sites As FXNewsSites = Forms.FXNewsSites
-                     Assert.Equal("http://www.forexfactory.com/news.php", Field(sites, "m_navigatedWebsite"))
-                     sites.CustomUrlTextBox.Text = "http://desk.example/news"
-                     Raise(sites.CustomUrlTextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
-                     Assert.Equal({"6", "http://desk.example/news"}, {Settings.WebsiteRdBtnSetting.ToString(), Settings.UserWebsiteSetting})
-                     Click(sites.RefreshButton)
-                     Assert.Equal("http://desk.example/news", Field(sites, "m_navigatedWebsite"))
+        StartUnderWindowManager(Sub(main)
+                                    Click(main.FooterPicture)
+                                    Assert.False(main.Visible)
+                                    Dim sites As FXNewsSites = Forms.FXNewsSites
+                                    Assert.Equal("http://www.forexfactory.com/news.php", Field(sites, "m_navigatedWebsite"))
+                                    sites.CustomUrlTextBox.Text = "http://desk.example/news"
+                                    Raise(sites.CustomUrlTextBox, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                                    Assert.Equal({"6", "http://desk.example/news"}, {Settings.WebsiteRdBtnSetting.ToString(), Settings.UserWebsiteSetting})
+                                    Click(sites.RefreshButton)
+                                    Assert.Equal("http://desk.example/news", Field(sites, "m_navigatedWebsite"))
 
-                     sites.Close()
-                     Pump(2000)
-                     Assert.True(main.Visible)
-                     Assert.Equal(FormWindowState.Normal, main.WindowState)
-                     Click(main.FooterPicture)
-                     sites = Forms.FXNewsSites
-                     Assert.True(sites.Link06Button.Checked)
-                     Assert.Equal("http://desk.example/news", Field(sites, "m_navigatedWebsite"))
-                     Click(sites.Link03Button)
-                     Assert.Equal("http://www.reuters.com/markets/currencies", Field(sites, "m_navigatedWebsite"))
+                                    sites.Close()
+                                    Pump(2000)
+                                    Assert.True(main.Visible)
+                                    Assert.Equal(FormWindowState.Normal, main.WindowState)
+                                    Click(main.FooterPicture)
+                                    sites = Forms.FXNewsSites
+                                    Assert.True(sites.Link06Button.Checked)
+                                    Assert.Equal("http://desk.example/news", Field(sites, "m_navigatedWebsite"))
+                                    Click(sites.Link03Button)
+                                    Assert.Equal("http://www.reuters.com/markets/currencies", Field(sites, "m_navigatedWebsite"))
 
-                     sites.Close()
-                     Assert.True(main.Visible)
-                     Click(main.CalendarPicture)
-                     Settings.Reload()
-                     Click(Launch().FooterPicture)
-                     sites = Forms.FXNewsSites
-                     Assert.True(sites.Link03Button.Checked)
-                     Assert.Equal("http://desk.example/news", sites.CustomUrlTextBox.Text)
-                     Assert.Equal("http://www.reuters.com/markets/currencies", Field(sites, "m_navigatedWebsite"))
-                     Assert.Empty(Messages)
-                 End Sub)
-        Finally
-            windowManager.Kill()
-        End Try
+                                    sites.Close()
+                                    Assert.True(main.Visible)
+                                    Click(main.CalendarPicture)
+                                    Settings.Reload()
+                                    Click(Launch().FooterPicture)
+                                    sites = Forms.FXNewsSites
+                                    Assert.True(sites.Link03Button.Checked)
+                                    Assert.Equal("http://desk.example/news", sites.CustomUrlTextBox.Text)
+                                    Assert.Equal("http://www.reuters.com/markets/currencies", Field(sites, "m_navigatedWebsite"))
+                                    Assert.Empty(Messages)
+                                End Sub)
     End Sub
 End Class

@@ -47,19 +47,10 @@ Public Class StartTests
 
     <Fact>
     Public Sub MinimizePictureMinimizes()
-        ' Only a window manager minimizes a window; one manages the screen for this test alone.
-        Dim windowManager As Process = Nothing
-        Try
-            OnUi(Sub()
-                     Dim main As MainClass = Start()
-                     windowManager = Process.Start("openbox")
-                     Pump(1500)
-                     Click(main.NewsPicture)
-                     Assert.True(WaitFor(Function() main.WindowState = FormWindowState.Minimized))
-                 End Sub)
-        Finally
-            windowManager.Kill()
-        End Try
+        StartUnderWindowManager(Sub(main)
+                                    Click(main.NewsPicture)
+                                    Assert.True(WaitFor(Function() main.WindowState = FormWindowState.Minimized))
+                                End Sub)
     End Sub
 
     <Fact>
