@@ -6,11 +6,17 @@ Public Class MailTests
     Private ReadOnly inbox As String = Path.Combine(Folder, "inbox")
     Private ReadOnly gmtNow As Date = Date.UtcNow.Date.AddMinutes(Math.Floor(Date.UtcNow.TimeOfDay.TotalMinutes))
 
-    Private Function StartBeforeTwoEvents() As MainClass
+    ''' <summary>
+    ''' Starts with the mail account's password, which the user's settings give, as the server takes.
+    ''' </summary>
+    Private Function StartBeforeTwoEvents(Optional ByVal password As String = "fxnewsalert") As MainClass
         WriteFeed(FeedEvent("Retail Sales", "USD", gmtNow.AddMinutes(3), "High"), _
                   FeedEvent("Core Retail Sales", "USD", gmtNow.AddMinutes(3), "High"), _
                   FeedEvent("CPI", "GBP", gmtNow.AddMinutes(30), "Low"))
-        Return Start(Sub() Settings.UserTimeZoneSetting = 12 - gmtNow.Hour)
+        Return Start(Sub()
+                         Settings.UserTimeZoneSetting = 12 - gmtNow.Hour
+                         Settings.SmtpPasswordSetting = password
+                     End Sub)
     End Function
 
     Private Function Received() As String()
@@ -45,6 +51,15 @@ Public Class MailTests
                  Dim before As String() = Received()
                  Dim main As MainClass = StartBeforeTwoEvents()
                  main.SetUserEmail("nobody@refused.invalid")
+                 main.SetUserAlarm(5)
+                 Pump()
+                 Assert.Single(Messages)
+                 Assert.StartsWith("Error sending the alert mail: ", Messages(0))
+                 Assert.Empty(Received().Except(before))
+
+                 ' The program holds no password of its own: it logs in with the one in the settings.
+                 main = StartBeforeTwoEvents("not-the-password")
+                 main.SetUserEmail("trader@localhost")
                  main.SetUserAlarm(5)
                  Pump()
                  Assert.Single(Messages)

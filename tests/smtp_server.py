@@ -32,7 +32,7 @@ class Handler:
 
 def authenticate(server, session, envelope, mechanism, auth_data):
     accepted = auth_data.login.decode() == user and auth_data.password.decode() == password
-    return AuthResult(success=accepted)
+    return AuthResult(success=accepted, handled=False)
 
 
 context = ssl.create_default_context(ssl.Purpose.CLIENT_AUTH)

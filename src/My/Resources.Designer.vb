@@ -33,12 +33,6 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property from_password() As String
-            Get
-                Return ResourceManager.GetString("from_password", resourceCulture)
-            End Get
-        End Property
-
         Friend ReadOnly Property none() As String
             Get
                 Return ResourceManager.GetString("none", resourceCulture)

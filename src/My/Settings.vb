@@ -224,6 +224,22 @@ Namespace My
             End Set
         End Property
         
+        ''' <summary>
+        ''' The password of the mail account AlertMailer sends from. It is kept out of the program and
+        ''' is empty until the user's settings give it.
+        ''' </summary>
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property SmtpPasswordSetting() As String
+            Get
+                Return CType(Me("SmtpPasswordSetting"),String)
+            End Get
+            Set
+                Me("SmtpPasswordSetting") = value
+            End Set
+        End Property
+        
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("https://nfs.faireconomy.media/ff_calendar_thisweek.xml")>  _
