@@ -19,9 +19,8 @@ Public NotInheritable Class DefaultBrowserLauncher
 
 #Region "Public Methods"
     Public Sub Open(ByVal url As String)
+        Me._errorThrown = False
         Me.OpenUrlShellExecute(url)
-        ' _errorThrown is never reset, so after one failure every later call also runs
-        ' OpenUrlProcessStart.
         If Me._errorThrown Then
             Me.OpenUrlProcessStart(url)
         End If
@@ -77,7 +76,7 @@ Public NotInheritable Class DefaultBrowserLauncher
 
             If Not strDefaultBrowserPath.EndsWith(CommonParams.EXE_EXT) Then
                 ' If EXE_EXT does not occur at all, LastIndexOf returns -1 and Substring throws.
-                strDefaultBrowserPath = strDefaultBrowserPath.Substring(0, strDefaultBrowserPath.LastIndexOf(CommonParams.EXE_EXT))
+                strDefaultBrowserPath = strDefaultBrowserPath.Substring(0, strDefaultBrowserPath.LastIndexOf(CommonParams.EXE_EXT)) & CommonParams.EXE_EXT
             End If
         Finally
             ' The key is closed even when reading its value throws.

@@ -4,10 +4,10 @@
 ''' </summary>
 Public Class LinkTests
     Private Shared ReadOnly addresses As String = Path.Combine(Folder, "addresses.txt")
+    ' The stand-in browser, at a lowercase path as the launcher lowercases what it reads.
+    Private Shared ReadOnly browser As String = Path.Combine(Folder, "browser.exe")
 
     Shared Sub New()
-        ' The stand-in browser, at a lowercase path as the launcher lowercases what it reads.
-        Dim browser As String = Path.Combine(Folder, "browser.exe")
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "browser.exe"), browser, True)
         Using command = Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("http\shell\open\command")
             command.SetValue("", browser)
@@ -44,6 +44,14 @@ Public Class LinkTests
                  Click(notice.btnUpdate)
                  Assert.True(notice.IsDisposed)
                  Assert.Equal("http://product-page.example/update/", Opened(3).Last())
+
+                 ' A browser registered with arguments after its path is started all the same.
+                 Using command = Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("http\shell\open\command")
+                     command.SetValue("", browser & " -new-window")
+                     Click(main.InfoPicture)
+                     command.SetValue("", browser)
+                 End Using
+                 Assert.Equal("http://www.forexfactory.com/calendar.php?view=trading", Opened(4).Last())
                  Assert.Empty(Messages)
              End Sub)
     End Sub
