@@ -76,7 +76,7 @@ Partial Class UpdateForm
         Me.lblClose.Name = "lblClose"
         Me.lblClose.Size = New System.Drawing.Size(24, 16)
         Me.lblClose.TabIndex = 0
-        Me.lblClose.Text = "Yes"
+        Me.lblClose.Text = "No"
         '
         'lblMessage
         '

@@ -44,6 +44,7 @@ Public Class LinkTests
                  Click(notice.btnUpdate)
                  Assert.True(notice.IsDisposed)
                  Assert.Equal("http://product-page.example/update/", Opened(3).Last())
+                 Assert.Equal("No", notice.lblClose.Text)
 
                  ' A browser registered with arguments after its path is started all the same.
                  Using command = Microsoft.Win32.Registry.ClassesRoot.CreateSubKey("http\shell\open\command")
