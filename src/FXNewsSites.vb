@@ -83,8 +83,9 @@ Public Class FXNewsSites
 
             '--------------get last user website----------------
             Me.CustomUrlTextBox.Text = AppSettingsProvider.GetSettings().UserWebsiteSetting
-            ' The saved index is read before the text box is filled, because setting Text raises
-            ' TextChanged, which writes 6 into WebsiteRdBtnSetting.
+            ' Setting Text raises TextChanged, which writes 6 into WebsiteRdBtnSetting, so the index
+            ' read before is saved back.
+            AppSettingsProvider.GetSettings().WebsiteRdBtnSetting = n_savedRadioButtonSelected
             Dim inttemp As Integer
             inttemp = 0
 
@@ -320,8 +321,8 @@ Public Class FXNewsSites
 
 #Region " 1 and 2 Find textbox User as m_websiteRadioBtn on text change no enter "
     ''' <summary>
-    ''' This runs on every keystroke and on the Text set during load, so the saved index becomes 6
-    ''' and Refresh targets the typed text even without Enter.
+    ''' This runs on every keystroke, so the saved index becomes 6 and Refresh targets the typed text
+    ''' even without Enter. It also runs on the Text set during load, which saves the index back.
     ''' </summary>
     Private Sub textBoxChangedTextClick(ByVal sender As Object, ByVal e As EventArgs) Handles CustomUrlTextBox.TextChanged
         Me.FormatUserWebsiteURL()

@@ -130,6 +130,7 @@ Public Class LinkTests
                                     Click(Launch().FooterPicture)
                                     sites = Forms.FXNewsSites
                                     Assert.True(sites.Link03Button.Checked)
+                                    Assert.Equal(3, Settings.WebsiteRdBtnSetting)
                                     Assert.Equal("http://desk.example/news", sites.CustomUrlTextBox.Text)
                                     Assert.Equal("http://www.reuters.com/markets/currencies", Field(sites, "m_navigatedWebsite"))
                                     Assert.Empty(Messages)
