@@ -201,7 +201,7 @@ Public NotInheritable Class FilterSettings
             Next
             ' Drops the trailing separator. ParseSettings splits on a comma, so the separator must
             ' be that single character for the text to read back.
-            setting = setting.Substring(0, setting.Length - 1)
+            If setting <> String.Empty Then setting = setting.Substring(0, setting.Length - 1)
             If setting = String.Empty Then
                 currencyString = StringTable.GetString(1812498154)
             Else
@@ -323,7 +323,7 @@ Public NotInheritable Class FilterSettings
                 ' items in.
                 setting = setting & flag & key & StringTable.GetString(1812498272)
             Next
-            setting = setting.Substring(0, setting.Length - 1)
+            If setting <> String.Empty Then setting = setting.Substring(0, setting.Length - 1)
             If setting = String.Empty Then
                 impactString = StringTable.GetString(1812498109)
             Else
