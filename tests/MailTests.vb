@@ -49,22 +49,18 @@ Public Class MailTests
     Public Sub RefusingServerGivesTheMessage()
         OnUi(Sub()
                  Dim before As String() = Received()
-                 Dim main As MainClass = StartBeforeTwoEvents()
-                 main.SetUserEmail("nobody@refused.invalid")
-                 main.SetUserAlarm(5)
-                 Pump()
-                 Assert.Single(Messages)
-                 Assert.StartsWith("Error sending the alert mail: ", Messages(0))
-                 Assert.Empty(Received().Except(before))
-
-                 ' The program holds no password of its own: it logs in with the one in the settings.
-                 main = StartBeforeTwoEvents("not-the-password")
-                 main.SetUserEmail("trader@localhost")
-                 main.SetUserAlarm(5)
-                 Pump()
-                 Assert.Single(Messages)
-                 Assert.StartsWith("Error sending the alert mail: ", Messages(0))
-                 Assert.Empty(Received().Except(before))
+                 ' A recipient the server refuses, then a password it refuses: the program holds no
+                 ' password of its own, it logs in with the one in the settings.
+                 For Each refused In {(password:="fxnewsalert", recipient:="nobody@refused.invalid"), _
+                                      (password:="not-the-password", recipient:="trader@localhost")}
+                     Dim main As MainClass = StartBeforeTwoEvents(refused.password)
+                     main.SetUserEmail(refused.recipient)
+                     main.SetUserAlarm(5)
+                     Pump()
+                     Assert.Single(Messages)
+                     Assert.StartsWith("Error sending the alert mail: ", Messages(0))
+                     Assert.Empty(Received().Except(before))
+                 Next
              End Sub)
     End Sub
 End Class
