@@ -25,7 +25,7 @@ Public NotInheritable Class AlertMailer
             ' Port 587 with EnableSsl set means the connection is upgraded to TLS after
             ' connecting.
             Me._Smtp.Port = 587
-            Me._Smtp.Credentials = New System.Net.NetworkCredential(My.Resources.from_address, AppSettingsProvider.GetSettings().SmtpPasswordSetting)
+            Me._Smtp.Credentials = New System.Net.NetworkCredential(My.Resources.from_address, My.Settings.SmtpPasswordSetting)
             Me._Smtp.EnableSsl = True
 
         Catch ex As Exception

@@ -51,7 +51,7 @@ Public NotInheritable Class DataStore
     ''' DSTSetting is 1.
     ''' </summary>
     Public Shared Function UserTime(ByVal gmt As Date) As Date
-        Return gmt.AddHours(AppSettingsProvider.GetSettings().UserTimeZoneSetting + AppSettingsProvider.GetSettings().DSTSetting)
+        Return gmt.AddHours(My.Settings.UserTimeZoneSetting + My.Settings.DSTSetting)
     End Function
 
     ''' <summary>
@@ -65,7 +65,7 @@ Public NotInheritable Class DataStore
         Next
         newsDataTable.Columns.Add("When", GetType(Date))
         Try
-            newsDocument.Load(AppSettingsProvider.GetSettings().NewsFeedLocationSetting)
+            newsDocument.Load(My.Settings.NewsFeedLocationSetting)
         Catch ex As Exception
             MsgBox("Error reading the calendar feed: " & ex.Message)
             Return

@@ -79,13 +79,13 @@ Public Class FXNewsSites
         '**************************************************************************************************
         Try
             '--------------get last setting----------------
-            Dim n_savedRadioButtonSelected As Integer = AppSettingsProvider.GetSettings().WebsiteRdBtnSetting
+            Dim n_savedRadioButtonSelected As Integer = My.Settings.WebsiteRdBtnSetting
 
             '--------------get last user website----------------
-            Me.CustomUrlTextBox.Text = AppSettingsProvider.GetSettings().UserWebsiteSetting
+            Me.CustomUrlTextBox.Text = My.Settings.UserWebsiteSetting
             ' Setting Text raises TextChanged, which writes 6 into WebsiteRdBtnSetting, so the index
             ' read before is saved back.
-            AppSettingsProvider.GetSettings().WebsiteRdBtnSetting = n_savedRadioButtonSelected
+            My.Settings.WebsiteRdBtnSetting = n_savedRadioButtonSelected
             Dim inttemp As Integer
             inttemp = 0
 
@@ -278,10 +278,10 @@ Public Class FXNewsSites
             End If
 
             '---------------------save setting----------------
-            AppSettingsProvider.GetSettings().WebsiteRdBtnSetting = CInt(indexWebsitetoNavigateTo)
+            My.Settings.WebsiteRdBtnSetting = CInt(indexWebsitetoNavigateTo)
             ' The custom text is saved even when a preset is picked, so it survives the next
             ' session.
-            AppSettingsProvider.GetSettings().UserWebsiteSetting = Me.CustomUrlTextBox.Text
+            My.Settings.UserWebsiteSetting = Me.CustomUrlTextBox.Text
 
         Catch exError As Exception
             MsgBox("ERROR [RadioButtonUserRadioCheckedChanged()] Error U-824: " & exError.Message)
@@ -314,9 +314,9 @@ Public Class FXNewsSites
         'save m_navigatedWebsite to user input
         Me.m_navigatedWebsite = Me.CustomUrlTextBox.Text
         '-----save user text box-------------
-        AppSettingsProvider.GetSettings().UserWebsiteSetting = Me.CustomUrlTextBox.Text
+        My.Settings.UserWebsiteSetting = Me.CustomUrlTextBox.Text
         '-----check rd btn user-------------
-        AppSettingsProvider.GetSettings().WebsiteRdBtnSetting = 6
+        My.Settings.WebsiteRdBtnSetting = 6
     End Sub
 
 #Region " 1 and 2 Find textbox User as m_websiteRadioBtn on text change no enter "

@@ -16,15 +16,15 @@ Public NotInheritable Class FilterSettings
         ' Empty settings get defaults before parsing, so ParseSettings has items to read.
         ' BuildCurrencySetting and BuildImpactSetting fall back to these same defaults when their
         ' result is empty.
-        Dim isEmpty As Boolean = AppSettingsProvider.GetSettings().CurrencySetting = String.Empty
-        If isEmpty Then AppSettingsProvider.GetSettings().CurrencySetting = StringTable.GetString(1812498154)
-        isEmpty = AppSettingsProvider.GetSettings().ImpactSetting = String.Empty
-        If isEmpty Then AppSettingsProvider.GetSettings().ImpactSetting = StringTable.GetString(1812498109)
+        Dim isEmpty As Boolean = My.Settings.CurrencySetting = String.Empty
+        If isEmpty Then My.Settings.CurrencySetting = StringTable.GetString(1812498154)
+        isEmpty = My.Settings.ImpactSetting = String.Empty
+        If isEmpty Then My.Settings.ImpactSetting = StringTable.GetString(1812498109)
         ParseSettings()
         ' These strings change only through the Build methods. The settings themselves change only
         ' in RestoreSettings.
-        currencyString = AppSettingsProvider.GetSettings().CurrencySetting
-        impactString = AppSettingsProvider.GetSettings().ImpactSetting
+        currencyString = My.Settings.CurrencySetting
+        impactString = My.Settings.ImpactSetting
     End Sub
 
     Public Function GetSelectedCurrencies() As ArrayList
@@ -71,7 +71,7 @@ Public NotInheritable Class FilterSettings
             ' Each currency item is a three-character code followed by its flag. Only the checked
             ' marker counts as checked, and any other flag means unchecked. An item shorter than
             ' three characters throws.
-            currencyItems = AppSettingsProvider.GetSettings().CurrencySetting.Split(","c)
+            currencyItems = My.Settings.CurrencySetting.Split(","c)
             For currencyIndex = 0 To currencyItems.Length - 1
                 currencyChecked = True
                 If currencyItems(currencyIndex).Substring(3) = StringTable.GetString(1812498013) Then
@@ -86,7 +86,7 @@ Public NotInheritable Class FilterSettings
 
             ' Impact items are the reverse: a one-character flag first, then the key. An empty
             ' item, such as one left by a trailing comma, throws on Substring.
-            impactItems = AppSettingsProvider.GetSettings().ImpactSetting.Split(","c)
+            impactItems = My.Settings.ImpactSetting.Split(","c)
             For impactIndex = 0 To impactItems.Length - 1
                 impactChecked = True
                 If impactItems(impactIndex).Substring(0, 1) = StringTable.GetString(1812498013) Then
@@ -359,8 +359,8 @@ Public NotInheritable Class FilterSettings
     ''' </summary>
     Public Sub RestoreSettings()
         Try
-            AppSettingsProvider.GetSettings().CurrencySetting = currencyString
-            AppSettingsProvider.GetSettings().ImpactSetting = impactString
+            My.Settings.CurrencySetting = currencyString
+            My.Settings.ImpactSetting = impactString
         Catch ex As Exception
             MsgBox(StringTable.GetString(1812497752) & ex.Message)
         End Try

@@ -10,7 +10,7 @@ Public NotInheritable Class InstallerLocator
     Public Function GetInternetDate() As String
         Try
             Using client As New Net.WebClient()
-                Return client.DownloadString(AppSettingsProvider.GetSettings().InternetDateLocationSetting)
+                Return client.DownloadString(My.Settings.InternetDateLocationSetting)
             End Using
         Catch ex As Exception
             Return String.Empty

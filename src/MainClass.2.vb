@@ -173,9 +173,9 @@ Partial Public Class MainClass
     ''' back where it was dragged to last.
     ''' </summary>
     Private Sub MainClass_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        If Not AppSettingsProvider.GetSettings().FormLocationSetting.IsEmpty Then
+        If Not My.Settings.FormLocationSetting.IsEmpty Then
             StartPosition = FormStartPosition.Manual
-            Location = AppSettingsProvider.GetSettings().FormLocationSetting
+            Location = My.Settings.FormLocationSetting
         End If
         m_currencyCheckBoxArray = New CheckBox(8) {}
         m_impactCheckBoxArray = New CheckBox(3) {}
@@ -250,9 +250,9 @@ Partial Public Class MainClass
     ''' </summary>
     Private Sub PlayAlarmSound()
         If SettingsCheck.Checked Then Return
-        Dim soundFile As String = AppSettingsProvider.GetSettings().UserSoundFileLocationSetting
-        If soundFile = "N/A" Then soundFile = _soundSettings.GetDefaultSoundLocRadioBtn(AppSettingsProvider.GetSettings().ChosenDefaultSoundRdBtnSetting)
-        _soundSettings.PlaySoundWithMediaPlayer(soundFile, AppSettingsProvider.GetSettings().VolumeSetting)
+        Dim soundFile As String = My.Settings.UserSoundFileLocationSetting
+        If soundFile = "N/A" Then soundFile = _soundSettings.GetDefaultSoundLocRadioBtn(My.Settings.ChosenDefaultSoundRdBtnSetting)
+        _soundSettings.PlaySoundWithMediaPlayer(soundFile, My.Settings.VolumeSetting)
     End Sub
 
 #End Region
@@ -276,7 +276,7 @@ Partial Public Class MainClass
     Public Sub TriggerAlarm() Handles UpdateTimer.Tick
         Dim userNow As Date = DataStore.UserTime(Date.UtcNow)
         Dim thisMinute As Date = userNow.Date.AddMinutes(Math.Floor(userNow.TimeOfDay.TotalMinutes))
-        Dim candleMinutes As Integer = AppSettingsProvider.GetSettings().CandleAlarmSetting
+        Dim candleMinutes As Integer = My.Settings.CandleAlarmSetting
         If ModeCheck.Checked AndAlso candleMinutes > 0 AndAlso thisMinute <> _lastCandleClose AndAlso _
            CInt(thisMinute.TimeOfDay.TotalMinutes) Mod candleMinutes = 0 Then
             _lastCandleClose = thisMinute

@@ -147,7 +147,7 @@ Partial Public Class MainClass
                 Location = New Point(Location + (e.Location - _dragOffset))
                 ' The location is stored on every move, so the next settings save keeps the last
                 ' position.
-                AppSettingsProvider.GetSettings().FormLocationSetting = Location
+                My.Settings.FormLocationSetting = Location
             End If
         Catch ex As Exception
             MsgBox("Error allowing form mouse move: " & ex.Message)
@@ -404,7 +404,7 @@ Partial Public Class MainClass
     Private Sub SaveSettingsAndClose()
         Try
             ' Settings are saved before closing. If the save throws, the form stays open.
-            AppSettingsProvider.GetSettings().Save()
+            My.Settings.Save()
             Close()
         Catch ex As Exception
             MsgBox("Error saving settings: " & ex.Message)
@@ -415,7 +415,7 @@ Partial Public Class MainClass
             ' Enabled first, so only a stored value of 0 turns the candle alarm off. Any value
             ' other than 0, 15, 30 or 60 leaves it on with no item checked.
             ModeCheck.Checked = True
-            Select Case AppSettingsProvider.GetSettings().CandleAlarmSetting
+            Select Case My.Settings.CandleAlarmSetting
                 Case 0
                     ModeFirstRadio.Enabled = False
                     ModeSecondRadio.Enabled = False
@@ -428,7 +428,7 @@ Partial Public Class MainClass
                 Case 60
                     ModeThirdRadio.Checked = True
             End Select
-            Select Case AppSettingsProvider.GetSettings().UserAlarmTimeSetting
+            Select Case My.Settings.UserAlarmTimeSetting
                 Case 1
                     AlarmTimeTextBox.Text = "A Minute"
                     FirstOptionRadio.Checked = True
@@ -447,28 +447,28 @@ Partial Public Class MainClass
                 ' Values without a preset radio are shown as the raw number, with the text box
                 ' left editable.
                 Case Else
-                    AlarmTimeTextBox.Text = AppSettingsProvider.GetSettings().UserAlarmTimeSetting.ToString
+                    AlarmTimeTextBox.Text = My.Settings.UserAlarmTimeSetting.ToString
                     SoundOptionRadio.Checked = True
                     AlarmTimeTextBox.Enabled = True
             End Select
-            _alarmThresholdMinutes = AppSettingsProvider.GetSettings().UserAlarmTimeSetting
+            _alarmThresholdMinutes = My.Settings.UserAlarmTimeSetting
             ' AlarmRepeatSetting is in seconds and Interval is in milliseconds, so 30 gives 30000.
             ' An Interval below 1 throws and ends in the message below.
-            UpdateTimer.Interval = AppSettingsProvider.GetSettings().AlarmRepeatSetting * 1000
+            UpdateTimer.Interval = My.Settings.AlarmRepeatSetting * 1000
         Catch ex As Exception
             MsgBox("Error setting default alarm settings: " & ex.Message)
         End Try
     End Sub
     Private Sub OnCandleAlarm15Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModeFirstRadio.Click
-        If _formReady Then AppSettingsProvider.GetSettings().CandleAlarmSetting = 15
+        If _formReady Then My.Settings.CandleAlarmSetting = 15
     End Sub
 
     Private Sub OnCandleAlarm30Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModeSecondRadio.Click
-        AppSettingsProvider.GetSettings().CandleAlarmSetting = 30
+        My.Settings.CandleAlarmSetting = 30
     End Sub
 
     Private Sub OnCandleAlarm60Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModeThirdRadio.Click
-        AppSettingsProvider.GetSettings().CandleAlarmSetting = 60
+        My.Settings.CandleAlarmSetting = 60
     End Sub
 
     Private Sub OnAlarmRadioClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstOptionRadio.Click, FifthOptionRadio.Click, FourthOptionRadio.Click, ThirdOptionRadio.Click, SecondOptionRadio.Click
@@ -492,7 +492,7 @@ Partial Public Class MainClass
         Try
             _alarmThresholdMinutes = userMinutes
             AlarmTimeTextBox.Text = userMinutes.ToString
-            AppSettingsProvider.GetSettings().UserAlarmTimeSetting = userMinutes
+            My.Settings.UserAlarmTimeSetting = userMinutes
             ' Runs straight away so the new lead time takes effect without waiting for a reload.
             TriggerAlarm()
         Catch ex As Exception

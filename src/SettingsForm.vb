@@ -11,11 +11,11 @@ Public Class SettingsForm
         SetTimeZoneArray()
         ' The handler also copies the saved index and offset into the pending fields, so Apply
         ' without changes keeps them.
-        TimezoneList.SetSelected(AppSettingsProvider.GetSettings().TZListSetting, True)
+        TimezoneList.SetSelected(My.Settings.TZListSetting, True)
         ' The box starts unchecked, so only the True case raises CheckedChanged; either way
         ' SettingDST ends equal to the saved value.
-        If AppSettingsProvider.GetSettings().DSTSetting = 0 Then DstCheckBox.Checked = False
-        If AppSettingsProvider.GetSettings().DSTSetting = 1 Then DstCheckBox.Checked = True
+        If My.Settings.DSTSetting = 0 Then DstCheckBox.Checked = False
+        If My.Settings.DSTSetting = 1 Then DstCheckBox.Checked = True
     End Sub
     Private Sub SetTimeZoneArray()
         Dim sLine As String = StringTable.GetString(1812507658)
@@ -40,10 +40,10 @@ Public Class SettingsForm
         Me.Close()
     End Sub
     Private Sub ApplyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton.Click, ApplyLabel.Click
-        AppSettingsProvider.GetSettings().DSTSetting = SettingDST
-        AppSettingsProvider.GetSettings().TZListSetting = SettingTimeZoneListIndex
-        AppSettingsProvider.GetSettings().UserTimeZoneSetting = SettingUserTimeZone
-        AppSettingsProvider.GetSettings().Save()
+        My.Settings.DSTSetting = SettingDST
+        My.Settings.TZListSetting = SettingTimeZoneListIndex
+        My.Settings.UserTimeZoneSetting = SettingUserTimeZone
+        My.Settings.Save()
         My.Forms.MainClass.LoadAndDisplayData() 'refresh to load new TZ settings
         Me.Close()
     End Sub

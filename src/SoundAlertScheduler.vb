@@ -56,7 +56,7 @@ Public NotInheritable Class SoundAlertScheduler
 #Region "Public Methods"
     Public Sub UpdateMarker()
         Dim actualDateTime = Date.Now
-        actualDateTime = actualDateTime.AddHours(AppSettingsProvider.GetSettings().UserTimeZoneSetting * -1)
+        actualDateTime = actualDateTime.AddHours(My.Settings.UserTimeZoneSetting * -1)
 
         Dim timeZoneString = actualDateTime.ToString(My.Resources.strdateShortTime)
         Dim offset = 0

@@ -27,10 +27,10 @@ Public Class SoundSettings
         soundSettingsActive = False
         ' The settings are read once per instance, and Close discards any edits that were not
         ' applied.
-        userSoundFileSel = AppSettingsProvider.GetSettings().UserSoundFileLocationSetting
-        alarmRepeat = AppSettingsProvider.GetSettings().AlarmRepeatSetting
-        selectedVolume = AppSettingsProvider.GetSettings().VolumeSetting
-        radioButtonChosenDefault = AppSettingsProvider.GetSettings().ChosenDefaultSoundRdBtnSetting
+        userSoundFileSel = My.Settings.UserSoundFileLocationSetting
+        alarmRepeat = My.Settings.AlarmRepeatSetting
+        selectedVolume = My.Settings.VolumeSetting
+        radioButtonChosenDefault = My.Settings.ChosenDefaultSoundRdBtnSetting
         '---------------------------------------
         ' update the label with the repeat time in mins
         MinutesLabel.Text = "Repeat every " + Format(CType(AlarmRepeatBox.Text, Double) / 60, "0.0") + " min"
@@ -298,10 +298,10 @@ Public Class SoundSettings
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnApply.Click, ApplyCaption.Click
         Try
             'Set the values to the settings
-            AppSettingsProvider.GetSettings().VolumeSetting = selectedVolume
-            AppSettingsProvider.GetSettings().AlarmRepeatSetting = alarmRepeat
-            AppSettingsProvider.GetSettings().UserSoundFileLocationSetting = userSoundFileSel
-            AppSettingsProvider.GetSettings().ChosenDefaultSoundRdBtnSetting = radioButtonChosenDefault
+            My.Settings.VolumeSetting = selectedVolume
+            My.Settings.AlarmRepeatSetting = alarmRepeat
+            My.Settings.UserSoundFileLocationSetting = userSoundFileSel
+            My.Settings.ChosenDefaultSoundRdBtnSetting = radioButtonChosenDefault
             ' The setting is in seconds and the timer uses milliseconds, so 90 becomes 90000. The
             ' largest entry, 99999, becomes 99999000, which still fits in an Integer.
             My.Forms.MainClass.UpdateTimer.Interval = alarmRepeat * 1000
