@@ -12,7 +12,7 @@ Friend Module ImageResources
     '</summary>
     Friend Function GetResourceManager() As Global.System.Resources.ResourceManager
         If Object.ReferenceEquals(resourceMan, Nothing) Then
-            Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("FXNewsAlert.ApplicationFonts", GetType(ImageResources).Assembly)
+            Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("FXNewsAlert.ImageResources", GetType(ImageResources).Assembly)
             resourceMan = temp
         End If
         Return resourceMan
