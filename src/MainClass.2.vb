@@ -137,7 +137,7 @@ Partial Public Class MainClass
 
     Public ReadOnly Property GetNumberOfEventsAtSameTime() As Integer
         Get
-            Return _alarmMinutes
+            Return _sameTimeEventCount
         End Get
     End Property
 
@@ -180,12 +180,12 @@ Partial Public Class MainClass
         m_currencyCheckBoxArray = New CheckBox(8) {}
         m_impactCheckBoxArray = New CheckBox(3) {}
         InitializeCheckBoxArrays()
-        _alarmController = New FilterSettings()
-        _eventFeed = New DataStore(_alarmController)
+        _filterSettings = New FilterSettings()
+        _eventFeed = New DataStore(_filterSettings)
         _soundSettings = New SoundSettings()
-        _sessionTimer = New AlertMailer()
-        _dataRefresher = New SoundAlertScheduler()
-        _dragState = New NewsLoader()
+        _alertMailer = New AlertMailer()
+        _soundAlertScheduler = New SoundAlertScheduler()
+        _newsLoader = New NewsLoader()
         ApplyAlarmSettingsToControls()
         LoadAndDisplayData()
         ShowSlideshowImage()

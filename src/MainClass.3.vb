@@ -21,12 +21,12 @@ Partial Public Class MainClass
     ''' <summary>
     ''' Counts and highlights the run of leading rows whose column 2 timestamp equals row 0's,
     ''' stopping at the first different value. Timestamps are compared as strings. For example,
-    ''' 08:30, 08:30, 10:00 makes rows 0 and 1 green and leaves _alarmMinutes at 2.
+    ''' 08:30, 08:30, 10:00 makes rows 0 and 1 green and leaves _sameTimeEventCount at 2.
     ''' </summary>
     Private Sub HighlightFirstRow(ByVal grid As DataGridView)
         ' Reset first so an empty grid leaves the count at 0 rather than the previous grid's
         ' value.
-        _alarmMinutes = 0
+        _sameTimeEventCount = 0
         Dim rowPairCount As Integer
         If NewsGrid.RowCount > 0 Then
             grid.ClearSelection()
@@ -39,7 +39,7 @@ Partial Public Class MainClass
                 If rowPairTimeStamp = matchTimeStamp Then
                     grid.Rows(i).DefaultCellStyle.BackColor = Color.LawnGreen
                     grid.Rows(i).DefaultCellStyle.ForeColor = Color.Black
-                    _alarmMinutes += 1
+                    _sameTimeEventCount += 1
                 Else
                     Return
                 End If
@@ -193,11 +193,11 @@ Partial Public Class MainClass
     'images 
     Private Sub ShowSlideshowImage()
         Dim sTempImage() As Drawing.Image
-        sTempImage = _dragState.ImagesFromArray
+        sTempImage = _newsLoader.LogoImages
         'Ensure we found any images
         If sTempImage IsNot Nothing Then
-            BannerPicture.Image = _dragState.ImagesFromArray(0)
-            If _dragState.CountProperty > 0 Then
+            BannerPicture.Image = _newsLoader.LogoImages(0)
+            If _newsLoader.LastLogoIndex > 0 Then
                 DelayTimer.Enabled = True
             End If
             BannerPicture.Visible = True
@@ -205,14 +205,14 @@ Partial Public Class MainClass
     End Sub
 
     Private Sub OnSlideshowTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DelayTimer.Tick
-        ' The index runs from 0 through CountProperty inclusive. On the tick after that it is
-        ' reset without changing the image, so wrapping takes one extra tick. With CountProperty 2
+        ' The index runs from 0 through LastLogoIndex inclusive. On the tick after that it is
+        ' reset without changing the image, so wrapping takes one extra tick. With LastLogoIndex 2
         ' the ticks show 0, 1, 2, then pause, then 0.
-        If _dragState.IndexProperty > _dragState.CountProperty Then
-            _dragState.IndexProperty = 0
+        If _newsLoader.LogoIndex > _newsLoader.LastLogoIndex Then
+            _newsLoader.LogoIndex = 0
         Else
-            BannerPicture.Image = _dragState.ImagesFromArray(_dragState.IndexProperty)
-            _dragState.IndexProperty += 1
+            BannerPicture.Image = _newsLoader.LogoImages(_newsLoader.LogoIndex)
+            _newsLoader.LogoIndex += 1
         End If
     End Sub
 
@@ -220,10 +220,10 @@ Partial Public Class MainClass
         Dim myHyperLink As New DefaultBrowserLauncher
         ' With several images the article on screen is the one whose image the banner shows: the
         ' index is 0 both before the first tick and on the pause after the last image.
-        If _dragState.CountProperty > 0 Then
-            myHyperLink.Open(_dragState.FilesToArray(Array.IndexOf(_dragState.ImagesFromArray, BannerPicture.Image)))
+        If _newsLoader.LastLogoIndex > 0 Then
+            myHyperLink.Open(_newsLoader.LogoLinks(Array.IndexOf(_newsLoader.LogoImages, BannerPicture.Image)))
         Else
-            myHyperLink.Open(_dragState.FilesToArray(_dragState.IndexProperty))
+            myHyperLink.Open(_newsLoader.LogoLinks(_newsLoader.LogoIndex))
         End If
     End Sub
 
@@ -284,7 +284,7 @@ Partial Public Class MainClass
 
     Private Sub OnAlarmPanelOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinimizePicture.Click
         ChartPanel.Visible = True
-        _alarmController.SaveState()
+        _filterSettings.SaveState()
     End Sub
 
     Private Sub OnRefreshHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePicture.MouseEnter
@@ -299,7 +299,7 @@ Partial Public Class MainClass
         ChartPanel.Visible = False
         ' Closing restores the state saved when the panel opened. The reload button hides the
         ' panel without this step.
-        _alarmController.LoadSavedState()
+        _filterSettings.LoadSavedState()
     End Sub
 #End Region
     Private Sub OnHomeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FooterPicture.Click
@@ -338,23 +338,23 @@ Partial Public Class MainClass
             ' fails into the catch when the grid is empty.
             Dim candleInfo As String = NewsGrid.Item(2, 0).Value + ControlChars.NewLine + _
                                        NewsGrid.Item(1, 0).Value
-            _sessionTimer.SendAlert(candleInfo)
+            _alertMailer.SendAlert(candleInfo)
         Catch ex As Exception
             MsgBox("Error sending email with candle info: " & ex.Message)
         End Try
     End Sub
 
     Public Sub SetUserEmail(ByVal userEmail As String)
-        _sessionTimer.SetRecipients(userEmail)
+        _alertMailer.SetRecipients(userEmail)
     End Sub
 
 #End Region
 #Region "menu item events"
     Private Sub OnAlarmCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SummaryCheck.Click
         If SummaryCheck.Checked Then
-            _alarmController.CheckAllCurrencies()
+            _filterSettings.CheckAllCurrencies()
         Else
-            _alarmController.UncheckAllCurrencies()
+            _filterSettings.UncheckAllCurrencies()
         End If
     End Sub
     Private Sub OnTopicCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrencyUsdCheck.Click, CurrencyEurCheck.Click, CurrencyGbpCheck.Click, CurrencyJpyCheck.Click, CurrencyChfCheck.Click, CurrencyAudCheck.Click, CurrencyCadCheck.Click, CurrencyNzdCheck.Click, CurrencySekCheck.Click
@@ -362,24 +362,24 @@ Partial Public Class MainClass
         ' The control name minus its first six characters is the key passed on. A name of exactly
         ' six characters gives an empty key, and a shorter one throws.
         Dim menuItemName As String = myMenuItem.Name.Substring(6)
-        _alarmController.SetCurrencyChecked(menuItemName, myMenuItem.Checked)
+        _filterSettings.SetCurrencyChecked(menuItemName, myMenuItem.Checked)
     End Sub
 
     Private Sub OnNotificationCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoRefreshCheck.Click
         If AutoRefreshCheck.Checked Then
-            _alarmController.CheckAllImpacts()
+            _filterSettings.CheckAllImpacts()
         Else
-            _alarmController.UncheckAllImpacts()
+            _filterSettings.UncheckAllImpacts()
         End If
     End Sub
     Private Sub OnSourceCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImpactHighCheck.Click, ImpactMediumCheck.Click, ImpactLowCheck.Click, ImpactHolidayCheck.Click
         Dim myMenuItem As CheckBox = CType(sender, CheckBox)
         Dim menuItemName As String = myMenuItem.Name.Substring(6)
-        _alarmController.SetImpactChecked(menuItemName, myMenuItem.Checked)
+        _filterSettings.SetImpactChecked(menuItemName, myMenuItem.Checked)
     End Sub
     Private Sub OnReloadClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitButton.Click
         LoadAndDisplayData()
-        _alarmController.RestoreSettings()
+        _filterSettings.RestoreSettings()
         ChartPanel.Visible = False
     End Sub
     Private Sub OnViewReportClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosePicture.Click
@@ -553,6 +553,6 @@ Partial Public Class MainClass
     End Sub
 #End Region
     Private Sub OnRowsRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
-        _dataRefresher.UpdateMarker()
+        _soundAlertScheduler.UpdateMarker()
     End Sub
 End Class

@@ -131,9 +131,9 @@ Partial Public Class MainClass
     ''' </summary>
     Private _eventFeed As DataStore
     Private _soundSettings As SoundSettings
-    Private _alarmController As FilterSettings
-    Private _sessionTimer As AlertMailer
-    Private _dataRefresher As SoundAlertScheduler
+    Private _filterSettings As FilterSettings
+    Private _alertMailer As AlertMailer
+    Private _soundAlertScheduler As SoundAlertScheduler
     ''' <summary>
     ''' Integer fields start at 0 until code sets them.
     ''' </summary>
@@ -144,7 +144,7 @@ Partial Public Class MainClass
     ''' </summary>
     Private _formReady As Boolean
     Private _isCountdownRunning As Boolean
-    Private _alarmMinutes As Integer
+    Private _sameTimeEventCount As Integer
     Private _lastCandleClose As Date
 
     ''' <summary>
@@ -156,7 +156,7 @@ Partial Public Class MainClass
 
     Private _isDragging As Boolean
     Private _dragOffset As Point
-    Private _dragState As NewsLoader
+    Private _newsLoader As NewsLoader
 
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -5,7 +5,7 @@ Imports System.Media
 Partial Public NotInheritable Class NewsLoader
     ' Variables
     Private m_logoImagesArray() As Image = Nothing
-    Private m_logoAudioString() As String
+    Private m_logoLinksArray() As String
     Private m_logoIndexInt As Integer = 0
     Private m_logoLengthInt As Integer = 0
     Private m_welcomeSound As SoundPlayer
@@ -32,19 +32,19 @@ Partial Public NotInheritable Class NewsLoader
         End Try
     End Sub
 
-    Public ReadOnly Property ImagesFromArray() As Image()
+    Public ReadOnly Property LogoImages() As Image()
         Get
             Return m_logoImagesArray
         End Get
     End Property
 
-    Public ReadOnly Property FilesToArray() As String()
+    Public ReadOnly Property LogoLinks() As String()
         Get
-            Return m_logoAudioString
+            Return m_logoLinksArray
         End Get
     End Property
 
-    Public Property IndexProperty() As Integer
+    Public Property LogoIndex() As Integer
         Get
             Return m_logoIndexInt
         End Get
@@ -56,7 +56,7 @@ Partial Public NotInheritable Class NewsLoader
     ''' <summary>
     ''' The index of the last banner.
     ''' </summary>
-    Public ReadOnly Property CountProperty() As Integer
+    Public ReadOnly Property LastLogoIndex() As Integer
         Get
             Return m_logoLengthInt
         End Get
@@ -71,7 +71,7 @@ Partial Public NotInheritable Class NewsLoader
         If imageFiles.Length = 0 Then Return
         Array.Sort(imageFiles)
         m_logoImagesArray = Array.ConvertAll(imageFiles, Function(imageFile) Image.FromFile(imageFile))
-        m_logoAudioString = IO.File.ReadAllLines(IO.Path.Combine(bannerFolder, "links.txt"))
+        m_logoLinksArray = IO.File.ReadAllLines(IO.Path.Combine(bannerFolder, "links.txt"))
         m_logoLengthInt = imageFiles.Length - 1
     End Sub
 

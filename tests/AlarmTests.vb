@@ -188,7 +188,7 @@ Public Class AlarmTests
     End Sub
 
     Private Shared Function WelcomeSound(ByVal main As MainClass) As Media.SoundPlayer
-        Dim loader As Object = GetType(MainClass).GetField("_dragState", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(main)
+        Dim loader As Object = GetType(MainClass).GetField("_newsLoader", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(main)
         Return CType(loader.GetType().GetField("m_welcomeSound", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(loader), Media.SoundPlayer)
     End Function
 End Class
