@@ -201,11 +201,11 @@ Partial Public Class MainClass
     ''' </summary>
     Private Sub InitializeView()
         If LevelsSecondRadio.Checked Then
-            OnSecondaryFeedClick(LevelsSecondRadio, EventArgs.Empty)
+            OnTodayClick(LevelsSecondRadio, EventArgs.Empty)
         ElseIf LevelsThirdRadio.Checked Then
-            OnTertiaryFeedClick(LevelsThirdRadio, EventArgs.Empty)
+            OnTomorrowClick(LevelsThirdRadio, EventArgs.Empty)
         Else
-            OnPrimaryFeedClick(LevelsFirstRadio, EventArgs.Empty)
+            OnAllWeekClick(LevelsFirstRadio, EventArgs.Empty)
         End If
         ' Today's events are copied in rather than bound, so that a removed row leaves the grid.
         Dim comingEvents As DataTable = _eventFeed.LoadTodaysComingEvents()
@@ -287,7 +287,7 @@ Partial Public Class MainClass
         AlarmDigitLabel.Text = minutesLeft.ToString
         If minutesLeft >= 0 AndAlso minutesLeft <= _alarmThresholdMinutes Then
             PlayAlarmSound()
-            SubmitFeedback()
+            SendAlertMail()
         End If
     End Sub
 

@@ -78,7 +78,7 @@ Partial Public Class MainClass
 #End Region
 #Region "Events"
     ' Main Form Buttons
-    Private Sub OnPrimaryFeedClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LevelsFirstRadio.Click
+    Private Sub OnAllWeekClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LevelsFirstRadio.Click
         Try
             ' The grid is cleared before loading, so an empty result or an exception leaves it
             ' blank rather than showing the previous feed.
@@ -92,7 +92,7 @@ Partial Public Class MainClass
         End Try
     End Sub
 
-    Private Sub OnSecondaryFeedClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LevelsSecondRadio.Click
+    Private Sub OnTodayClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LevelsSecondRadio.Click
         Try
             LevelsGrid.DataSource = Nothing
             If _eventFeed.LoadAmFxNewsFeedDataToGrid.Rows.Count > 0 Then
@@ -104,7 +104,7 @@ Partial Public Class MainClass
         End Try
     End Sub
 
-    Private Sub OnTertiaryFeedClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LevelsThirdRadio.Click
+    Private Sub OnTomorrowClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LevelsThirdRadio.Click
         Try
             LevelsGrid.DataSource = Nothing
             If _eventFeed.LoadMyCalDataToGrid.Rows.Count > 0 Then
@@ -154,7 +154,7 @@ Partial Public Class MainClass
         End Try
     End Sub
 
-    Private Sub OnSidePanelToggleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeparatorPicture.Click
+    Private Sub OnLowerPanelToggleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeparatorPicture.Click
         If LevelsGroupBox.Visible = False Then
             LevelsGroupBox.Visible = True
             ' The positions and height must change together. The form grows from 436 to 668
@@ -167,10 +167,10 @@ Partial Public Class MainClass
             Size = New System.Drawing.Size(864, 668)
             SeparatorPicture.Image = ImageResources.GetBitmap04()
         Else
-            HideSidePanel()
+            HideLowerPanel()
         End If
     End Sub
-    Private Sub HideSidePanel()
+    Private Sub HideLowerPanel()
         LevelsGroupBox.Visible = False
         ' These must stay the exact reverse of the values set when the panel is shown.
         FooterPicture.Location = New Point(12, 356)
@@ -216,7 +216,7 @@ Partial Public Class MainClass
         End If
     End Sub
 
-    Private Sub OnPreviousArticleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BannerPicture.Click
+    Private Sub OnBannerClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BannerPicture.Click
         Dim myHyperLink As New DefaultBrowserLauncher
         ' With several images the article on screen is the one whose image the banner shows: the
         ' index is 0 both before the first tick and on the pause after the last image.
@@ -232,11 +232,11 @@ Partial Public Class MainClass
         SaveSettingsAndClose()
     End Sub
 
-    Private Sub OnPlayHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalendarPicture.MouseEnter
+    Private Sub OnExitHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalendarPicture.MouseEnter
         CalendarPicture.Image = ImageResources.GetBitmap16()
     End Sub
 
-    Private Sub OnPlayHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalendarPicture.MouseLeave
+    Private Sub OnExitHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalendarPicture.MouseLeave
         CalendarPicture.Image = ImageResources.GetBitmap15()
     End Sub
 
@@ -244,11 +244,11 @@ Partial Public Class MainClass
         WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub OnAlarmHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewsPicture.MouseEnter
+    Private Sub OnMinimizeHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewsPicture.MouseEnter
         NewsPicture.Image = ImageResources.GetBitmap18()
     End Sub
 
-    Private Sub OnAlarmHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewsPicture.MouseLeave
+    Private Sub OnMinimizeHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewsPicture.MouseLeave
         NewsPicture.Image = ImageResources.GetBitmap17()
     End Sub
 
@@ -274,28 +274,28 @@ Partial Public Class MainClass
         MySound.Show()
     End Sub
 
-    Private Sub OnMuteHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClosePicture.MouseEnter
+    Private Sub OnAlarmSettingsHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClosePicture.MouseEnter
         ClosePicture.Image = ImageResources.GetBitmap33()
     End Sub
 
-    Private Sub OnMuteHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClosePicture.MouseLeave
+    Private Sub OnAlarmSettingsHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClosePicture.MouseLeave
         ClosePicture.Image = ImageResources.GetBitmap32()
     End Sub
 
-    Private Sub OnAlarmPanelOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinimizePicture.Click
+    Private Sub OnFilterPanelOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinimizePicture.Click
         ChartPanel.Visible = True
         _filterSettings.SaveState()
     End Sub
 
-    Private Sub OnRefreshHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePicture.MouseEnter
+    Private Sub OnFilterHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePicture.MouseEnter
         MinimizePicture.Image = ImageResources.GetBitmap29()
     End Sub
 
-    Private Sub OnRefreshHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePicture.MouseLeave
+    Private Sub OnFilterHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePicture.MouseLeave
         MinimizePicture.Image = ImageResources.GetBitmap28()
     End Sub
 
-    Private Sub OnAlarmPanelCloseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusLabel.Click
+    Private Sub OnFilterPanelCloseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusLabel.Click
         ChartPanel.Visible = False
         ' Closing restores the state saved when the panel opened. The reload button hides the
         ' panel without this step.
@@ -306,16 +306,16 @@ Partial Public Class MainClass
         ReturnToHomeWindow()
     End Sub
     Private Sub ReturnToHomeWindow()
-        HideSidePanel()
+        HideLowerPanel()
         Hide()
         ' Hidden rather than closed, so this instance and its grids are kept for when it is shown
         ' again.
         My.Forms.FXNewsSites.Show()
     End Sub
-    Private Sub OnNextHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsPicture.MouseEnter
+    Private Sub OnSettingsHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsPicture.MouseEnter
         SettingsPicture.Image = ImageResources.GetBitmap35()
     End Sub
-    Private Sub OnNextHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsPicture.MouseLeave
+    Private Sub OnSettingsHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles SettingsPicture.MouseLeave
         SettingsPicture.Image = ImageResources.GetBitmap34()
     End Sub
     Private Sub OnAboutClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitlePicture.Click
@@ -332,7 +332,7 @@ Partial Public Class MainClass
 
 #Region "Menu Item Events"
     ' candle
-    Private Sub SubmitFeedback()
+    Private Sub SendAlertMail()
         Try
             ' Sends row 0 of NewsGrid as column 2 and column 1 on separate lines, and
             ' fails into the catch when the grid is empty.
@@ -350,39 +350,39 @@ Partial Public Class MainClass
 
 #End Region
 #Region "menu item events"
-    Private Sub OnAlarmCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SummaryCheck.Click
+    Private Sub OnAllCurrenciesCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SummaryCheck.Click
         If SummaryCheck.Checked Then
             _filterSettings.CheckAllCurrencies()
         Else
             _filterSettings.UncheckAllCurrencies()
         End If
     End Sub
-    Private Sub OnTopicCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrencyUsdCheck.Click, CurrencyEurCheck.Click, CurrencyGbpCheck.Click, CurrencyJpyCheck.Click, CurrencyChfCheck.Click, CurrencyAudCheck.Click, CurrencyCadCheck.Click, CurrencyNzdCheck.Click, CurrencySekCheck.Click
-        Dim myMenuItem As CheckBox = CType(sender, CheckBox)
+    Private Sub OnCurrencyCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrencyUsdCheck.Click, CurrencyEurCheck.Click, CurrencyGbpCheck.Click, CurrencyJpyCheck.Click, CurrencyChfCheck.Click, CurrencyAudCheck.Click, CurrencyCadCheck.Click, CurrencyNzdCheck.Click, CurrencySekCheck.Click
+        Dim filterCheck As CheckBox = CType(sender, CheckBox)
         ' The control name minus its first six characters is the key passed on. A name of exactly
         ' six characters gives an empty key, and a shorter one throws.
-        Dim menuItemName As String = myMenuItem.Name.Substring(6)
-        _filterSettings.SetCurrencyChecked(menuItemName, myMenuItem.Checked)
+        Dim filterKey As String = filterCheck.Name.Substring(6)
+        _filterSettings.SetCurrencyChecked(filterKey, filterCheck.Checked)
     End Sub
 
-    Private Sub OnNotificationCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoRefreshCheck.Click
+    Private Sub OnAllImpactsCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoRefreshCheck.Click
         If AutoRefreshCheck.Checked Then
             _filterSettings.CheckAllImpacts()
         Else
             _filterSettings.UncheckAllImpacts()
         End If
     End Sub
-    Private Sub OnSourceCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImpactHighCheck.Click, ImpactMediumCheck.Click, ImpactLowCheck.Click, ImpactHolidayCheck.Click
-        Dim myMenuItem As CheckBox = CType(sender, CheckBox)
-        Dim menuItemName As String = myMenuItem.Name.Substring(6)
-        _filterSettings.SetImpactChecked(menuItemName, myMenuItem.Checked)
+    Private Sub OnImpactCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImpactHighCheck.Click, ImpactMediumCheck.Click, ImpactLowCheck.Click, ImpactHolidayCheck.Click
+        Dim filterCheck As CheckBox = CType(sender, CheckBox)
+        Dim filterKey As String = filterCheck.Name.Substring(6)
+        _filterSettings.SetImpactChecked(filterKey, filterCheck.Checked)
     End Sub
-    Private Sub OnReloadClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitButton.Click
+    Private Sub OnFilterApplyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitButton.Click
         LoadAndDisplayData()
         _filterSettings.RestoreSettings()
         ChartPanel.Visible = False
     End Sub
-    Private Sub OnViewReportClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosePicture.Click
+    Private Sub OnAlarmSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosePicture.Click
         Try
             My.Forms.SoundSettings.Show()
         Catch ex As Exception
@@ -391,11 +391,11 @@ Partial Public Class MainClass
     End Sub
 #End Region
 
-    Private Sub OnPrevImageHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles FooterPicture.MouseEnter
+    Private Sub OnHomeHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles FooterPicture.MouseEnter
         FooterPicture.Image = ImageResources.GetBitmap13()
     End Sub
 
-    Private Sub OnPrevImageHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FooterPicture.MouseLeave
+    Private Sub OnHomeHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FooterPicture.MouseLeave
         FooterPicture.Image = ImageResources.GetBitmap14()
     End Sub
     Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalendarPicture.Click
@@ -552,7 +552,7 @@ Partial Public Class MainClass
         End If
     End Sub
 #End Region
-    Private Sub OnRowsRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
+    Private Sub OnMarkerTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
         _soundAlertScheduler.UpdateMarker()
     End Sub
 End Class
