@@ -15,11 +15,11 @@ Partial Public Class MainClass
     Friend WithEvents FifthOptionRadio As RadioButton
     Friend WithEvents OptionsGroupBox As GroupBox
     Friend WithEvents SoundOptionRadio As RadioButton
-    Friend WithEvents CurrencyHelpPicture As PictureBox
+    Friend WithEvents SoundPicture As PictureBox
     Friend WithEvents RefreshIntervalCombo As ComboBox
-    Friend WithEvents ImpactHelpPicture As PictureBox
-    Friend WithEvents ApplyPicture As PictureBox
-    Friend WithEvents ClosePicture As PictureBox
+    Friend WithEvents DeleteEventPicture As PictureBox
+    Friend WithEvents RefreshPicture As PictureBox
+    Friend WithEvents AlarmSettingsPicture As PictureBox
     Friend WithEvents NewsWebBrowser As WebBrowser
     Friend WithEvents ChartPanel As Panel
     Friend WithEvents CurrencyEurCheck As CheckBox
@@ -61,14 +61,14 @@ Partial Public Class MainClass
     Friend WithEvents BannerPicture As PictureBox
     Friend WithEvents BlinkTimer As System.Windows.Forms.Timer
     Friend WithEvents BottomBorderPicture As PictureBox
-    Friend WithEvents CalendarPicture As PictureBox
+    Friend WithEvents ExitPicture As PictureBox
     Friend WithEvents ClearButton As Button
     Friend WithEvents ClockBackPicture As PictureBox
     Friend WithEvents ClockLabel As Label
     Friend WithEvents DelayTimer As System.Windows.Forms.Timer
     Friend WithEvents FirstCaptionLabel As Label
     Friend WithEvents FirstValueLabel As Label
-    Friend WithEvents FooterPicture As PictureBox
+    Friend WithEvents HomePicture As PictureBox
     Friend WithEvents GoldLinePicture As PictureBox
     Friend WithEvents InfoPicture As PictureBox
     Friend WithEvents LeftBorderPicture As PictureBox
@@ -87,14 +87,14 @@ Partial Public Class MainClass
     Friend WithEvents LimeLinePicture As PictureBox
     Friend WithEvents MainGroupBox As GroupBox
     Friend WithEvents MainToolTip As ToolTip
-    Friend WithEvents MinimizePicture As PictureBox
+    Friend WithEvents FilterPanelPicture As PictureBox
     Friend WithEvents ModeCheck As CheckBox
     Friend WithEvents ModeFirstRadio As RadioButton
     Friend WithEvents ModeGroupBox As GroupBox
     Friend WithEvents ModeSecondRadio As RadioButton
     Friend WithEvents ModeThirdRadio As RadioButton
     Friend WithEvents NewsGrid As DataGridView
-    Friend WithEvents NewsPicture As PictureBox
+    Friend WithEvents MinimizePicture As PictureBox
     Friend WithEvents RightBorderPicture As PictureBox
     Friend WithEvents SecondCaptionLabel As Label
     Friend WithEvents SecondValueLabel As Label

@@ -160,7 +160,7 @@ Partial Public Class MainClass
             ' The positions and height must change together. The form grows from 436 to 668
             ' pixels, the splitter and border label move 232, and the grip and candle button move
             ' 234.
-            FooterPicture.Location = New Point(12, 590)
+            HomePicture.Location = New Point(12, 590)
             UpdatePicture.Location = New Point(806, 597)
             BottomBorderPicture.Location = New Point(0, 667)
             VersionLabel.Location = New Point(612, 648)
@@ -173,7 +173,7 @@ Partial Public Class MainClass
     Private Sub HideLowerPanel()
         LevelsGroupBox.Visible = False
         ' These must stay the exact reverse of the values set when the panel is shown.
-        FooterPicture.Location = New Point(12, 356)
+        HomePicture.Location = New Point(12, 356)
         UpdatePicture.Location = New Point(806, 363)
         BottomBorderPicture.Location = New Point(0, 435)
         VersionLabel.Location = New Point(612, 416)
@@ -232,24 +232,24 @@ Partial Public Class MainClass
         SaveSettingsAndClose()
     End Sub
 
-    Private Sub OnExitHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalendarPicture.MouseEnter
-        CalendarPicture.Image = ImageResources.GetBitmap16()
+    Private Sub OnExitHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitPicture.MouseEnter
+        ExitPicture.Image = ImageResources.GetBitmap16()
     End Sub
 
-    Private Sub OnExitHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CalendarPicture.MouseLeave
-        CalendarPicture.Image = ImageResources.GetBitmap15()
+    Private Sub OnExitHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitPicture.MouseLeave
+        ExitPicture.Image = ImageResources.GetBitmap15()
     End Sub
 
-    Private Sub OnMinimizeClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewsPicture.Click
+    Private Sub OnMinimizeClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePicture.Click
         WindowState = FormWindowState.Minimized
     End Sub
 
-    Private Sub OnMinimizeHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewsPicture.MouseEnter
-        NewsPicture.Image = ImageResources.GetBitmap18()
+    Private Sub OnMinimizeHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePicture.MouseEnter
+        MinimizePicture.Image = ImageResources.GetBitmap18()
     End Sub
 
-    Private Sub OnMinimizeHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewsPicture.MouseLeave
-        NewsPicture.Image = ImageResources.GetBitmap17()
+    Private Sub OnMinimizeHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePicture.MouseLeave
+        MinimizePicture.Image = ImageResources.GetBitmap17()
     End Sub
 
     Private Sub OnSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SettingsPicture.Click
@@ -258,15 +258,15 @@ Partial Public Class MainClass
     End Sub
 
 #Region "Wave and Alarm button events"
-    Private Sub OnSoundHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles CurrencyHelpPicture.MouseEnter
-        CurrencyHelpPicture.Image = ImageResources.GetBitmap31()
+    Private Sub OnSoundHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles SoundPicture.MouseEnter
+        SoundPicture.Image = ImageResources.GetBitmap31()
     End Sub
 
-    Private Sub OnSoundHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CurrencyHelpPicture.MouseLeave
-        CurrencyHelpPicture.Image = ImageResources.GetBitmap30()
+    Private Sub OnSoundHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles SoundPicture.MouseLeave
+        SoundPicture.Image = ImageResources.GetBitmap30()
     End Sub
 
-    Private Sub OnSoundClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrencyHelpPicture.Click
+    Private Sub OnSoundClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SoundPicture.Click
         ' Any sound still playing is stopped before the sound form opens.
         If _soundSettings.MediaPlayer.playState = WMPLib.WMPPlayState.wmppsPlaying Then _
             _soundSettings.StopUserSound()
@@ -274,25 +274,25 @@ Partial Public Class MainClass
         MySound.Show()
     End Sub
 
-    Private Sub OnAlarmSettingsHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClosePicture.MouseEnter
-        ClosePicture.Image = ImageResources.GetBitmap33()
+    Private Sub OnAlarmSettingsHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlarmSettingsPicture.MouseEnter
+        AlarmSettingsPicture.Image = ImageResources.GetBitmap33()
     End Sub
 
-    Private Sub OnAlarmSettingsHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClosePicture.MouseLeave
-        ClosePicture.Image = ImageResources.GetBitmap32()
+    Private Sub OnAlarmSettingsHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles AlarmSettingsPicture.MouseLeave
+        AlarmSettingsPicture.Image = ImageResources.GetBitmap32()
     End Sub
 
-    Private Sub OnFilterPanelOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MinimizePicture.Click
+    Private Sub OnFilterPanelOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterPanelPicture.Click
         ChartPanel.Visible = True
         _filterSettings.SaveState()
     End Sub
 
-    Private Sub OnFilterHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePicture.MouseEnter
-        MinimizePicture.Image = ImageResources.GetBitmap29()
+    Private Sub OnFilterHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles FilterPanelPicture.MouseEnter
+        FilterPanelPicture.Image = ImageResources.GetBitmap29()
     End Sub
 
-    Private Sub OnFilterHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizePicture.MouseLeave
-        MinimizePicture.Image = ImageResources.GetBitmap28()
+    Private Sub OnFilterHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FilterPanelPicture.MouseLeave
+        FilterPanelPicture.Image = ImageResources.GetBitmap28()
     End Sub
 
     Private Sub OnFilterPanelCloseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusLabel.Click
@@ -302,7 +302,7 @@ Partial Public Class MainClass
         _filterSettings.LoadSavedState()
     End Sub
 #End Region
-    Private Sub OnHomeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FooterPicture.Click
+    Private Sub OnHomeClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HomePicture.Click
         ReturnToHomeWindow()
     End Sub
     Private Sub ReturnToHomeWindow()
@@ -382,7 +382,7 @@ Partial Public Class MainClass
         _filterSettings.RestoreSettings()
         ChartPanel.Visible = False
     End Sub
-    Private Sub OnAlarmSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClosePicture.Click
+    Private Sub OnAlarmSettingsClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlarmSettingsPicture.Click
         Try
             My.Forms.SoundSettings.Show()
         Catch ex As Exception
@@ -391,14 +391,14 @@ Partial Public Class MainClass
     End Sub
 #End Region
 
-    Private Sub OnHomeHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles FooterPicture.MouseEnter
-        FooterPicture.Image = ImageResources.GetBitmap13()
+    Private Sub OnHomeHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles HomePicture.MouseEnter
+        HomePicture.Image = ImageResources.GetBitmap13()
     End Sub
 
-    Private Sub OnHomeHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FooterPicture.MouseLeave
-        FooterPicture.Image = ImageResources.GetBitmap14()
+    Private Sub OnHomeHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles HomePicture.MouseLeave
+        HomePicture.Image = ImageResources.GetBitmap14()
     End Sub
-    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CalendarPicture.Click
+    Private Sub OnExitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitPicture.Click
         SaveSettingsAndClose()
     End Sub
     Private Sub SaveSettingsAndClose()
@@ -522,16 +522,16 @@ Partial Public Class MainClass
     End Sub
 
     ' remove row item in data grid view
-    Private Sub OnRemoveEventClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImpactHelpPicture.Click
+    Private Sub OnRemoveEventClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteEventPicture.Click
         RemoveEvent()
     End Sub
-    Private Sub OnDeleteHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImpactHelpPicture.MouseEnter
-        ImpactHelpPicture.Image = ImageResources.GetBitmap08()
+    Private Sub OnDeleteHoverEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteEventPicture.MouseEnter
+        DeleteEventPicture.Image = ImageResources.GetBitmap08()
     End Sub
-    Private Sub OnDeleteHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImpactHelpPicture.MouseLeave
-        ImpactHelpPicture.Image = ImageResources.GetBitmap07()
+    Private Sub OnDeleteHoverLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteEventPicture.MouseLeave
+        DeleteEventPicture.Image = ImageResources.GetBitmap07()
     End Sub
-    Private Sub OnRefreshDataClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyPicture.Click
+    Private Sub OnRefreshDataClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshPicture.Click
         LoadAndDisplayData()
     End Sub
 #End Region

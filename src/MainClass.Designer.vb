@@ -45,7 +45,7 @@ Partial Class MainClass
         Me.FifthOptionRadio = New System.Windows.Forms.RadioButton
         Me.ThirdOptionRadio = New System.Windows.Forms.RadioButton
         Me.FourthOptionRadio = New System.Windows.Forms.RadioButton
-        Me.ImpactHelpPicture = New System.Windows.Forms.PictureBox
+        Me.DeleteEventPicture = New System.Windows.Forms.PictureBox
         Me.VolumeSlider = New XComponent.SliderBar.MACTrackBar
         Me.SettingsCheck = New System.Windows.Forms.CheckBox
         Me.SliderValueLabel = New System.Windows.Forms.Label
@@ -53,7 +53,7 @@ Partial Class MainClass
         Me.CountLabel = New System.Windows.Forms.Label
         Me.RefreshIntervalCombo = New System.Windows.Forms.ComboBox
         Me.MainGroupBox = New System.Windows.Forms.GroupBox
-        Me.ApplyPicture = New System.Windows.Forms.PictureBox
+        Me.RefreshPicture = New System.Windows.Forms.PictureBox
         Me.ModeGroupBox = New System.Windows.Forms.GroupBox
         Me.ModeCheck = New System.Windows.Forms.CheckBox
         Me.ModeThirdRadio = New System.Windows.Forms.RadioButton
@@ -70,15 +70,15 @@ Partial Class MainClass
         Me.SubmitButton = New System.Windows.Forms.Button
         Me.StatusLabel = New System.Windows.Forms.Label
         Me.SettingsPicture = New System.Windows.Forms.PictureBox
-        Me.MinimizePicture = New System.Windows.Forms.PictureBox
-        Me.ClosePicture = New System.Windows.Forms.PictureBox
-        Me.CurrencyHelpPicture = New System.Windows.Forms.PictureBox
+        Me.FilterPanelPicture = New System.Windows.Forms.PictureBox
+        Me.AlarmSettingsPicture = New System.Windows.Forms.PictureBox
+        Me.SoundPicture = New System.Windows.Forms.PictureBox
         Me.BannerPicture = New System.Windows.Forms.PictureBox
         Me.TitlePicture = New System.Windows.Forms.PictureBox
-        Me.NewsPicture = New System.Windows.Forms.PictureBox
-        Me.CalendarPicture = New System.Windows.Forms.PictureBox
+        Me.MinimizePicture = New System.Windows.Forms.PictureBox
+        Me.ExitPicture = New System.Windows.Forms.PictureBox
         Me.SeparatorPicture = New System.Windows.Forms.PictureBox
-        Me.FooterPicture = New System.Windows.Forms.PictureBox
+        Me.HomePicture = New System.Windows.Forms.PictureBox
         Me.UpdatePicture = New System.Windows.Forms.PictureBox
         Me.LogoPicture = New System.Windows.Forms.PictureBox
         Me.HeaderPicture = New System.Windows.Forms.PictureBox
@@ -123,24 +123,24 @@ Partial Class MainClass
         CType(Me.LegendFirstBox, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SettingsGroupBox.SuspendLayout()
         Me.OptionsGroupBox.SuspendLayout()
-        CType(Me.ImpactHelpPicture, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DeleteEventPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.MainGroupBox.SuspendLayout()
-        CType(Me.ApplyPicture, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RefreshPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ModeGroupBox.SuspendLayout()
         Me.AlarmGroupBox.SuspendLayout()
         CType(Me.AlarmDotPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.AlarmBackPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.NewsGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SettingsPicture, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.MinimizePicture, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ClosePicture, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.CurrencyHelpPicture, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FilterPanelPicture, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.AlarmSettingsPicture, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SoundPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BannerPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.TitlePicture, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.NewsPicture, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.CalendarPicture, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.MinimizePicture, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ExitPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SeparatorPicture, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.FooterPicture, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HomePicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.UpdatePicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LogoPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.HeaderPicture, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -446,7 +446,7 @@ Partial Class MainClass
         'SettingsGroupBox
         '
         Me.SettingsGroupBox.Controls.Add(Me.OptionsGroupBox)
-        Me.SettingsGroupBox.Controls.Add(Me.ImpactHelpPicture)
+        Me.SettingsGroupBox.Controls.Add(Me.DeleteEventPicture)
         Me.SettingsGroupBox.Controls.Add(Me.VolumeSlider)
         Me.SettingsGroupBox.Controls.Add(Me.SettingsCheck)
         Me.SettingsGroupBox.Controls.Add(Me.SliderValueLabel)
@@ -559,17 +559,17 @@ Partial Class MainClass
         Me.FourthOptionRadio.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.FourthOptionRadio.UseVisualStyleBackColor = True
         '
-        'ImpactHelpPicture
+        'DeleteEventPicture
         '
-        Me.ImpactHelpPicture.BackColor = System.Drawing.Color.Transparent
-        Me.ImpactHelpPicture.BackgroundImage = ImageResources.GetBitmap07()
-        Me.ImpactHelpPicture.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ImpactHelpPicture.Location = New System.Drawing.Point(399, 11)
-        Me.ImpactHelpPicture.Name = StringTable.ft(1812501200)
-        Me.ImpactHelpPicture.Size = New System.Drawing.Size(77, 48)
-        Me.ImpactHelpPicture.TabIndex = 44
-        Me.ImpactHelpPicture.TabStop = False
-        Me.MainToolTip.SetToolTip(Me.ImpactHelpPicture, StringTable.ft(1812501240))
+        Me.DeleteEventPicture.BackColor = System.Drawing.Color.Transparent
+        Me.DeleteEventPicture.BackgroundImage = ImageResources.GetBitmap07()
+        Me.DeleteEventPicture.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.DeleteEventPicture.Location = New System.Drawing.Point(399, 11)
+        Me.DeleteEventPicture.Name = StringTable.ft(1812501200)
+        Me.DeleteEventPicture.Size = New System.Drawing.Size(77, 48)
+        Me.DeleteEventPicture.TabIndex = 44
+        Me.DeleteEventPicture.TabStop = False
+        Me.MainToolTip.SetToolTip(Me.DeleteEventPicture, StringTable.ft(1812501240))
         '
         'VolumeSlider
         '
@@ -669,7 +669,7 @@ Partial Class MainClass
         '
         'MainGroupBox
         '
-        Me.MainGroupBox.Controls.Add(Me.ApplyPicture)
+        Me.MainGroupBox.Controls.Add(Me.RefreshPicture)
         Me.MainGroupBox.Controls.Add(Me.ModeGroupBox)
         Me.MainGroupBox.Controls.Add(Me.ToolButton)
         Me.MainGroupBox.Controls.Add(Me.AlarmGroupBox)
@@ -684,16 +684,16 @@ Partial Class MainClass
         Me.MainGroupBox.TabStop = False
         Me.MainGroupBox.Text = StringTable.ft(1812501352)
         '
-        'ApplyPicture
+        'RefreshPicture
         '
-        Me.ApplyPicture.BackgroundImage = ImageResources.GetBitmap24()
-        Me.ApplyPicture.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ApplyPicture.Location = New System.Drawing.Point(10, 2)
-        Me.ApplyPicture.Name = StringTable.ft(1812501266)
-        Me.ApplyPicture.Size = New System.Drawing.Size(16, 16)
-        Me.ApplyPicture.TabIndex = 43
-        Me.ApplyPicture.TabStop = False
-        Me.MainToolTip.SetToolTip(Me.ApplyPicture, StringTable.ft(1812501308))
+        Me.RefreshPicture.BackgroundImage = ImageResources.GetBitmap24()
+        Me.RefreshPicture.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.RefreshPicture.Location = New System.Drawing.Point(10, 2)
+        Me.RefreshPicture.Name = StringTable.ft(1812501266)
+        Me.RefreshPicture.Size = New System.Drawing.Size(16, 16)
+        Me.RefreshPicture.TabIndex = 43
+        Me.RefreshPicture.TabStop = False
+        Me.MainToolTip.SetToolTip(Me.RefreshPicture, StringTable.ft(1812501308))
         '
         'ModeGroupBox
         '
@@ -911,44 +911,44 @@ Partial Class MainClass
         Me.SettingsPicture.TabStop = False
         Me.MainToolTip.SetToolTip(Me.SettingsPicture, StringTable.ft(1812502231))
         '
-        'MinimizePicture
+        'FilterPanelPicture
         '
-        Me.MinimizePicture.BackColor = System.Drawing.SystemColors.InfoText
-        Me.MinimizePicture.BackgroundImage = ImageResources.GetBitmap38()
-        Me.MinimizePicture.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.MinimizePicture.Image = ImageResources.GetBitmap28()
-        Me.MinimizePicture.Location = New System.Drawing.Point(770, 1)
-        Me.MinimizePicture.Name = StringTable.ft(1812502212)
-        Me.MinimizePicture.Size = New System.Drawing.Size(20, 20)
-        Me.MinimizePicture.TabIndex = 46
-        Me.MinimizePicture.TabStop = False
-        Me.MainToolTip.SetToolTip(Me.MinimizePicture, StringTable.ft(1812502241))
+        Me.FilterPanelPicture.BackColor = System.Drawing.SystemColors.InfoText
+        Me.FilterPanelPicture.BackgroundImage = ImageResources.GetBitmap38()
+        Me.FilterPanelPicture.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.FilterPanelPicture.Image = ImageResources.GetBitmap28()
+        Me.FilterPanelPicture.Location = New System.Drawing.Point(770, 1)
+        Me.FilterPanelPicture.Name = StringTable.ft(1812502212)
+        Me.FilterPanelPicture.Size = New System.Drawing.Size(20, 20)
+        Me.FilterPanelPicture.TabIndex = 46
+        Me.FilterPanelPicture.TabStop = False
+        Me.MainToolTip.SetToolTip(Me.FilterPanelPicture, StringTable.ft(1812502241))
         '
-        'ClosePicture
+        'AlarmSettingsPicture
         '
-        Me.ClosePicture.BackColor = System.Drawing.SystemColors.InfoText
-        Me.ClosePicture.BackgroundImage = ImageResources.GetBitmap38()
-        Me.ClosePicture.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ClosePicture.Image = ImageResources.GetBitmap32()
-        Me.ClosePicture.Location = New System.Drawing.Point(720, 1)
-        Me.ClosePicture.Name = StringTable.ft(1812502174)
-        Me.ClosePicture.Size = New System.Drawing.Size(20, 20)
-        Me.ClosePicture.TabIndex = 42
-        Me.ClosePicture.TabStop = False
-        Me.MainToolTip.SetToolTip(Me.ClosePicture, StringTable.ft(1812502205))
+        Me.AlarmSettingsPicture.BackColor = System.Drawing.SystemColors.InfoText
+        Me.AlarmSettingsPicture.BackgroundImage = ImageResources.GetBitmap38()
+        Me.AlarmSettingsPicture.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.AlarmSettingsPicture.Image = ImageResources.GetBitmap32()
+        Me.AlarmSettingsPicture.Location = New System.Drawing.Point(720, 1)
+        Me.AlarmSettingsPicture.Name = StringTable.ft(1812502174)
+        Me.AlarmSettingsPicture.Size = New System.Drawing.Size(20, 20)
+        Me.AlarmSettingsPicture.TabIndex = 42
+        Me.AlarmSettingsPicture.TabStop = False
+        Me.MainToolTip.SetToolTip(Me.AlarmSettingsPicture, StringTable.ft(1812502205))
         '
-        'CurrencyHelpPicture
+        'SoundPicture
         '
-        Me.CurrencyHelpPicture.BackColor = System.Drawing.SystemColors.InfoText
-        Me.CurrencyHelpPicture.BackgroundImage = ImageResources.GetBitmap38()
-        Me.CurrencyHelpPicture.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.CurrencyHelpPicture.Image = ImageResources.GetBitmap30()
-        Me.CurrencyHelpPicture.Location = New System.Drawing.Point(746, 1)
-        Me.CurrencyHelpPicture.Name = StringTable.ft(1812502186)
-        Me.CurrencyHelpPicture.Size = New System.Drawing.Size(20, 20)
-        Me.CurrencyHelpPicture.TabIndex = 40
-        Me.CurrencyHelpPicture.TabStop = False
-        Me.MainToolTip.SetToolTip(Me.CurrencyHelpPicture, StringTable.ft(1812502100))
+        Me.SoundPicture.BackColor = System.Drawing.SystemColors.InfoText
+        Me.SoundPicture.BackgroundImage = ImageResources.GetBitmap38()
+        Me.SoundPicture.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.SoundPicture.Image = ImageResources.GetBitmap30()
+        Me.SoundPicture.Location = New System.Drawing.Point(746, 1)
+        Me.SoundPicture.Name = StringTable.ft(1812502186)
+        Me.SoundPicture.Size = New System.Drawing.Size(20, 20)
+        Me.SoundPicture.TabIndex = 40
+        Me.SoundPicture.TabStop = False
+        Me.MainToolTip.SetToolTip(Me.SoundPicture, StringTable.ft(1812502100))
         '
         'BannerPicture
         '
@@ -972,31 +972,31 @@ Partial Class MainClass
         Me.TitlePicture.TabStop = False
         Me.MainToolTip.SetToolTip(Me.TitlePicture, StringTable.ft(1812502028))
         '
-        'NewsPicture
+        'MinimizePicture
         '
-        Me.NewsPicture.BackColor = System.Drawing.SystemColors.InfoText
-        Me.NewsPicture.BackgroundImage = ImageResources.GetBitmap38()
-        Me.NewsPicture.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.NewsPicture.Image = ImageResources.GetBitmap17()
-        Me.NewsPicture.Location = New System.Drawing.Point(812, 1)
-        Me.NewsPicture.Name = StringTable.ft(1812502056)
-        Me.NewsPicture.Size = New System.Drawing.Size(20, 20)
-        Me.NewsPicture.TabIndex = 29
-        Me.NewsPicture.TabStop = False
-        Me.MainToolTip.SetToolTip(Me.NewsPicture, StringTable.ft(1812502482))
+        Me.MinimizePicture.BackColor = System.Drawing.SystemColors.InfoText
+        Me.MinimizePicture.BackgroundImage = ImageResources.GetBitmap38()
+        Me.MinimizePicture.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MinimizePicture.Image = ImageResources.GetBitmap17()
+        Me.MinimizePicture.Location = New System.Drawing.Point(812, 1)
+        Me.MinimizePicture.Name = StringTable.ft(1812502056)
+        Me.MinimizePicture.Size = New System.Drawing.Size(20, 20)
+        Me.MinimizePicture.TabIndex = 29
+        Me.MinimizePicture.TabStop = False
+        Me.MainToolTip.SetToolTip(Me.MinimizePicture, StringTable.ft(1812502482))
         '
-        'CalendarPicture
+        'ExitPicture
         '
-        Me.CalendarPicture.BackColor = System.Drawing.SystemColors.InfoText
-        Me.CalendarPicture.BackgroundImage = ImageResources.GetBitmap38()
-        Me.CalendarPicture.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.CalendarPicture.Image = ImageResources.GetBitmap15()
-        Me.CalendarPicture.Location = New System.Drawing.Point(836, 1)
-        Me.CalendarPicture.Name = StringTable.ft(1812502465)
-        Me.CalendarPicture.Size = New System.Drawing.Size(20, 20)
-        Me.CalendarPicture.TabIndex = 28
-        Me.CalendarPicture.TabStop = False
-        Me.MainToolTip.SetToolTip(Me.CalendarPicture, StringTable.ft(1812502519))
+        Me.ExitPicture.BackColor = System.Drawing.SystemColors.InfoText
+        Me.ExitPicture.BackgroundImage = ImageResources.GetBitmap38()
+        Me.ExitPicture.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ExitPicture.Image = ImageResources.GetBitmap15()
+        Me.ExitPicture.Location = New System.Drawing.Point(836, 1)
+        Me.ExitPicture.Name = StringTable.ft(1812502465)
+        Me.ExitPicture.Size = New System.Drawing.Size(20, 20)
+        Me.ExitPicture.TabIndex = 28
+        Me.ExitPicture.TabStop = False
+        Me.MainToolTip.SetToolTip(Me.ExitPicture, StringTable.ft(1812502519))
         '
         'SeparatorPicture
         '
@@ -1010,16 +1010,16 @@ Partial Class MainClass
         Me.SeparatorPicture.TabStop = False
         Me.MainToolTip.SetToolTip(Me.SeparatorPicture, StringTable.ft(1812502423))
         '
-        'FooterPicture
+        'HomePicture
         '
-        Me.FooterPicture.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.FooterPicture.Image = ImageResources.GetBitmap14()
-        Me.FooterPicture.Location = New System.Drawing.Point(12, 590)
-        Me.FooterPicture.Name = StringTable.ft(1812502463)
-        Me.FooterPicture.Size = New System.Drawing.Size(788, 64)
-        Me.FooterPicture.TabIndex = 26
-        Me.FooterPicture.TabStop = False
-        Me.MainToolTip.SetToolTip(Me.FooterPicture, StringTable.ft(1812499204))
+        Me.HomePicture.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.HomePicture.Image = ImageResources.GetBitmap14()
+        Me.HomePicture.Location = New System.Drawing.Point(12, 590)
+        Me.HomePicture.Name = StringTable.ft(1812502463)
+        Me.HomePicture.Size = New System.Drawing.Size(788, 64)
+        Me.HomePicture.TabIndex = 26
+        Me.HomePicture.TabStop = False
+        Me.MainToolTip.SetToolTip(Me.HomePicture, StringTable.ft(1812499204))
         '
         'UpdatePicture
         '
@@ -1454,14 +1454,14 @@ Partial Class MainClass
         Me.Controls.Add(Me.LogoPicture)
         Me.Controls.Add(Me.SettingsPicture)
         Me.Controls.Add(Me.RefreshIntervalCombo)
-        Me.Controls.Add(Me.MinimizePicture)
+        Me.Controls.Add(Me.FilterPanelPicture)
         Me.Controls.Add(Me.NewsWebBrowser)
-        Me.Controls.Add(Me.ClosePicture)
-        Me.Controls.Add(Me.CurrencyHelpPicture)
+        Me.Controls.Add(Me.AlarmSettingsPicture)
+        Me.Controls.Add(Me.SoundPicture)
         Me.Controls.Add(Me.BannerPicture)
         Me.Controls.Add(Me.TitlePicture)
-        Me.Controls.Add(Me.NewsPicture)
-        Me.Controls.Add(Me.CalendarPicture)
+        Me.Controls.Add(Me.MinimizePicture)
+        Me.Controls.Add(Me.ExitPicture)
         Me.Controls.Add(Me.TopBarPicture)
         Me.Controls.Add(Me.SeparatorPicture)
         Me.Controls.Add(Me.LeftBorderPicture)
@@ -1469,7 +1469,7 @@ Partial Class MainClass
         Me.Controls.Add(Me.BottomBorderPicture)
         Me.Controls.Add(Me.VersionLabel)
         Me.Controls.Add(Me.TopBorderPicture)
-        Me.Controls.Add(Me.FooterPicture)
+        Me.Controls.Add(Me.HomePicture)
         Me.Controls.Add(Me.UpdatePicture)
         Me.Controls.Add(Me.MainGroupBox)
         Me.Controls.Add(Me.LevelsGroupBox)
@@ -1493,9 +1493,9 @@ Partial Class MainClass
         Me.SettingsGroupBox.PerformLayout()
         Me.OptionsGroupBox.ResumeLayout(False)
         Me.OptionsGroupBox.PerformLayout()
-        CType(Me.ImpactHelpPicture, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DeleteEventPicture, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MainGroupBox.ResumeLayout(False)
-        CType(Me.ApplyPicture, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RefreshPicture, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ModeGroupBox.ResumeLayout(False)
         Me.ModeGroupBox.PerformLayout()
         Me.AlarmGroupBox.ResumeLayout(False)
@@ -1504,15 +1504,15 @@ Partial Class MainClass
         CType(Me.AlarmBackPicture, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NewsGrid, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SettingsPicture, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.MinimizePicture, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.ClosePicture, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.CurrencyHelpPicture, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FilterPanelPicture, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.AlarmSettingsPicture, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SoundPicture, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BannerPicture, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TitlePicture, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.NewsPicture, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.CalendarPicture, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.MinimizePicture, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ExitPicture, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SeparatorPicture, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.FooterPicture, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.HomePicture, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.UpdatePicture, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LogoPicture, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HeaderPicture, System.ComponentModel.ISupportInitialize).EndInit()

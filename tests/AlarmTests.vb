@@ -168,7 +168,7 @@ Public Class AlarmTests
     End Sub
 
     Private Shared Function OpenSoundSettings(ByVal main As MainClass) As SoundSettings
-        Click(main.CurrencyHelpPicture)
+        Click(main.SoundPicture)
         Dim sounds As SoundSettings = Application.OpenForms.OfType(Of SoundSettings)().Last()
         Raise(sounds, "OnActivated")
         Return sounds

@@ -83,7 +83,7 @@ Public Class CalendarTests
                  Dim main As MainClass = StartInZone()
                  Assert.Equal(1, main.NewsGrid.RowCount)
                  WriteWeek()
-                 Click(main.ApplyPicture)
+                 Click(main.RefreshPicture)
                  Assert.Equal(6, main.LevelsGrid.RowCount)
                  Assert.Equal(3, main.NewsGrid.RowCount)
              End Sub)
@@ -95,7 +95,7 @@ Public Class CalendarTests
         OnUi(Sub()
                  Dim main As MainClass = StartInZone()
                  main.NewsGrid.Rows(0).Selected = True
-                 Click(main.ImpactHelpPicture)
+                 Click(main.DeleteEventPicture)
                  Assert.Equal(2, main.NewsGrid.RowCount)
                  Assert.Equal(1, main.GetNumberOfEventsAtSameTime)
                  Assert.Equal(Color.LawnGreen, main.NewsGrid.Rows(0).DefaultCellStyle.BackColor)

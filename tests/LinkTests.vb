@@ -102,7 +102,7 @@ Public Class LinkTests
         WriteFeed()
         ' A window manager iconifies a hidden window shown again unless it is activated.
         StartUnderWindowManager(Sub(main)
-                                    Click(main.FooterPicture)
+                                    Click(main.HomePicture)
                                     Assert.False(main.Visible)
                                     Dim sites As FXNewsSites = Forms.FXNewsSites
                                     Assert.Equal("http://www.forexfactory.com/news.php", Field(sites, "m_navigatedWebsite"))
@@ -116,7 +116,7 @@ Public Class LinkTests
                                     Pump(2000)
                                     Assert.True(main.Visible)
                                     Assert.Equal(FormWindowState.Normal, main.WindowState)
-                                    Click(main.FooterPicture)
+                                    Click(main.HomePicture)
                                     sites = Forms.FXNewsSites
                                     Assert.True(sites.Link06Button.Checked)
                                     Assert.Equal("http://desk.example/news", Field(sites, "m_navigatedWebsite"))
@@ -125,9 +125,9 @@ Public Class LinkTests
 
                                     sites.Close()
                                     Assert.True(main.Visible)
-                                    Click(main.CalendarPicture)
+                                    Click(main.ExitPicture)
                                     Settings.Reload()
-                                    Click(Launch().FooterPicture)
+                                    Click(Launch().HomePicture)
                                     sites = Forms.FXNewsSites
                                     Assert.True(sites.Link03Button.Checked)
                                     Assert.Equal(3, Settings.WebsiteRdBtnSetting)

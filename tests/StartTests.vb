@@ -25,7 +25,7 @@ Public Class StartTests
                  Dim moved As New Point(before.X + 15, before.Y + 7)
                  Assert.Equal(moved, main.Location)
 
-                 Click(main.CalendarPicture)
+                 Click(main.ExitPicture)
                  Assert.True(main.IsDisposed)
                  Settings.Reload()
                  Assert.Equal(moved, Settings.FormLocationSetting)
@@ -48,7 +48,7 @@ Public Class StartTests
     <Fact>
     Public Sub MinimizePictureMinimizes()
         StartUnderWindowManager(Sub(main)
-                                    Click(main.NewsPicture)
+                                    Click(main.MinimizePicture)
                                     Assert.True(WaitFor(Function() main.WindowState = FormWindowState.Minimized))
                                 End Sub)
     End Sub
@@ -72,15 +72,15 @@ Public Class StartTests
     Public Sub PicturesOpenTheirForms()
         OnUi(Sub()
                  Dim main As MainClass = Start()
-                 Click(main.CurrencyHelpPicture)
+                 Click(main.SoundPicture)
                  Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(form) TypeOf form Is SoundSettings AndAlso form.Visible)
-                 Click(main.ClosePicture)
+                 Click(main.AlarmSettingsPicture)
                  Assert.True(Forms.SoundSettings.Visible)
                  Click(main.TitlePicture)
                  Assert.True(Forms.UpdateForm.Visible)
                  ' The settings form stops in its constructor on the hidden time zone offsets.
                  Assert.Throws(Of InvalidCastException)(Sub() Click(main.SettingsPicture))
-                 Click(main.FooterPicture)
+                 Click(main.HomePicture)
                  Assert.True(Forms.FXNewsSites.Visible)
                  Assert.False(main.Visible)
              End Sub)
@@ -90,8 +90,8 @@ Public Class StartTests
     Public Sub HoverPicturesSwapTheirImages()
         OnUi(Sub()
                  Dim main As MainClass = Start()
-                 For Each picture As PictureBox In {main.CalendarPicture, main.NewsPicture, main.CurrencyHelpPicture, main.ClosePicture, _
-                                                    main.MinimizePicture, main.SettingsPicture, main.InfoPicture, main.FooterPicture, main.ImpactHelpPicture}
+                 For Each picture As PictureBox In {main.ExitPicture, main.MinimizePicture, main.SoundPicture, main.AlarmSettingsPicture, _
+                                                    main.FilterPanelPicture, main.SettingsPicture, main.InfoPicture, main.HomePicture, main.DeleteEventPicture}
                      Dim resting As Image = picture.Image
                      Raise(picture, "OnMouseEnter")
                      Dim hovered As Image = picture.Image
@@ -108,7 +108,7 @@ Public Class StartTests
     Public Sub FilterPanelOpensAndCloses()
         OnUi(Sub()
                  Dim main As MainClass = Start()
-                 Click(main.MinimizePicture)
+                 Click(main.FilterPanelPicture)
                  Assert.True(main.ChartPanel.Visible)
                  Click(main.StatusLabel)
                  Assert.False(main.ChartPanel.Visible)
