@@ -52,7 +52,7 @@ Partial Public Class MainClass
     Friend WithEvents LondonPicture As PictureBox
     Friend WithEvents AlertPicture As PictureBox
     Friend WithEvents AboutPicture As PictureBox
-    Friend WithEvents RefreshTimer As System.Windows.Forms.Timer
+    Friend WithEvents MarkerTimer As System.Windows.Forms.Timer
     Friend WithEvents AlarmBackPicture As PictureBox
     Friend WithEvents AlarmDigitLabel As Label
     Friend WithEvents AlarmDotPicture As PictureBox
@@ -65,7 +65,7 @@ Partial Public Class MainClass
     Friend WithEvents ClearButton As Button
     Friend WithEvents ClockBackPicture As PictureBox
     Friend WithEvents ClockLabel As Label
-    Friend WithEvents DelayTimer As System.Windows.Forms.Timer
+    Friend WithEvents BannerTimer As System.Windows.Forms.Timer
     Friend WithEvents FirstCaptionLabel As Label
     Friend WithEvents FirstValueLabel As Label
     Friend WithEvents HomePicture As PictureBox
@@ -109,7 +109,7 @@ Partial Public Class MainClass
     Friend WithEvents TopBarPicture As PictureBox
     Friend WithEvents TopBorderPicture As PictureBox
     Friend WithEvents UpdatePicture As PictureBox
-    Friend WithEvents UpdateTimer As System.Windows.Forms.Timer
+    Friend WithEvents AlarmTimer As System.Windows.Forms.Timer
     Friend WithEvents VersionLabel As Label
 
 #End Region
@@ -190,8 +190,8 @@ Partial Public Class MainClass
         LoadAndDisplayData()
         ShowSlideshowImage()
         CheckForUpdates()
-        UpdateTimer.Start()
-        RefreshTimer.Start()
+        AlarmTimer.Start()
+        MarkerTimer.Start()
         _formReady = True
     End Sub
 
@@ -273,7 +273,7 @@ Partial Public Class MainClass
     ''' is on, shows the minutes left to the next event, and within the lead time sounds the alarm and
     ''' mails the event.
     ''' </summary>
-    Public Sub TriggerAlarm() Handles UpdateTimer.Tick
+    Public Sub TriggerAlarm() Handles AlarmTimer.Tick
         Dim userNow As Date = DataStore.UserTime(Date.UtcNow)
         Dim thisMinute As Date = userNow.Date.AddMinutes(Math.Floor(userNow.TimeOfDay.TotalMinutes))
         Dim candleMinutes As Integer = My.Settings.CandleAlarmSetting

@@ -198,13 +198,13 @@ Partial Public Class MainClass
         If sTempImage IsNot Nothing Then
             BannerPicture.Image = _newsLoader.LogoImages(0)
             If _newsLoader.LastLogoIndex > 0 Then
-                DelayTimer.Enabled = True
+                BannerTimer.Enabled = True
             End If
             BannerPicture.Visible = True
         End If
     End Sub
 
-    Private Sub OnSlideshowTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DelayTimer.Tick
+    Private Sub OnSlideshowTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BannerTimer.Tick
         ' The index runs from 0 through LastLogoIndex inclusive. On the tick after that it is
         ' reset without changing the image, so wrapping takes one extra tick. With LastLogoIndex 2
         ' the ticks show 0, 1, 2, then pause, then 0.
@@ -454,7 +454,7 @@ Partial Public Class MainClass
             _alarmThresholdMinutes = My.Settings.UserAlarmTimeSetting
             ' AlarmRepeatSetting is in seconds and Interval is in milliseconds, so 30 gives 30000.
             ' An Interval below 1 throws and ends in the message below.
-            UpdateTimer.Interval = My.Settings.AlarmRepeatSetting * 1000
+            AlarmTimer.Interval = My.Settings.AlarmRepeatSetting * 1000
         Catch ex As Exception
             MsgBox("Error setting default alarm settings: " & ex.Message)
         End Try
@@ -552,7 +552,7 @@ Partial Public Class MainClass
         End If
     End Sub
 #End Region
-    Private Sub OnMarkerTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
+    Private Sub OnMarkerTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MarkerTimer.Tick
         _soundAlertScheduler.UpdateMarker()
     End Sub
 End Class

@@ -65,7 +65,7 @@ Partial Class MainClass
         Me.AlarmDotPicture = New System.Windows.Forms.PictureBox
         Me.AlarmBackPicture = New System.Windows.Forms.PictureBox
         Me.NewsGrid = New System.Windows.Forms.DataGridView
-        Me.UpdateTimer = New System.Windows.Forms.Timer(Me._components)
+        Me.AlarmTimer = New System.Windows.Forms.Timer(Me._components)
         Me.MainToolTip = New System.Windows.Forms.ToolTip(Me._components)
         Me.SubmitButton = New System.Windows.Forms.Button
         Me.StatusLabel = New System.Windows.Forms.Label
@@ -87,7 +87,7 @@ Partial Class MainClass
         Me.InfoPicture = New System.Windows.Forms.PictureBox
         Me.BlinkTimer = New System.Windows.Forms.Timer(Me._components)
         Me.VersionLabel = New System.Windows.Forms.Label
-        Me.DelayTimer = New System.Windows.Forms.Timer(Me._components)
+        Me.BannerTimer = New System.Windows.Forms.Timer(Me._components)
         Me.ChartPanel = New System.Windows.Forms.Panel
         Me.SummaryCheck = New System.Windows.Forms.CheckBox
         Me.ImpactLowCheck = New System.Windows.Forms.CheckBox
@@ -113,7 +113,7 @@ Partial Class MainClass
         Me.BottomBorderPicture = New System.Windows.Forms.PictureBox
         Me.TopBorderPicture = New System.Windows.Forms.PictureBox
         Me.AlertPicture = New System.Windows.Forms.PictureBox
-        Me.RefreshTimer = New System.Windows.Forms.Timer(Me._components)
+        Me.MarkerTimer = New System.Windows.Forms.Timer(Me._components)
         CType(Me.LevelsGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.LevelsGroupBox.SuspendLayout()
         Me.LegendGroupBox.SuspendLayout()
@@ -864,9 +864,9 @@ Partial Class MainClass
         Me.NewsGrid.Size = New System.Drawing.Size(832, 129)
         Me.NewsGrid.TabIndex = 12
         '
-        'UpdateTimer
+        'AlarmTimer
         '
-        Me.UpdateTimer.Interval = 5000
+        Me.AlarmTimer.Interval = 5000
         '
         'SubmitButton
         '
@@ -1100,9 +1100,9 @@ Partial Class MainClass
         Me.VersionLabel.TabIndex = 20
         Me.VersionLabel.Text = StringTable.ft(1812501650)
         '
-        'DelayTimer
+        'BannerTimer
         '
-        Me.DelayTimer.Interval = 5000
+        Me.BannerTimer.Interval = 5000
         '
         'ChartPanel
         '
@@ -1435,9 +1435,9 @@ Partial Class MainClass
         Me.AlertPicture.TabIndex = 53
         Me.AlertPicture.TabStop = False
         '
-        'RefreshTimer
+        'MarkerTimer
         '
-        Me.RefreshTimer.Interval = 60000
+        Me.MarkerTimer.Interval = 60000
         '
         'MainClass
         '

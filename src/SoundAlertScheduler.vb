@@ -101,9 +101,9 @@ Public NotInheritable Class SoundAlertScheduler
             Me._soundSettings.PlaySoundWithMediaPlayer(fullSoundPath, 100)
 
         Catch ex As Exception
-            ' A playback failure turns off My.Forms.MainClass.UpdateTimer before showing the
+            ' A playback failure turns off My.Forms.MainClass.AlarmTimer before showing the
             ' message.
-            My.Forms.MainClass.UpdateTimer.Enabled = False
+            My.Forms.MainClass.AlarmTimer.Enabled = False
             MsgBox(My.Resources.check_upcomingnews + ex.Message)
         End Try
     End Sub

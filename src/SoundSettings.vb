@@ -122,7 +122,7 @@ Public Class SoundSettings
             Me.MediaPlayer.URL = soundFileToPlay
         Catch ex As Exception
             ' A playback failure also leaves the reminder timer off.
-            My.Forms.MainClass.UpdateTimer.Enabled = False
+            My.Forms.MainClass.AlarmTimer.Enabled = False
             MsgBox("Can not play alarm sounds." & ex.Message)
         End Try
     End Sub
@@ -154,7 +154,7 @@ Public Class SoundSettings
                 isInited = True
                 ' The reminder timer stays off while this window is open. Both Apply and Close
                 ' turn it back on.
-                My.Forms.MainClass.UpdateTimer.Enabled = False
+                My.Forms.MainClass.AlarmTimer.Enabled = False
             End If
         Catch ex As Exception
             MsgBox("Initialising form error " & ex.Message)
@@ -304,8 +304,8 @@ Public Class SoundSettings
             My.Settings.ChosenDefaultSoundRdBtnSetting = radioButtonChosenDefault
             ' The setting is in seconds and the timer uses milliseconds, so 90 becomes 90000. The
             ' largest entry, 99999, becomes 99999000, which still fits in an Integer.
-            My.Forms.MainClass.UpdateTimer.Interval = alarmRepeat * 1000
-            My.Forms.MainClass.UpdateTimer.Enabled = True
+            My.Forms.MainClass.AlarmTimer.Interval = alarmRepeat * 1000
+            My.Forms.MainClass.AlarmTimer.Enabled = True
             My.Forms.MainClass.TriggerAlarm()
             Me.Close()
         Catch ex As Exception
@@ -324,7 +324,7 @@ Public Class SoundSettings
             ' Closing keeps none of the choices made here, although the timer is restarted with
             ' its old interval.
             My.Forms.MainClass.TriggerAlarm()
-            My.Forms.MainClass.UpdateTimer.Enabled = True
+            My.Forms.MainClass.AlarmTimer.Enabled = True
             Me.Close()
         Catch ex As Exception
             MsgBox("Closing form error ? " + ex.Message)

@@ -32,7 +32,7 @@ Public Class AlarmTests
                                                                 Settings.VolumeSetting = 35
                                                                 Settings.ChosenDefaultSoundRdBtnSetting = 3
                                                             End Sub)
-                 Raise(main.UpdateTimer, "OnTick")
+                 Raise(main.AlarmTimer, "OnTick")
                  Assert.Equal("3", main.AlarmDigitLabel.Text)
                  Assert.Empty(AxWindowsMediaPlayer.Played)
 
@@ -42,7 +42,7 @@ Public Class AlarmTests
                  Assert.EndsWith("space2.wav|35", AxWindowsMediaPlayer.Played(0))
 
                  main.SettingsCheck.Checked = True
-                 Raise(main.UpdateTimer, "OnTick")
+                 Raise(main.AlarmTimer, "OnTick")
                  Assert.Single(AxWindowsMediaPlayer.Played)
              End Sub)
     End Sub
@@ -91,24 +91,24 @@ Public Class AlarmTests
                  Dim main As MainClass = Start()
                  AxWindowsMediaPlayer.Played.Clear()
                  SetUserClock(New TimeSpan(12, 15, 20))
-                 Raise(main.UpdateTimer, "OnTick")
-                 Raise(main.UpdateTimer, "OnTick")
+                 Raise(main.AlarmTimer, "OnTick")
+                 Raise(main.AlarmTimer, "OnTick")
                  Assert.Single(AxWindowsMediaPlayer.Played)
 
                  SetUserClock(New TimeSpan(12, 16, 20))
-                 Raise(main.UpdateTimer, "OnTick")
+                 Raise(main.AlarmTimer, "OnTick")
                  SetUserClock(New TimeSpan(12, 30, 20))
                  main.ModeCheck.Checked = False
-                 Raise(main.UpdateTimer, "OnTick")
+                 Raise(main.AlarmTimer, "OnTick")
                  Assert.Single(AxWindowsMediaPlayer.Played)
 
                  main.ModeCheck.Checked = True
                  Click(main.ModeThirdRadio)
                  Assert.Equal(60, Settings.CandleAlarmSetting)
-                 Raise(main.UpdateTimer, "OnTick")
+                 Raise(main.AlarmTimer, "OnTick")
                  Assert.Single(AxWindowsMediaPlayer.Played)
                  SetUserClock(New TimeSpan(13, 0, 20))
-                 Raise(main.UpdateTimer, "OnTick")
+                 Raise(main.AlarmTimer, "OnTick")
                  Assert.Equal(2, AxWindowsMediaPlayer.Played.Count)
              End Sub)
     End Sub
@@ -121,14 +121,14 @@ Public Class AlarmTests
                  AxWindowsMediaPlayer.Played.Clear()
                  ' The marker reads the local clock less the user's zone as GMT; the bar starts at 22:00 GMT.
                  Settings.UserTimeZoneSetting = (Date.Now - Date.Today.AddHours(8).AddMinutes(2)).TotalHours
-                 Raise(main.RefreshTimer, "OnTick")
-                 Raise(main.RefreshTimer, "OnTick")
+                 Raise(main.MarkerTimer, "OnTick")
+                 Raise(main.MarkerTimer, "OnTick")
                  Assert.Equal(New Point(400, 4), main.AlertPicture.Location)
                  Assert.Single(AxWindowsMediaPlayer.Played)
                  Assert.EndsWith("default1.wav|100", AxWindowsMediaPlayer.Played(0))
 
                  Settings.UserTimeZoneSetting = (Date.Now - Date.Today.AddHours(14).AddMinutes(37)).TotalHours
-                 Raise(main.RefreshTimer, "OnTick")
+                 Raise(main.MarkerTimer, "OnTick")
                  Assert.Equal(New Point(466, 4), main.AlertPicture.Location)
                  Assert.Single(AxWindowsMediaPlayer.Played)
              End Sub)
@@ -141,7 +141,7 @@ Public Class AlarmTests
                  Dim main As MainClass = Start()
                  AxWindowsMediaPlayer.Played.Clear()
                  Dim sounds As SoundSettings = OpenSoundSettings(main)
-                 Assert.False(main.UpdateTimer.Enabled)
+                 Assert.False(main.AlarmTimer.Enabled)
                  Click(sounds.WahRadioOne)
                  Assert.EndsWith("wah1.wav|50", AxWindowsMediaPlayer.Played.Last())
                  sounds.VolumeSlider.Value = 80
@@ -154,8 +154,8 @@ Public Class AlarmTests
                  Assert.True(sounds.IsDisposed)
                  Assert.Equal({80, 90, 4}, {Settings.VolumeSetting, Settings.AlarmRepeatSetting, Settings.ChosenDefaultSoundRdBtnSetting})
                  Assert.Equal("/music/bell.mp3", Settings.UserSoundFileLocationSetting)
-                 Assert.Equal(90000, main.UpdateTimer.Interval)
-                 Assert.True(main.UpdateTimer.Enabled)
+                 Assert.Equal(90000, main.AlarmTimer.Interval)
+                 Assert.True(main.AlarmTimer.Enabled)
 
                  sounds = OpenSoundSettings(main)
                  Assert.Equal(80, sounds.VolumeSlider.Value)
@@ -163,7 +163,7 @@ Public Class AlarmTests
                  Click(sounds.CloseButton)
                  Assert.True(sounds.IsDisposed)
                  Assert.Equal(80, Settings.VolumeSetting)
-                 Assert.True(main.UpdateTimer.Enabled)
+                 Assert.True(main.AlarmTimer.Enabled)
              End Sub)
     End Sub
 

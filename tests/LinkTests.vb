@@ -64,13 +64,13 @@ Public Class LinkTests
         OnUi(Sub()
                  Dim main As MainClass = Start()
                  Assert.True(main.BannerPicture.Visible)
-                 Assert.True(main.DelayTimer.Enabled)
+                 Assert.True(main.BannerTimer.Enabled)
                  ' Before the first tick, after two, on the pause after the last banner, and after the next.
                  Dim expected As String() = {"http://banner-one.example/", "http://banner-two.example/", "http://banner-two.example/", "http://banner-one.example/"}
                  Dim clicks As Integer = 0
                  For Each ticks As Integer In {0, 2, 1, 1}
                      For tick As Integer = 1 To ticks
-                         Raise(main.DelayTimer, "OnTick")
+                         Raise(main.BannerTimer, "OnTick")
                      Next
                      Click(main.BannerPicture)
                      clicks += 1
@@ -89,7 +89,7 @@ Public Class LinkTests
             OnUi(Sub()
                      Dim main As MainClass = Start()
                      Assert.False(main.BannerPicture.Visible)
-                     Assert.False(main.DelayTimer.Enabled)
+                     Assert.False(main.BannerTimer.Enabled)
                      Assert.Empty(Messages)
                  End Sub)
         Finally

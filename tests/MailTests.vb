@@ -31,7 +31,7 @@ Public Class MailTests
                  Dim main As MainClass = StartBeforeTwoEvents()
                  main.SetUserEmail("trader@localhost,desk@localhost,risk@localhost")
                  main.SetUserAlarm(5)
-                 Raise(main.UpdateTimer, "OnTick")
+                 Raise(main.AlarmTimer, "OnTick")
                  Assert.Empty(Messages)
 
                  Dim mails As String() = Received().Except(before).ToArray()
