@@ -167,9 +167,9 @@ Public NotInheritable Class FilterSettings
             Next
             ' An empty list has no unchecked entry, so its summary box ends up checked.
             If hasUnchecked Then
-                My.Forms.MainClass.SummaryCheck.Checked = False
+                My.Forms.MainClass.CurrencySummaryCheck.Checked = False
             Else
-                My.Forms.MainClass.SummaryCheck.Checked = True
+                My.Forms.MainClass.CurrencySummaryCheck.Checked = True
             End If
         Catch ex As Exception
             MsgBox(StringTable.GetString(1812498349) & ex.Message)
@@ -292,9 +292,9 @@ Public NotInheritable Class FilterSettings
                 End If
             Next
             If hasUnchecked Then
-                My.Forms.MainClass.AutoRefreshCheck.Checked = False
+                My.Forms.MainClass.ImpactSummaryCheck.Checked = False
             Else
-                My.Forms.MainClass.AutoRefreshCheck.Checked = True
+                My.Forms.MainClass.ImpactSummaryCheck.Checked = True
             End If
         Catch ex As Exception
             MsgBox(StringTable.GetString(1812497422) & ex.Message)

@@ -27,7 +27,7 @@ Partial Public Class MainClass
     Friend WithEvents CurrencyChfCheck As CheckBox
     Friend WithEvents CurrencyJpyCheck As CheckBox
     Friend WithEvents CurrencyGbpCheck As CheckBox
-    Friend WithEvents SummaryCheck As CheckBox
+    Friend WithEvents CurrencySummaryCheck As CheckBox
     Friend WithEvents ReloadPicture As PictureBox
     Friend WithEvents CurrencySekCheck As CheckBox
     Friend WithEvents CurrencyCadCheck As CheckBox
@@ -38,9 +38,9 @@ Partial Public Class MainClass
     Friend WithEvents ImpactHighCheck As CheckBox
     Friend WithEvents ImpactMediumCheck As CheckBox
     Friend WithEvents ImpactHolidayCheck As CheckBox
-    Friend WithEvents AutoRefreshCheck As CheckBox
+    Friend WithEvents ImpactSummaryCheck As CheckBox
     Friend WithEvents SoundIconPicture As PictureBox
-    Friend WithEvents StatusLabel As Label
+    Friend WithEvents FilterCloseLabel As Label
     Friend WithEvents SubmitButton As Button
     Friend WithEvents SettingsPicture As PictureBox
     Friend WithEvents VolumeSlider As MACTrackBar
@@ -99,7 +99,7 @@ Partial Public Class MainClass
     Friend WithEvents SecondCaptionLabel As Label
     Friend WithEvents SecondValueLabel As Label
     Friend WithEvents SeparatorPicture As PictureBox
-    Friend WithEvents SettingsCheck As CheckBox
+    Friend WithEvents MuteCheck As CheckBox
     Friend WithEvents SettingsGroupBox As GroupBox
     Friend WithEvents SliderValueLabel As Label
     Friend WithEvents SubtitleLabel As Label
@@ -249,7 +249,7 @@ Partial Public Class MainClass
     ''' Plays the chosen alarm sound at the chosen volume, unless the alarm is muted.
     ''' </summary>
     Private Sub PlayAlarmSound()
-        If SettingsCheck.Checked Then Return
+        If MuteCheck.Checked Then Return
         Dim soundFile As String = My.Settings.UserSoundFileLocationSetting
         If soundFile = "N/A" Then soundFile = _soundSettings.GetDefaultSoundLocRadioBtn(My.Settings.ChosenDefaultSoundRdBtnSetting)
         _soundSettings.PlaySoundWithMediaPlayer(soundFile, My.Settings.VolumeSetting)

@@ -295,7 +295,7 @@ Partial Public Class MainClass
         FilterPanelPicture.Image = ImageResources.GetBitmap28()
     End Sub
 
-    Private Sub OnFilterPanelCloseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusLabel.Click
+    Private Sub OnFilterPanelCloseClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterCloseLabel.Click
         ChartPanel.Visible = False
         ' Closing restores the state saved when the panel opened. The reload button hides the
         ' panel without this step.
@@ -350,8 +350,8 @@ Partial Public Class MainClass
 
 #End Region
 #Region "menu item events"
-    Private Sub OnAllCurrenciesCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SummaryCheck.Click
-        If SummaryCheck.Checked Then
+    Private Sub OnAllCurrenciesCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CurrencySummaryCheck.Click
+        If CurrencySummaryCheck.Checked Then
             _filterSettings.CheckAllCurrencies()
         Else
             _filterSettings.UncheckAllCurrencies()
@@ -365,8 +365,8 @@ Partial Public Class MainClass
         _filterSettings.SetCurrencyChecked(filterKey, filterCheck.Checked)
     End Sub
 
-    Private Sub OnAllImpactsCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoRefreshCheck.Click
-        If AutoRefreshCheck.Checked Then
+    Private Sub OnAllImpactsCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImpactSummaryCheck.Click
+        If ImpactSummaryCheck.Checked Then
             _filterSettings.CheckAllImpacts()
         Else
             _filterSettings.UncheckAllImpacts()

@@ -47,7 +47,7 @@ Partial Class MainClass
         Me.FourthOptionRadio = New System.Windows.Forms.RadioButton
         Me.DeleteEventPicture = New System.Windows.Forms.PictureBox
         Me.VolumeSlider = New XComponent.SliderBar.MACTrackBar
-        Me.SettingsCheck = New System.Windows.Forms.CheckBox
+        Me.MuteCheck = New System.Windows.Forms.CheckBox
         Me.SliderValueLabel = New System.Windows.Forms.Label
         Me.TimeLabel = New System.Windows.Forms.Label
         Me.CountLabel = New System.Windows.Forms.Label
@@ -68,7 +68,7 @@ Partial Class MainClass
         Me.AlarmTimer = New System.Windows.Forms.Timer(Me._components)
         Me.MainToolTip = New System.Windows.Forms.ToolTip(Me._components)
         Me.SubmitButton = New System.Windows.Forms.Button
-        Me.StatusLabel = New System.Windows.Forms.Label
+        Me.FilterCloseLabel = New System.Windows.Forms.Label
         Me.SettingsPicture = New System.Windows.Forms.PictureBox
         Me.FilterPanelPicture = New System.Windows.Forms.PictureBox
         Me.AlarmSettingsPicture = New System.Windows.Forms.PictureBox
@@ -89,12 +89,12 @@ Partial Class MainClass
         Me.VersionLabel = New System.Windows.Forms.Label
         Me.BannerTimer = New System.Windows.Forms.Timer(Me._components)
         Me.ChartPanel = New System.Windows.Forms.Panel
-        Me.SummaryCheck = New System.Windows.Forms.CheckBox
+        Me.CurrencySummaryCheck = New System.Windows.Forms.CheckBox
         Me.ImpactLowCheck = New System.Windows.Forms.CheckBox
         Me.ImpactHighCheck = New System.Windows.Forms.CheckBox
         Me.ImpactMediumCheck = New System.Windows.Forms.CheckBox
         Me.ImpactHolidayCheck = New System.Windows.Forms.CheckBox
-        Me.AutoRefreshCheck = New System.Windows.Forms.CheckBox
+        Me.ImpactSummaryCheck = New System.Windows.Forms.CheckBox
         Me.SoundIconPicture = New System.Windows.Forms.PictureBox
         Me.ReloadPicture = New System.Windows.Forms.PictureBox
         Me.CurrencySekCheck = New System.Windows.Forms.CheckBox
@@ -448,7 +448,7 @@ Partial Class MainClass
         Me.SettingsGroupBox.Controls.Add(Me.OptionsGroupBox)
         Me.SettingsGroupBox.Controls.Add(Me.DeleteEventPicture)
         Me.SettingsGroupBox.Controls.Add(Me.VolumeSlider)
-        Me.SettingsGroupBox.Controls.Add(Me.SettingsCheck)
+        Me.SettingsGroupBox.Controls.Add(Me.MuteCheck)
         Me.SettingsGroupBox.Controls.Add(Me.SliderValueLabel)
         Me.SettingsGroupBox.Controls.Add(Me.TimeLabel)
         Me.SettingsGroupBox.Controls.Add(Me.CountLabel)
@@ -598,19 +598,19 @@ Partial Class MainClass
         Me.VolumeSlider.Value = 0
         Me.VolumeSlider.Visible = False
         '
-        'SettingsCheck
+        'MuteCheck
         '
-        Me.SettingsCheck.AutoSize = True
-        Me.SettingsCheck.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.SettingsCheck.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.SettingsCheck.Font = New System.Drawing.Font(StringTable.ft(1812499122), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SettingsCheck.ForeColor = System.Drawing.Color.White
-        Me.SettingsCheck.Location = New System.Drawing.Point(420, 61)
-        Me.SettingsCheck.Name = StringTable.ft(1812501122)
-        Me.SettingsCheck.Size = New System.Drawing.Size(56, 20)
-        Me.SettingsCheck.TabIndex = 22
-        Me.SettingsCheck.Text = StringTable.ft(1812501171)
-        Me.SettingsCheck.UseVisualStyleBackColor = True
+        Me.MuteCheck.AutoSize = True
+        Me.MuteCheck.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.MuteCheck.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MuteCheck.Font = New System.Drawing.Font(StringTable.ft(1812499122), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MuteCheck.ForeColor = System.Drawing.Color.White
+        Me.MuteCheck.Location = New System.Drawing.Point(420, 61)
+        Me.MuteCheck.Name = StringTable.ft(1812501122)
+        Me.MuteCheck.Size = New System.Drawing.Size(56, 20)
+        Me.MuteCheck.TabIndex = 22
+        Me.MuteCheck.Text = StringTable.ft(1812501171)
+        Me.MuteCheck.UseVisualStyleBackColor = True
         '
         'SliderValueLabel
         '
@@ -884,19 +884,19 @@ Partial Class MainClass
         Me.MainToolTip.SetToolTip(Me.SubmitButton, StringTable.ft(1812500852))
         Me.SubmitButton.UseVisualStyleBackColor = False
         '
-        'StatusLabel
+        'FilterCloseLabel
         '
-        Me.StatusLabel.AutoSize = True
-        Me.StatusLabel.BackColor = System.Drawing.Color.LawnGreen
-        Me.StatusLabel.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.StatusLabel.Font = New System.Drawing.Font(StringTable.ft(1812499122), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.StatusLabel.ForeColor = System.Drawing.Color.Black
-        Me.StatusLabel.Location = New System.Drawing.Point(157, 2)
-        Me.StatusLabel.Name = StringTable.ft(1812500839)
-        Me.StatusLabel.Size = New System.Drawing.Size(21, 20)
-        Me.StatusLabel.TabIndex = 47
-        Me.StatusLabel.Text = StringTable.ft(1812500748)
-        Me.MainToolTip.SetToolTip(Me.StatusLabel, StringTable.ft(1812500740))
+        Me.FilterCloseLabel.AutoSize = True
+        Me.FilterCloseLabel.BackColor = System.Drawing.Color.LawnGreen
+        Me.FilterCloseLabel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.FilterCloseLabel.Font = New System.Drawing.Font(StringTable.ft(1812499122), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FilterCloseLabel.ForeColor = System.Drawing.Color.Black
+        Me.FilterCloseLabel.Location = New System.Drawing.Point(157, 2)
+        Me.FilterCloseLabel.Name = StringTable.ft(1812500839)
+        Me.FilterCloseLabel.Size = New System.Drawing.Size(21, 20)
+        Me.FilterCloseLabel.TabIndex = 47
+        Me.FilterCloseLabel.Text = StringTable.ft(1812500748)
+        Me.MainToolTip.SetToolTip(Me.FilterCloseLabel, StringTable.ft(1812500740))
         '
         'SettingsPicture
         '
@@ -1108,14 +1108,14 @@ Partial Class MainClass
         '
         Me.ChartPanel.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.ChartPanel.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.ChartPanel.Controls.Add(Me.SummaryCheck)
+        Me.ChartPanel.Controls.Add(Me.CurrencySummaryCheck)
         Me.ChartPanel.Controls.Add(Me.SubmitButton)
-        Me.ChartPanel.Controls.Add(Me.StatusLabel)
+        Me.ChartPanel.Controls.Add(Me.FilterCloseLabel)
         Me.ChartPanel.Controls.Add(Me.ImpactLowCheck)
         Me.ChartPanel.Controls.Add(Me.ImpactHighCheck)
         Me.ChartPanel.Controls.Add(Me.ImpactMediumCheck)
         Me.ChartPanel.Controls.Add(Me.ImpactHolidayCheck)
-        Me.ChartPanel.Controls.Add(Me.AutoRefreshCheck)
+        Me.ChartPanel.Controls.Add(Me.ImpactSummaryCheck)
         Me.ChartPanel.Controls.Add(Me.SoundIconPicture)
         Me.ChartPanel.Controls.Add(Me.ReloadPicture)
         Me.ChartPanel.Controls.Add(Me.CurrencySekCheck)
@@ -1133,21 +1133,21 @@ Partial Class MainClass
         Me.ChartPanel.TabIndex = 45
         Me.ChartPanel.Visible = False
         '
-        'SummaryCheck
+        'CurrencySummaryCheck
         '
-        Me.SummaryCheck.AutoSize = True
-        Me.SummaryCheck.BackColor = System.Drawing.Color.LawnGreen
-        Me.SummaryCheck.Checked = True
-        Me.SummaryCheck.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.SummaryCheck.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.SummaryCheck.Font = New System.Drawing.Font(StringTable.ft(1812499122), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SummaryCheck.ForeColor = System.Drawing.Color.Black
-        Me.SummaryCheck.Location = New System.Drawing.Point(12, 3)
-        Me.SummaryCheck.Name = StringTable.ft(1812501568)
-        Me.SummaryCheck.Size = New System.Drawing.Size(142, 20)
-        Me.SummaryCheck.TabIndex = 0
-        Me.SummaryCheck.Text = StringTable.ft(1812501616)
-        Me.SummaryCheck.UseVisualStyleBackColor = False
+        Me.CurrencySummaryCheck.AutoSize = True
+        Me.CurrencySummaryCheck.BackColor = System.Drawing.Color.LawnGreen
+        Me.CurrencySummaryCheck.Checked = True
+        Me.CurrencySummaryCheck.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.CurrencySummaryCheck.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.CurrencySummaryCheck.Font = New System.Drawing.Font(StringTable.ft(1812499122), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CurrencySummaryCheck.ForeColor = System.Drawing.Color.Black
+        Me.CurrencySummaryCheck.Location = New System.Drawing.Point(12, 3)
+        Me.CurrencySummaryCheck.Name = StringTable.ft(1812501568)
+        Me.CurrencySummaryCheck.Size = New System.Drawing.Size(142, 20)
+        Me.CurrencySummaryCheck.TabIndex = 0
+        Me.CurrencySummaryCheck.Text = StringTable.ft(1812501616)
+        Me.CurrencySummaryCheck.UseVisualStyleBackColor = False
         '
         'ImpactLowCheck
         '
@@ -1209,21 +1209,21 @@ Partial Class MainClass
         Me.ImpactHolidayCheck.Text = StringTable.ft(1812501995)
         Me.ImpactHolidayCheck.UseVisualStyleBackColor = False
         '
-        'AutoRefreshCheck
+        'ImpactSummaryCheck
         '
-        Me.AutoRefreshCheck.AutoSize = True
-        Me.AutoRefreshCheck.BackColor = System.Drawing.Color.LawnGreen
-        Me.AutoRefreshCheck.Checked = True
-        Me.AutoRefreshCheck.CheckState = System.Windows.Forms.CheckState.Checked
-        Me.AutoRefreshCheck.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.AutoRefreshCheck.Font = New System.Drawing.Font(StringTable.ft(1812499122), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AutoRefreshCheck.ForeColor = System.Drawing.Color.Black
-        Me.AutoRefreshCheck.Location = New System.Drawing.Point(12, 161)
-        Me.AutoRefreshCheck.Name = StringTable.ft(1812501991)
-        Me.AutoRefreshCheck.Size = New System.Drawing.Size(127, 20)
-        Me.AutoRefreshCheck.TabIndex = 7
-        Me.AutoRefreshCheck.Text = StringTable.ft(1812501902)
-        Me.AutoRefreshCheck.UseVisualStyleBackColor = False
+        Me.ImpactSummaryCheck.AutoSize = True
+        Me.ImpactSummaryCheck.BackColor = System.Drawing.Color.LawnGreen
+        Me.ImpactSummaryCheck.Checked = True
+        Me.ImpactSummaryCheck.CheckState = System.Windows.Forms.CheckState.Checked
+        Me.ImpactSummaryCheck.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.ImpactSummaryCheck.Font = New System.Drawing.Font(StringTable.ft(1812499122), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ImpactSummaryCheck.ForeColor = System.Drawing.Color.Black
+        Me.ImpactSummaryCheck.Location = New System.Drawing.Point(12, 161)
+        Me.ImpactSummaryCheck.Name = StringTable.ft(1812501991)
+        Me.ImpactSummaryCheck.Size = New System.Drawing.Size(127, 20)
+        Me.ImpactSummaryCheck.TabIndex = 7
+        Me.ImpactSummaryCheck.Text = StringTable.ft(1812501902)
+        Me.ImpactSummaryCheck.UseVisualStyleBackColor = False
         '
         'SoundIconPicture
         '

@@ -41,7 +41,7 @@ Public Class AlarmTests
                  Assert.Single(AxWindowsMediaPlayer.Played)
                  Assert.EndsWith("space2.wav|35", AxWindowsMediaPlayer.Played(0))
 
-                 main.SettingsCheck.Checked = True
+                 main.MuteCheck.Checked = True
                  Raise(main.AlarmTimer, "OnTick")
                  Assert.Single(AxWindowsMediaPlayer.Played)
              End Sub)

@@ -110,7 +110,7 @@ Public Class StartTests
                  Dim main As MainClass = Start()
                  Click(main.FilterPanelPicture)
                  Assert.True(main.ChartPanel.Visible)
-                 Click(main.StatusLabel)
+                 Click(main.FilterCloseLabel)
                  Assert.False(main.ChartPanel.Visible)
              End Sub)
     End Sub
