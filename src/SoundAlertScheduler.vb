@@ -1,5 +1,5 @@
 ''' <summary>
-''' Moves pbTimeBar across the day's chart and plays the alarm when the marker's x reaches one of
+''' Moves AlertPicture across the day's chart and plays the alarm when the marker's x reaches one of
 ''' _soundPlayColumn.
 ''' </summary>
 Public NotInheritable Class SoundAlertScheduler
@@ -7,7 +7,7 @@ Public NotInheritable Class SoundAlertScheduler
 #Region "Declarations"
     Private _soundSettings As FXNewsAlert.SoundSettings
     Private _timeOffset As Integer
-    Private _defaultLeftchartboery As Integer
+    Private _chartLeftBoundary As Integer
     Private _soundPlayedPoint As Integer
     Private _columnHours() As String
     Private _columnOffset() As Integer
@@ -35,7 +35,7 @@ Public NotInheritable Class SoundAlertScheduler
                                           110, 120, 130, 140, 150, 160, 170, 180, 190, _
                                           200, 210, 220, 230}
         ' These are absolute x positions, including the 300 pixel left edge in
-        ' _defaultLeftchartboery.
+        ' _chartLeftBoundary.
         Me._soundPlayColumn = New Integer() { _
             300, _
             320, _
@@ -48,7 +48,7 @@ Public NotInheritable Class SoundAlertScheduler
         }
 
         Me._timeOffset = 2200
-        Me._defaultLeftchartboery = 300
+        Me._chartLeftBoundary = 300
         Me._soundPlayedPoint = 0
     End Sub
 #End Region
@@ -72,7 +72,7 @@ Public NotInheritable Class SoundAlertScheduler
             End If
         Next
 
-        Dim newSoundPlayedPoint = Me._defaultLeftchartboery + offset + minutes
+        Dim newSoundPlayedPoint = Me._chartLeftBoundary + offset + minutes
 
         'set play bar location
         My.Forms.MainClass.AlertPicture.Location = New System.Drawing.Point(newSoundPlayedPoint, 4)
