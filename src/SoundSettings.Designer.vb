@@ -28,7 +28,7 @@ Partial Class SoundSettings
         Me.ApplyCaption = New System.Windows.Forms.Label
         Me.DefaultRadioOne = New System.Windows.Forms.RadioButton
         Me.DefaultRadioTwo = New System.Windows.Forms.RadioButton
-        Me.rdbtn02_space1 = New System.Windows.Forms.RadioButton
+        Me.SpaceRadioOne = New System.Windows.Forms.RadioButton
         Me.SpaceRadioTwo = New System.Windows.Forms.RadioButton
         Me.WahRadioOne = New System.Windows.Forms.RadioButton
         Me.WahRadioTwo = New System.Windows.Forms.RadioButton
@@ -138,19 +138,19 @@ Partial Class SoundSettings
         Me.DefaultRadioTwo.Text = "RadioButton2"
         Me.DefaultRadioTwo.UseVisualStyleBackColor = False
         '
-        'rdbtn02_space1
+        'SpaceRadioOne
         '
-        Me.rdbtn02_space1.AutoSize = True
-        Me.rdbtn02_space1.BackColor = System.Drawing.Color.Transparent
-        Me.rdbtn02_space1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.rdbtn02_space1.ForeColor = System.Drawing.Color.White
-        Me.rdbtn02_space1.Location = New System.Drawing.Point(9, 122)
-        Me.rdbtn02_space1.Name = "rdbtn02_space1"
-        Me.rdbtn02_space1.Size = New System.Drawing.Size(77, 18)
-        Me.rdbtn02_space1.TabIndex = 293
-        Me.rdbtn02_space1.TabStop = True
-        Me.rdbtn02_space1.Text = "RadioButton3"
-        Me.rdbtn02_space1.UseVisualStyleBackColor = False
+        Me.SpaceRadioOne.AutoSize = True
+        Me.SpaceRadioOne.BackColor = System.Drawing.Color.Transparent
+        Me.SpaceRadioOne.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SpaceRadioOne.ForeColor = System.Drawing.Color.White
+        Me.SpaceRadioOne.Location = New System.Drawing.Point(9, 122)
+        Me.SpaceRadioOne.Name = "rdbtn02_space1"
+        Me.SpaceRadioOne.Size = New System.Drawing.Size(77, 18)
+        Me.SpaceRadioOne.TabIndex = 293
+        Me.SpaceRadioOne.TabStop = True
+        Me.SpaceRadioOne.Text = "RadioButton3"
+        Me.SpaceRadioOne.UseVisualStyleBackColor = False
         '
         'SpaceRadioTwo
         '
@@ -321,7 +321,7 @@ Partial Class SoundSettings
         Me.DefaultSoundsGroup.Controls.Add(Me.AlarmHeading)
         Me.DefaultSoundsGroup.Controls.Add(Me.WahRadioOne)
         Me.DefaultSoundsGroup.Controls.Add(Me.CustomHeading)
-        Me.DefaultSoundsGroup.Controls.Add(Me.rdbtn02_space1)
+        Me.DefaultSoundsGroup.Controls.Add(Me.SpaceRadioOne)
         Me.DefaultSoundsGroup.Controls.Add(Me.DoorbellRadioOne)
         Me.DefaultSoundsGroup.Controls.Add(Me.ToysRadioTwo)
         Me.DefaultSoundsGroup.Controls.Add(Me.WahRadioTwo)
@@ -528,7 +528,7 @@ Partial Class SoundSettings
     Friend WithEvents ApplyCaption As System.Windows.Forms.Label
     Friend WithEvents DefaultRadioOne As System.Windows.Forms.RadioButton
     Friend WithEvents DefaultRadioTwo As System.Windows.Forms.RadioButton
-    Friend WithEvents rdbtn02_space1 As System.Windows.Forms.RadioButton
+    Friend WithEvents SpaceRadioOne As System.Windows.Forms.RadioButton
     Friend WithEvents SpaceRadioTwo As System.Windows.Forms.RadioButton
     Friend WithEvents WahRadioOne As System.Windows.Forms.RadioButton
     Friend WithEvents WahRadioTwo As System.Windows.Forms.RadioButton

@@ -61,7 +61,7 @@ Public Class SoundSettings
 #Region "Sound functions"
     Private Sub RadioBtnDefault(ByVal sender As Object, ByVal e As System.EventArgs) Handles DefaultRadioOne.Click, _
     DefaultRadioTwo.Click, _
-    rdbtn02_space1.Click, _
+    SpaceRadioOne.Click, _
     SpaceRadioTwo.Click, _
     WahRadioOne.Click, _
     WahRadioTwo.Click, _
@@ -95,7 +95,7 @@ Public Class SoundSettings
         Try
             radioButtonArray(0) = DefaultRadioOne
             radioButtonArray(1) = DefaultRadioTwo
-            radioButtonArray(2) = rdbtn02_space1
+            radioButtonArray(2) = SpaceRadioOne
             radioButtonArray(3) = SpaceRadioTwo
             radioButtonArray(4) = WahRadioOne
             radioButtonArray(5) = WahRadioTwo
