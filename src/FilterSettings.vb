@@ -28,15 +28,11 @@ Public NotInheritable Class FilterSettings
     End Sub
 
     Public Function GetSelectedCurrencies() As ArrayList
-        Dim selectedCurrencies As New ArrayList()
-        selectedCurrencies = GetCheckedKeys(currencyList)
-        Return selectedCurrencies
+        Return GetCheckedKeys(currencyList)
     End Function
 
     Public Function GetSelectedImpacts() As ArrayList
-        Dim selectedImpacts As New ArrayList()
-        selectedImpacts = GetCheckedKeys(impactList)
-        Return selectedImpacts
+        Return GetCheckedKeys(impactList)
     End Function
 
     ' Description:	<p>Returns the keys of the list whose value is checked.</p>

@@ -192,10 +192,8 @@ Partial Public Class MainClass
     End Sub
     'images 
     Private Sub ShowSlideshowImage()
-        Dim sTempImage() As Drawing.Image
-        sTempImage = _newsLoader.LogoImages
         'Ensure we found any images
-        If sTempImage IsNot Nothing Then
+        If _newsLoader.LogoImages IsNot Nothing Then
             BannerPicture.Image = _newsLoader.LogoImages(0)
             If _newsLoader.LastLogoIndex > 0 Then
                 BannerTimer.Enabled = True

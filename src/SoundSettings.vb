@@ -77,7 +77,7 @@ Public Class SoundSettings
                 ' this and the sound file lookup.
                 If button.Name <> String.Empty Then
                     ' Get the settings from the array
-                    radioButtonChosenDefault = CType(button.Name.Substring(5, 2).ToString, Integer)
+                    radioButtonChosenDefault = CType(button.Name.Substring(5, 2), Integer)
                     ' play the selected sound
                     PlaySoundWithMediaPlayer(GetDefaultSoundLocRadioBtn(radioButtonChosenDefault), selectedVolume)
                     ' clear the user selected sound
