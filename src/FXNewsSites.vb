@@ -52,7 +52,7 @@ Public Class FXNewsSites
 
 
 #Region " private event handlers & main functions "
-    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles NewsBrowser.DocumentCompleted
+    Private Sub NewsBrowser_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles NewsBrowser.DocumentCompleted
         'Don't automatically assume the page will load, check for a complete ready state on page load
         '**************************************************************************************************
         '********************************Set focus on website load*****************************************
@@ -340,7 +340,7 @@ Public Class FXNewsSites
 #End Region
 
 #Region " GO BUTTON to navigate to website"
-    Private Sub GoButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshButton.Click
+    Private Sub RefreshButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshButton.Click
         '**************************************************************************************************
         '********************************reload last navigated website*************************************
         '**************************************************************************************************
