@@ -108,7 +108,7 @@ Partial Public Class MainClass
     Friend WithEvents ToolButton As Button
     Friend WithEvents TopBarPicture As PictureBox
     Friend WithEvents TopBorderPicture As PictureBox
-    Friend WithEvents UpdatePicture As PictureBox
+    Friend WithEvents SavePicture As PictureBox
     Friend WithEvents AlarmTimer As System.Windows.Forms.Timer
     Friend WithEvents VersionLabel As Label
 

@@ -161,7 +161,7 @@ Partial Public Class MainClass
             ' pixels, the splitter and border label move 232, and the grip and candle button move
             ' 234.
             HomePicture.Location = New Point(12, 590)
-            UpdatePicture.Location = New Point(806, 597)
+            SavePicture.Location = New Point(806, 597)
             BottomBorderPicture.Location = New Point(0, 667)
             VersionLabel.Location = New Point(612, 648)
             Size = New System.Drawing.Size(864, 668)
@@ -174,7 +174,7 @@ Partial Public Class MainClass
         LevelsGroupBox.Visible = False
         ' These must stay the exact reverse of the values set when the panel is shown.
         HomePicture.Location = New Point(12, 356)
-        UpdatePicture.Location = New Point(806, 363)
+        SavePicture.Location = New Point(806, 363)
         BottomBorderPicture.Location = New Point(0, 435)
         VersionLabel.Location = New Point(612, 416)
         Size = New System.Drawing.Size(864, 436)
@@ -226,7 +226,7 @@ Partial Public Class MainClass
     End Sub
 
     'Form Exit and Settings
-    Private Sub OnSaveButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdatePicture.Click
+    Private Sub OnSaveButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SavePicture.Click
         SaveSettingsAndClose()
     End Sub
 

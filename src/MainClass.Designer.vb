@@ -79,7 +79,7 @@ Partial Class MainClass
         Me.ExitPicture = New System.Windows.Forms.PictureBox
         Me.SeparatorPicture = New System.Windows.Forms.PictureBox
         Me.HomePicture = New System.Windows.Forms.PictureBox
-        Me.UpdatePicture = New System.Windows.Forms.PictureBox
+        Me.SavePicture = New System.Windows.Forms.PictureBox
         Me.LogoPicture = New System.Windows.Forms.PictureBox
         Me.HeaderPicture = New System.Windows.Forms.PictureBox
         Me.GoldLinePicture = New System.Windows.Forms.PictureBox
@@ -141,7 +141,7 @@ Partial Class MainClass
         CType(Me.ExitPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SeparatorPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.HomePicture, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.UpdatePicture, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SavePicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.LogoPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.HeaderPicture, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.GoldLinePicture, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -1021,16 +1021,16 @@ Partial Class MainClass
         Me.HomePicture.TabStop = False
         Me.MainToolTip.SetToolTip(Me.HomePicture, StringTable.ft(1812499204))
         '
-        'UpdatePicture
+        'SavePicture
         '
-        Me.UpdatePicture.BackgroundImage = ImageResources.GetBitmap01()
-        Me.UpdatePicture.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.UpdatePicture.Location = New System.Drawing.Point(806, 597)
-        Me.UpdatePicture.Name = StringTable.ft(1812502436)
-        Me.UpdatePicture.Size = New System.Drawing.Size(50, 50)
-        Me.UpdatePicture.TabIndex = 25
-        Me.UpdatePicture.TabStop = False
-        Me.MainToolTip.SetToolTip(Me.UpdatePicture, StringTable.ft(1812502519))
+        Me.SavePicture.BackgroundImage = ImageResources.GetBitmap01()
+        Me.SavePicture.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.SavePicture.Location = New System.Drawing.Point(806, 597)
+        Me.SavePicture.Name = StringTable.ft(1812502436)
+        Me.SavePicture.Size = New System.Drawing.Size(50, 50)
+        Me.SavePicture.TabIndex = 25
+        Me.SavePicture.TabStop = False
+        Me.MainToolTip.SetToolTip(Me.SavePicture, StringTable.ft(1812502519))
         '
         'LogoPicture
         '
@@ -1470,7 +1470,7 @@ Partial Class MainClass
         Me.Controls.Add(Me.VersionLabel)
         Me.Controls.Add(Me.TopBorderPicture)
         Me.Controls.Add(Me.HomePicture)
-        Me.Controls.Add(Me.UpdatePicture)
+        Me.Controls.Add(Me.SavePicture)
         Me.Controls.Add(Me.MainGroupBox)
         Me.Controls.Add(Me.LevelsGroupBox)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
@@ -1513,7 +1513,7 @@ Partial Class MainClass
         CType(Me.ExitPicture, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.SeparatorPicture, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HomePicture, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.UpdatePicture, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.SavePicture, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.LogoPicture, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HeaderPicture, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.GoldLinePicture, System.ComponentModel.ISupportInitialize).EndInit()

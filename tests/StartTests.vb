@@ -38,7 +38,7 @@ Public Class StartTests
         OnUi(Sub()
                  Dim main As MainClass = Start()
                  Settings.VolumeSetting = 7
-                 Click(main.UpdatePicture)
+                 Click(main.SavePicture)
                  Assert.True(main.IsDisposed)
                  Settings.Reload()
                  Assert.Equal(7, Settings.VolumeSetting)
