@@ -10,7 +10,7 @@ Public NotInheritable Class DefaultBrowserLauncher
     Private _errorThrown As Boolean
 #End Region
 
-#Region "Constuctors"
+#Region "Constructors"
     Public Sub New()
         _errorThrown = False
     End Sub

@@ -14,7 +14,7 @@ Public NotInheritable Class SoundAlertScheduler
     Private _soundPlayColumn() As Integer
 #End Region
 
-#Region "Constuctors"
+#Region "Constructors"
     Public Sub New()
         Me._soundSettings = New FXNewsAlert.SoundSettings()
         Me._columnHours = New String() {My.Resources.fxRatesTime_00, My.Resources.fxRatesTime_01, _
