@@ -7,15 +7,15 @@ Public Class MailTests
     Private ReadOnly gmtNow As Date = Date.UtcNow.Date.AddMinutes(Math.Floor(Date.UtcNow.TimeOfDay.TotalMinutes))
 
     ''' <summary>
-    ''' Starts with the mail account's password, which the user's settings give, as the server takes.
+    ''' Starts with the program's own mail account's password, unless another is given.
     ''' </summary>
-    Private Function StartBeforeTwoEvents(Optional ByVal password As String = "fxnewsalert") As MainClass
+    Private Function StartBeforeTwoEvents(Optional ByVal password As String = Nothing) As MainClass
         WriteFeed(FeedEvent("Retail Sales", "USD", gmtNow.AddMinutes(3), "High"), _
                   FeedEvent("Core Retail Sales", "USD", gmtNow.AddMinutes(3), "High"), _
                   FeedEvent("CPI", "GBP", gmtNow.AddMinutes(30), "Low"))
         Return Start(Sub()
                          Settings.UserTimeZoneSetting = 12 - gmtNow.Hour
-                         Settings.SmtpPasswordSetting = password
+                         If password IsNot Nothing Then Settings.SmtpPasswordSetting = password
                      End Sub)
     End Function
 
@@ -49,9 +49,9 @@ Public Class MailTests
     Public Sub RefusingServerGivesTheMessage()
         OnUi(Sub()
                  Dim before As String() = Received()
-                 ' A recipient the server refuses, then a password it refuses: the program holds no
-                 ' password of its own, it logs in with the one in the settings.
-                 For Each refused In {(password:="fxnewsalert", recipient:="nobody@refused.invalid"), _
+                 ' A recipient the server refuses, then a password it refuses, given in the settings
+                 ' in place of the program's own.
+                 For Each refused In {(password:=CStr(Nothing), recipient:="nobody@refused.invalid"), _
                                       (password:="not-the-password", recipient:="trader@localhost")}
                      Dim main As MainClass = StartBeforeTwoEvents(refused.password)
                      main.SetUserEmail(refused.recipient)

@@ -225,12 +225,12 @@ Namespace My
         End Property
         
         ''' <summary>
-        ''' The password of the mail account AlertMailer sends from. It is kept out of the program and
-        ''' is empty until the user's settings give it.
+        ''' The password of the mail account AlertMailer sends from: by default the program's own
+        ''' account's, which its resources held before; the user's settings may give another.
         ''' </summary>
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("fxnewsalert")>  _
         Public Property SmtpPasswordSetting() As String
             Get
                 Return CType(Me("SmtpPasswordSetting"),String)
